@@ -1,0 +1,69 @@
+Namespace fenreNor
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents DocRvsSumFromPossition As System.Windows.Forms.CheckBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents PanelConnections As container.CollapseContainer
+    Friend WithEvents PanelHttpConnections As container.CollapseContainer
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents ExportHtmlReport As System.Windows.Forms.CheckBox
+    Friend WithEvents txtExportDataDirectory As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents PanelKasaBank As container.CollapseContainer
+    Friend WithEvents PanelKontrahenci As container.CollapseContainer
+    Friend WithEvents PanelEwidencjaDodatkowa As container.CollapseContainer
+    Friend WithEvents PanelRejestrVat As container.CollapseContainer
+    Friend WithEvents PanelDane As container.CollapseContainer
+    Friend WithEvents PanelSqlQuerry As container.CollapseContainer
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PanelProgram As container.CollapseContainer
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents AppSettingsPassword As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents AppStartMinimal As System.Windows.Forms.CheckBox
+    Friend WithEvents DocDestination As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents SqlConnectionDebug As System.Windows.Forms.CheckBox
+    Friend WithEvents ExportNipReplaceInFind As System.Windows.Forms.CheckBox
+    Friend WithEvents DocGenWzpkToPar As System.Windows.Forms.CheckBox
+    Friend WithEvents SqlCustomEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents DocGenWzkNameOUT As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents DocGenWzkNameIN As System.Windows.Forms.TextBox
+    Friend WithEvents DocGenWzNameOUT As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents DocGenWzNameIN As System.Windows.Forms.TextBox
+    Friend WithEvents RVskipIDK As System.Windows.Forms.CheckBox
+    Friend WithEvents DocEDKemptyDocNum As System.Windows.Forms.CheckBox
+    Friend WithEvents DocEDPemptyDocNum As System.Windows.Forms.CheckBox
+    Friend WithEvents EDPfSymbol As System.Windows.Forms.TextBox
+    Friend WithEvents EDKfSymbol As System.Windows.Forms.TextBox
+    Friend WithEvents DocEDKforceSymbol As System.Windows.Forms.CheckBox
+    Friend WithEvents DocEDPforceSymbol As System.Windows.Forms.CheckBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbPepAxanDocs As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents DocKbPepAxanDocsInKw As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents DocPSkip36CreditCard As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKBSkipAllCreditCard As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKBSkip36if21group As System.Windows.Forms.CheckBox
+    Friend WithEvents NipOnlyActiveContacts As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkExportSettings As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkImportSettings As System.Windows.Forms.LinkLabel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents DocRvsSumFromPossitionCorrect As System.Windows.Forms.CheckBox
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.TextBox
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace fenreNor
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtConnectionStringOutputOptima As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtConnectionStringInputSygnity As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents btnSettingsSave As System.Windows.Forms.Button
+    Friend WithEvents btnSelectSqlSygnity As System.Windows.Forms.Button
+    Friend WithEvents ExportNipReplace As System.Windows.Forms.CheckBox
+    Friend WithEvents DocNameColumn As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents DocTypColumn As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxXmlFileVer As System.Windows.Forms.ComboBox
+    Friend WithEvents DocSkipFaPar As System.Windows.Forms.CheckBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents DocDefaultEmtyContact As System.Windows.Forms.TextBox
+    Friend WithEvents DocGenWzToPar As System.Windows.Forms.CheckBox
+    Friend WithEvents DebugSaveTables As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbPepNIP As System.Windows.Forms.ComboBox
+    Friend WithEvents DocKbPepAxanEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents DocFvZNumFromSource As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbPepSchemaLastNumer As System.Windows.Forms.TextBox
+    Friend WithEvents DocKbPepSchema As System.Windows.Forms.ComboBox
+    Friend WithEvents DocCheckDoubleVat As System.Windows.Forms.CheckBox
+    Friend WithEvents DocCheckKbDirectionsByName As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbPepRegistry As System.Windows.Forms.ComboBox
+    Friend WithEvents DocKbUseGlobalDirection As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbSqlGetFp0 As System.Windows.Forms.CheckBox
+    Friend WithEvents DocZkSqlGetFp0 As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbSkipFkorCreditTrans As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbSkipFsCreditTrans As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbSkipFzakCreditTrans As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbSkipFzkorCreditTrans As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKbSkipFskorCreditTrans As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents SqlListDocs As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents SqlListDocPos As TextBox
+    Friend WithEvents DocKwToKB As System.Windows.Forms.CheckBox
+    Friend WithEvents DocKpToKB As CheckBox
+    Friend WithEvents DocKBinKB As System.Windows.Forms.CheckBox
+    Friend WithEvents DocGenerateAutoFszJPK As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSelectSqlKK As System.Windows.Forms.Button
+    Friend WithEvents txtConnectionStringInputKK As System.Windows.Forms.TextBox
+End Class
+End Namespace

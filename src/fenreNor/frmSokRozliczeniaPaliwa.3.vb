@@ -1,0 +1,522 @@
+#Region "Option"
+
+Option Infer Off
+Option Explicit On
+Option Strict On
+
+#End Region
+
+#Region "Imports"
+Imports DgvFilterPopup
+Imports xenix
+Imports xenix.sql
+#End Region
+
+Namespace fenreNor
+Partial Public Class frmSokRozliczeniaPaliwa
+    Inherits System.Windows.Forms.Form
+
+#Region "Controls"
+
+#End Region
+
+#Region "Fields"
+
+    ''' <summary>
+    ''' table for orders
+    ''' </summary>
+    Private WydanieZamowienia As DataTable
+
+    ''' <summary>
+    ''' table for drivers
+    ''' </summary>
+    Private FirmyOptima As DataTable
+
+    ''' <summary>
+    ''' table for workers
+    ''' </summary>
+    Private Kierowcy As DataTable
+
+    ''' <summary>
+    ''' table for cars
+    ''' </summary>
+    Private Auta As DataTable
+
+    ''' <summary>
+    ''' petro_towar
+    ''' </summary>
+    Private PetroTowar As DataTable
+
+    ''' <summary>
+    ''' magazynek
+    ''' </summary>
+    Private Magazynek As DataTable
+
+    ''' <summary>
+    ''' table for trailers
+    ''' </summary>
+    Private Naczepy As DataTable
+
+    Private RozliczeniaPaliwaKolumny As List(Of String)
+
+    ''' <summary>
+    ''' my connection
+    ''' </summary>
+    Private myRemoteConnection As mssql_connector
+
+    ''' <summary>
+    ''' my connection
+    ''' </summary>
+    Private MyConnection As mssql_connector
+
+    Private mydict As Dictionary(Of String, String)
+
+#End Region
+
+#Region "Variables"
+
+    ''' <summary>
+    ''' is form loaded
+    ''' </summary>
+    Private FormLoaded As Boolean
+
+#End Region
+
+    ''' <summary>
+    ''' fill dictionary
+    ''' </summary>
+    Private Sub FillDictionary()
+
+        ' Dictionary.Add throws ArgumentException on a key already present, so this must run only
+        ' once per dictionary instance, and every key below must be distinct.
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(43454), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(118997))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119004), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(59647))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119033), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119060))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119081), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119102))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119119), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(10511))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119134), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(6729))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119157), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(118517))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119172), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119187))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119202), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(14348))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119225), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119248))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119269), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119292))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119301), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(6757))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119324), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114953))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119347), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119372))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119389), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(10511))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119412), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119441))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119464), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(6757))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119485), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(79471))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119506), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(21298))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119533), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119546))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119553), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119574))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119595), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119618), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119633))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119644), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119657))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119668), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119693))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119718), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119737))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119750), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(22627))
+        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119771), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119818))
+
+    End Sub
+
+#Region "Form1"
+
+    ''' <summary>
+    ''' form loading
+    ''' </summary>
+    Private Sub frmSokRozliczeniaPaliwa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        WydanieDataWystawienia.Value = DateTime.Now
+
+        ' The matching DialogWaitClose comes after the pick lists, grid columns and order table
+        ' are filled.
+        MyConnection.DialogWaitShow()
+
+        FillDictionary()
+
+        ' The filter manager is attached to the grid here, before the table is bound at the
+        ' DataSource assignment further down.
+        _dgvv1 = New DgvFilterPopup.DgvFilterManager(WydanieDgOptimaZamowienia)
+
+        FillOptimaCbs()
+
+        FillKierowcyCbs()
+
+        FillAutoCbs()
+
+        ' FillFromMagazyn clears and rebuilds the columns of WydanieDgPozycje, so it must run
+        ' before anything that looks up those columns by name, such as WydanieDgplu and the F6 and
+        ' F9 shortcuts.
+        FillFromMagazyn()
+
+        ' DateTimePicker.Value throws if the saved date lies outside the picker's MinDate and
+        ' MaxDate. The end date is assigned before the start date.
+        Try
+            WydanieDateEnd.Value = My.Settings.RozliczeniaPaliwaDataDo
+
+            WydanieDateStart.Value = My.Settings.RozliczeniaPaliwaDataOd
+        Catch ex As Exception
+            ' On any failure both pickers and both settings fall back to the current time and are
+            ' saved, so the next load starts from a readable range.
+            WydanieDateEnd.Value = DateTime.Now
+            WydanieDateStart.Value = DateTime.Now
+            My.Settings.RozliczeniaPaliwaDataDo = DateTime.Now
+            My.Settings.RozliczeniaPaliwaDataOd = DateTime.Now
+            My.Settings.Save()
+        End Try
+
+        WydanieDgplu()
+        FilterWydanieZamowienia("")
+
+        ToolStripData.Visible = False
+
+        WydanieDgOptimaZamowienia.DataSource = WydanieZamowienia
+        WydanieNowaKartaBtn.Text = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(116058)
+        MyConnection.DialogWaitClose()
+        ' Set only after the main grids are bound and the wait dialog is closed. The loads after
+        ' Activate run without the wait dialog.
+        FormLoaded = True
+        Activate()
+
+        FillCategoryFilterCheckedListBox()
+        FillCategoryCombobox()
+        FillNaczepy()
+
+        dgKartyWydanPozycje.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
+
+        dgKartyPrzyjec.DataSource = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119847))
+        dgKartyPrzyjec.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
+
+        FilterDataGrid()
+        FilterDgPozycje()
+
+    End Sub
+
+    ''' <summary>
+    ''' keydown event
+    ''' </summary>
+    Private Sub frmSokRozliczeniaPaliwa_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+
+        ' Masking with Keys.KeyCode strips modifier bits, and Modifiers must equal Control
+        ' exactly, so Ctrl+Shift+1 does not match. Ctrl+1 through Ctrl+9 move focus to the fields
+        ' in the order listed.
+        If (e.KeyCode And Keys.KeyCode) = Keys.D1 AndAlso e.Modifiers = Keys.Control Then
+            WydanieDataWystawienia.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D2 AndAlso e.Modifiers = Keys.Control Then
+            WydanieComboKierowcy.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D3 AndAlso e.Modifiers = Keys.Control Then
+            WydanieComboBoxAuta.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D4 AndAlso e.Modifiers = Keys.Control Then
+            WydanieComboBoxNaczepa.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D5 AndAlso e.Modifiers = Keys.Control Then
+            TextBoxLicznikStart.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D6 AndAlso e.Modifiers = Keys.Control Then
+            TextBoxLicznikKoniec.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D7 AndAlso e.Modifiers = Keys.Control Then
+            TextBoxLicznikRoznica.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D8 AndAlso e.Modifiers = Keys.Control Then
+            TextBoxLicznikWylanych.Select()
+        End If
+
+        If (e.KeyCode And Keys.KeyCode) = Keys.D9 AndAlso e.Modifiers = Keys.Control Then
+            TextBoxLicznikDostawyOdZerowania.Select()
+        End If
+
+        ' Shift+F10 is the only way shown to bring back the tool strip hidden during load.
+        If (e.KeyCode And Keys.KeyCode) = Keys.F10 AndAlso e.Modifiers = Keys.Shift Then
+            If ToolStripData.Visible Then
+                ToolStripData.Visible = False
+            Else
+                ToolStripData.Visible = True
+            End If
+        End If
+
+        ' F2 checks no modifiers, so Shift+F2 or Ctrl+F2 also trigger it. The click handler is
+        ' skipped while the button is disabled and gets Nothing as EventArgs.
+        If e.KeyCode = Keys.F2 Then
+            If WydanieNowaKartaBtn.Enabled Then
+                WydanieNowaKartaBtn_Click(Me, Nothing)
+            End If
+        End If
+
+        ' F6 empties the lines, restores the quantity column header to the same text set in
+        ' FillFromMagazyn, then runs the issue toolbar action. F9 does the same without that
+        ' action.
+        If e.KeyCode = Keys.F6 Then
+            WydanieDgPozycje.Rows.Clear()
+            WydanieDgPozycje.Columns(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)).HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
+            WydaniaToolStripBtn_Click(Me, Nothing)
+        End If
+
+        If e.KeyCode = Keys.F9 Then
+            WydanieDgPozycje.Rows.Clear()
+            WydanieDgPozycje.Columns(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)).HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' form closing event
+    ''' </summary>
+    Private Sub frmSokRozliczeniaPaliwa_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+
+        ' Saved on every closing attempt, so the next load restores this range.
+        My.Settings.RozliczeniaPaliwaDataDo = WydanieDateEnd.Value
+        My.Settings.RozliczeniaPaliwaDataOd = WydanieDateStart.Value
+        My.Settings.Save()
+
+    End Sub
+
+    ''' <summary>
+    ''' form closed event
+    ''' </summary>
+    Private Sub frmSokRozliczeniaPaliwa_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+
+    End Sub
+
+#End Region
+
+#Region "Combobox"
+
+#Region "Firmy"
+
+    ''' <summary>
+    ''' fill firma optima
+    ''' </summary>
+    Private Sub FillOptimaCbs()
+        ' One query result feeds both company lists, and each entry is a PetroItem with both
+        ' numbers set to zero.
+        FirmyOptima = MyConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119905))
+
+        WydanieComboKierowcy.Items.Clear()
+        WydanieComboKierowcy.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+        For Each row As DataRow In FirmyOptima.Rows
+            Dim firma As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            WydanieComboKierowcy.Items.Add(New PetroItem(firma.ToString(), 0, 0))
+        Next
+        ' Setting SelectedIndex to 0 on an empty list throws, so an empty result leaves the list
+        ' with no selection.
+        If WydanieComboKierowcy.Items.Count > 0 Then
+            WydanieComboKierowcy.SelectedIndex = 0
+        End If
+
+        PrzyjeciaComboBoxKierowcy.Items.Clear()
+        PrzyjeciaComboBoxKierowcy.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+        For Each row As DataRow In FirmyOptima.Rows
+            Dim firma As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            PrzyjeciaComboBoxKierowcy.Items.Add(New PetroItem(firma.ToString(), 0, 0))
+        Next
+        If PrzyjeciaComboBoxKierowcy.Items.Count > 0 Then
+            PrzyjeciaComboBoxKierowcy.SelectedIndex = 0
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Kierowcy"
+
+    ''' <summary>
+    ''' fill workers
+    ''' </summary>
+    Private Sub FillKierowcyCbs()
+        ' Items are appended without clearing the lists first, so each call adds another full copy
+        ' of every entry.
+        Kierowcy = MyConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120089))
+        ' A NULL in the column becomes an empty entry, because DBNull.ToString returns an empty
+        ' string.
+        For Each row As DataRow In Kierowcy.Rows
+            Dim Kierowca As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            WydanieComboBoxAuta.Items.Add(Kierowca.ToString())
+        Next
+        If WydanieComboBoxAuta.Items.Count > 0 Then
+            WydanieComboBoxAuta.SelectedIndex = 0
+        End If
+
+        For Each row As DataRow In Kierowcy.Rows
+            Dim Kierowca As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            PrzyjeciaComboBoxAuto.Items.Add(Kierowca.ToString())
+        Next
+        If PrzyjeciaComboBoxAuto.Items.Count > 0 Then
+            PrzyjeciaComboBoxAuto.SelectedIndex = 0
+        End If
+    End Sub
+
+#End Region
+
+#Region "Auto"
+
+    ''' <summary>
+    ''' fill car
+    ''' </summary>
+    Private Sub FillAutoCbs()
+
+        ' Items are appended here too without clearing, so call this once per form.
+        Auta = MyConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120235))
+
+        For Each row As DataRow In Auta.Rows
+            Dim Auto As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            WydanieComboBoxNaczepa.Items.Add(Auto.ToString())
+        Next
+        If WydanieComboBoxNaczepa.Items.Count > 0 Then
+            WydanieComboBoxNaczepa.SelectedIndex = 0
+        End If
+
+        For Each row As DataRow In Auta.Rows
+            Dim Auto As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            PrzyjeciaComboBoxNaczepa.Items.Add(Auto.ToString())
+        Next
+        If PrzyjeciaComboBoxNaczepa.Items.Count > 0 Then
+            PrzyjeciaComboBoxNaczepa.SelectedIndex = 0
+        End If
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "Drivers"
+
+    Private Sub FillCategoryFilterCheckedListBox()
+        Naczepy = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120381))
+        ' The list is cleared first, so it always mirrors the latest query. Duplicate values are
+        ' kept.
+        RozliczeniaPaliwaKolumny.Clear()
+
+        For Each row As DataRow In Naczepy.Rows
+            Dim value As String
+            value = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(8373)).ToString()
+
+
+            RozliczeniaPaliwaKolumny.Add(value)
+        Next
+
+    End Sub
+
+#End Region
+
+#Region "Fill Datagrids"
+
+    Private Sub FillCategoryCombobox()
+        Me.dgKartyWydan.DataSource = Me.myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120601))
+        Me.dgKartyWydan.AlternatingRowsDefaultCellStyle.BackColor = System.Drawing.Color.AntiqueWhite
+        ' Clicking any cell selects the whole row.
+        Me.dgKartyWydan.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgKartyWydan.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' fill my warehouse datagrid
+    ''' </summary>
+    Private Sub FillFromMagazyn()
+
+        ' Clearing columns also removes all rows, so any lines already entered are lost when this
+        ' runs again.
+        WydanieDgPozycje.Columns.Clear()
+        ' With no columns left, binding the order table later generates the columns from that
+        ' table.
+        WydanieDgOptimaZamowienia.Columns.Clear()
+
+        PetroTowar = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120640))
+
+
+        Dim petro_id As DataGridViewComboBoxColumn = New DataGridViewComboBoxColumn()
+        petro_id.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114875)
+        petro_id.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120683)
+        petro_id.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+
+
+        For Each row As DataRow In PetroTowar.Rows
+            ' CStr and CInt throw InvalidCastException on a NULL field, so both columns must be
+            ' non-null in every returned row.
+            Dim ID As String = CStr(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(56922)))
+            Dim towar_ID As Integer = CInt(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(77941)))
+            Dim i As Integer = petro_id.Items.Add(New PetroItem(ID, towar_ID, 0))
+        Next
+
+        Dim select0 As PetroItem
+
+        ' NullValue only changes what a new row displays. The cell value stays Nothing until a
+        ' product is actually chosen. Example: with items A, B and C, a fresh row shows A but
+        ' holds no value.
+        If petro_id.Items.Count > 0 Then
+            select0 = CType(petro_id.Items(0), PetroItem)
+            petro_id.DefaultCellStyle.NullValue = select0.Text
+        End If
+        WydanieDgPozycje.Columns.Add(petro_id)
+
+
+        ' The grid column order is product, quantity, second product, two hidden ids, then the
+        ' 200-pixel column. Code that reads cells by index relies on this order.
+        Dim zaladowano As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
+        zaladowano.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
+        zaladowano.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)
+        zaladowano.DefaultCellStyle.Alignment = DataGridViewContentAlignment.TopRight
+        ' With a Decimal value type, the grid parses typed text into Decimal. Text that does not
+        ' parse raises the grid's DataError event instead of storing a value.
+        zaladowano.ValueType = GetType(Decimal)
+        zaladowano.DefaultCellStyle.ForeColor = Color.Black
+
+        WydanieDgPozycje.Columns.Add(zaladowano)
+
+
+        Magazynek = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120698))
+
+        ' This column is filled from a different query but reads the same two fields and uses the
+        ' same display member as the first product column.
+        Dim petro_idPrzyjecie As DataGridViewComboBoxColumn = New DataGridViewComboBoxColumn()
+        petro_idPrzyjecie.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114953)
+        petro_idPrzyjecie.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120737)
+        petro_idPrzyjecie.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+
+        ' Unlike the first product column, this one gets no NullValue, so a new row shows it
+        ' empty.
+        For Each row As DataRow In Magazynek.Rows
+            Dim ID As String = CStr(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(56922)))
+            Dim towar_ID As Integer = CInt(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(77941)))
+            petro_idPrzyjecie.Items.Add(New PetroItem(ID, towar_ID, 0))
+        Next
+
+        WydanieDgPozycje.Columns.Add(petro_idPrzyjecie)
+
+        Dim przyjecie_id As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
+        przyjecie_id.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120748)
+        przyjecie_id.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120765)
+        ' Hidden columns still hold values and can be read and written from code.
+        przyjecie_id.Visible = False
+        WydanieDgPozycje.Columns.Add(przyjecie_id)
+
+        Dim dostawa_id As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
+        dostawa_id.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120780)
+        dostawa_id.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120801)
+        dostawa_id.Visible = False
+        WydanieDgPozycje.Columns.Add(dostawa_id)
+
+        Dim optima As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
+        optima.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114979)
+        optima.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120826)
+        optima.Visible = True
+        optima.Width = 200
+        Dim dab As Integer = WydanieDgPozycje.Columns.Add(optima)
+
+    End Sub
+
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,36 @@
+Imports System.Data.SqlClient
+Imports xenix.sql
+Namespace fenreNor
+Public Class frmSourceDefinition
+    Dim dgstTable As New DataTable
+    Private Sub frmSourceDefinition_Load(sender As Object, e As EventArgs) Handles Me.Load
+        dgstTable = Global.App.TableFactory.glstGetTablestructure(False)
+        dgDocPcm.DataSource = dgstTable
+    End Sub
+    Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
+        ' Saves the table the grid is bound to, so grid edits are what get saved, then closes.
+        Global.App.TableFactory.glstSaveGETabletParameters(dgstTable)
+        Me.Close()
+
+    End Sub
+
+    Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
+        Me.Close()
+
+    End Sub
+
+    Private Sub ToolStripButtonSaveDocsTypes_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSaveDocsTypes.Click
+        ' Same save, but the form stays open.
+        Dim retvalue As Object = Global.App.TableFactory.glstSaveGETabletParameters(dgstTable)
+
+    End Sub
+
+    Private Sub ToolStripButtonLoadDocsTypes_Click(sender As Object, e As EventArgs) Handles ToolStripButtonLoadDocsTypes.Click
+        ' Rebind after reloading so the grid and later saves both use the newly returned table.
+        dgstTable = Global.App.TableFactory.glstGetTablestructure(False)
+        dgDocPcm.DataSource = dgstTable
+
+
+    End Sub
+End Class
+End Namespace
