@@ -46,7 +46,6 @@ Partial Public Class BaseServer
                 CloseClient(client)
                 client.client.Close()
                 clients.Remove(client)
-                OnClientConnect(client)
             Next
 
             RaiseEvent StatusUpdate("服務器離線。")
@@ -98,6 +97,14 @@ Partial Public Class BaseServer
 
     Public Sub OnClientConnect(ByVal sender As UserConnection)
         RaiseEvent ClientConnected(sender)
+    End Sub
+
+    ''' <summary>
+    ''' Forgets the connection and closes it; its ClientClose leads to OnClientDisconnect.
+    ''' </summary>
+    Public Sub CloseClient(ByVal client As UserConnection)
+        clients.Remove(client)
+        client.CloseClientConenction()
     End Sub
 
     Public Sub OnClientDisconnect(ByVal sender As UserConnection)

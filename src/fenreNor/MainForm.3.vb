@@ -49,8 +49,8 @@ Namespace fenreNor
             Bulk_Insert()
         End Sub
 
-        Private Sub OnPlaceholderClick(sender As Object, e As EventArgs) Handles btnSokRozlicza.Click
-
+        Private Sub OnPlaceholderClick(sender As Object, e As EventArgs) Handles SettleButton.Click
+            frmSokRozliczeniaPaliwa.ShowDialog()
         End Sub
 
         Private Sub OnOpenXmlEditorClick(sender As Object, e As EventArgs) Handles ButtonXmlEditor.Click

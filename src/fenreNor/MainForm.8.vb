@@ -30,8 +30,8 @@ Partial Public Class MainForm
         ' earlier copies. Only the schema file is read back.
         Dim OutPath As String = My.Application.Info.DirectoryPath & "\czysty.xml"
         Dim OutPathSchema As String = My.Application.Info.DirectoryPath & "\schema.xml"
-        System.IO.File.WriteAllText(OutPath, My.Resources.czysty.ToString, System.Text.Encoding.Default)
-        System.IO.File.WriteAllText(OutPathSchema, My.Resources.czysty_schema.ToString, System.Text.Encoding.Default)
+        System.IO.File.WriteAllText(OutPath, AppResources.czysty.ToString, System.Text.Encoding.Default)
+        System.IO.File.WriteAllText(OutPathSchema, AppResources.czysty_schema.ToString, System.Text.Encoding.Default)
 
         _dataSet = New DataSet
         ' The schema defines the tables and relations used below. Every table name passed to

@@ -24,7 +24,6 @@ Partial Public Class MainForm
 
     Dim _dataSet As System.Data.DataSet
 
-    Dim _httpServer As HTTPServer
     ''' <summary>
     ''' Color is a structure, so this field is never Nothing. Until assigned it holds Color.Empty,
     ''' and a test for an unset value must use IsEmpty rather than Is Nothing.

@@ -405,7 +405,7 @@ Partial Class frmSokRozliczeniaPaliwa
         'ToolStripButton1
         '
         Me.ToolStripButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PobierzZamowieniaOptimaToolStripMenuItem, Me.PobierzZapisyRozliczenToolStripMenuItem})
-        Me.ToolStripButton1.Image = Global.My.Resources.Resources.database_table
+        Me.ToolStripButton1.Image = Global.App.AppResources.database_table
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.White
         Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ToolStripButton1.Size = New System.Drawing.Size(65, 27)
@@ -431,7 +431,7 @@ Partial Class frmSokRozliczeniaPaliwa
         'ToolStripButton2
         '
         Me.ToolStripButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DoPlikuCsvToolStripMenuItem, Me.DoPlikuXmlToolStripMenuItem, Me.ToolStripSeparator12, Me.DoPliToolStripMenuItem})
-        Me.ToolStripButton2.Image = Global.My.Resources.Resources.database_save
+        Me.ToolStripButton2.Image = Global.App.AppResources.database_save
         Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton2.Name = "ToolStripButton2"
         Me.ToolStripButton2.Size = New System.Drawing.Size(86, 27)
@@ -505,7 +505,7 @@ Partial Class frmSokRozliczeniaPaliwa
         '
         Me.ToolStripSettings.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.ToolStripSettings.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripSettings.Image = Global.My.Resources.Resources.mmcndmgr_3058216x16
+        Me.ToolStripSettings.Image = Global.App.AppResources.mmcndmgr_3058216x16
         Me.ToolStripSettings.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSettings.Name = "ToolStripSettings"
         Me.ToolStripSettings.Size = New System.Drawing.Size(23, 27)
@@ -1580,7 +1580,7 @@ Partial Class frmSokRozliczeniaPaliwa
         'ToolStripDropDownButton1
         '
         Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripMenuItem3})
-        Me.ToolStripDropDownButton1.Image = Global.My.Resources.Resources.database_table
+        Me.ToolStripDropDownButton1.Image = Global.App.AppResources.database_table
         Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.White
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
         Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(65, 27)
@@ -1737,7 +1737,7 @@ Partial Class frmSokRozliczeniaPaliwa
         'ToolStripDropDownButton2
         '
         Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripMenuItem5})
-        Me.ToolStripDropDownButton2.Image = Global.My.Resources.Resources.database_table
+        Me.ToolStripDropDownButton2.Image = Global.App.AppResources.database_table
         Me.ToolStripDropDownButton2.ImageTransparentColor = System.Drawing.Color.White
         Me.ToolStripDropDownButton2.Name = "ToolStripDropDownButton2"
         Me.ToolStripDropDownButton2.Size = New System.Drawing.Size(65, 27)

@@ -113,7 +113,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' </summary>
     Dim _mssqlConSLAVE_server As Dictionary(Of String, String)
     Friend WithEvents _dgvv1 As DgvFilterManager
-    Dim _sql As addon
+    Dim _sql As xenix.sql.addon
     ''' <summary>
     ''' A Boolean field starts as False until code sets it.
     ''' </summary>

@@ -229,7 +229,7 @@ Public Class frmXlsImport
             Next
         End If
 
-        Dim strings As New addon()
+        Dim strings As New xenix.strings.addon()
         If (cKey.Length() > 0) Then
             ' The mapping key is all column names joined in table order, uppercased, MD5-hashed
             ' and uppercased again. For example, CSV columns "0_Kod" and "1_Cena" give the hash of

@@ -1,0 +1,36 @@
+' Stand-in for the program's hidden string table: it gives the placeholder "hidden_" & id for every id and never the
+' real text, which stays hidden (see README). The other lookups of the same kind route here.
+Imports System.Runtime.CompilerServices
+
+Namespace App
+
+    Friend Module StringResources
+        Public Function GetString(id As Integer) As String
+            Return "hidden_" & id
+        End Function
+    End Module
+
+    Friend Module StringResourcesExtensions
+        <Extension()>
+        Public Function ToS(id As Integer) As String
+            Return StringResources.GetString(id)
+        End Function
+    End Module
+
+    Friend Module lang
+        Public Function tr(id As Integer) As String
+            Return StringResources.GetString(id)
+        End Function
+    End Module
+
+End Namespace
+
+Namespace A
+
+    Friend Class cabccba3bb3986c7269da5348666e8a51
+        Public Shared Function c2335c7bd100a08ec7bd8ff0501178e72(id As Integer) As String
+            Return App.StringResources.GetString(id)
+        End Function
+    End Class
+
+End Namespace
