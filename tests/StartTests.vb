@@ -1,11 +1,31 @@
-Imports System.Reflection
-
 Public Class StartTests
     <Fact>
-    Public Sub StartCreatesMainFormWithItsTabs()
-        Dim app As New My.MyApplication()
-        GetType(My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Dim form As fenreNor.MainForm = CType(GetType(My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app), fenreNor.MainForm)
-        Assert.True(form.tabCtrl.TabPages.Count > 0)
+    Public Sub StartOpensMainFormWithItsTabs()
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            Assert.True(form.Visible)
+            Assert.Contains(form.TabMain, form.tabCtrl.TabPages.Cast(Of TabPage)())
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CheckBoxesSavedOnCloseComeBackAtNextStart()
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Dim wanted As Boolean = Not form.CheckKasowe.Checked
+        form.CheckKasowe.Checked = wanted
+        form.CheckSyncContactsAll.Checked = wanted
+        form.btnClose.PerformClick()
+        My.Settings.Reload()
+
+        Dim again As fenreNor.MainForm = StartMainForm()
+        Try
+            Assert.NotSame(form, again)
+            Assert.Equal(wanted, again.CheckKasowe.Checked)
+            Assert.Equal(wanted, again.CheckSyncContactsAll.Checked)
+        Finally
+            again.Dispose()
+        End Try
     End Sub
 End Class
