@@ -43,25 +43,50 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    ' PLACEHOLDERS - issue 6
+    ''' <summary>
+    ''' The time elapsed since start.
+    ''' </summary>
     Private Function WorkDateSpan(start As Date) As TimeSpan
-        Return Date.Now - start
+        Return DateTime.Now - start
     End Function
-    Private Function ConvertToHtmlFile(t As DataTable, b As Boolean) As String
-        Return ""
+
+    ''' <summary>
+    ''' The table as an HTML page, with a header row of its column names when withHeader is True.
+    ''' </summary>
+    Private Function ConvertToHtmlFile(table As DataTable, withHeader As Boolean) As String
+        Dim html As New System.Text.StringBuilder("<html><body><table border=""1"">")
+        If withHeader Then
+            html.Append("<tr>" & String.Concat(table.Columns.Cast(Of DataColumn).Select(Function(c) "<th>" & Net.WebUtility.HtmlEncode(c.ColumnName) & "</th>")) & "</tr>")
+        End If
+        For Each row As DataRow In table.Rows
+            html.Append("<tr>" & String.Concat(row.ItemArray.Select(Function(v) "<td>" & Net.WebUtility.HtmlEncode(Convert.ToString(v)) & "</td>")) & "</tr>")
+        Next
+        Return html.Append("</table></body></html>").ToString
     End Function
+
+    ''' <summary>
+    ''' Loads a ';'-separated CSV file into the CSV tab's table and grid.
+    ''' </summary>
     Private Sub Bulk_Insert()
+        Dim openFile As New OpenFileDialog With {.Filter = "CSV (*.csv)|*.csv|*.*|*.*"}
+        If openFile.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim importer As New frmXlsImport
+        If importer.LoadCsvFile(openFile.FileName) Then
+            _importedTable = importer.ImportedDataTable.Copy
+            DataGridViewImpCsv.DataSource = _importedTable
+        End If
     End Sub
+
+    ''' <summary>
+    ''' Names of the document-types grid's columns (LoadDocumentTypeTable) that the tab's handlers use.
+    ''' </summary>
     Private Class dgm
-        Public Const F_DokumentIDCałkowityBaza As String = ""
-        Public Const F_Kontrahent As String = "1"
-        Public Const F_IdKorekty As String = "2"
-        Public Const F_EksportGotowk As String = "3"
-        Public Const F_Wybor As String = "4"
-        Public Const F_NumerDokumentowy_Opis_Naglowka_VAT_RK_FK As String = "5"
+        Public Const F_DokumentIDCałkowityBaza As String = "Lp"
+        Public Const F_Kontrahent As String = "par_id"
+        Public Const F_IdKorekty As String = "Morder"
+        Public Const F_EksportGotowk As String = "PMY_TPk"
+        Public Const F_Wybor As String = "view"
+        Public Const F_NumerDokumentowy_Opis_Naglowka_VAT_RK_FK As String = "skad_nazwa"
     End Class
-End Class
-Public Class frmContactPairEdit
-    Inherits Form
 End Class
 End Namespace

@@ -61,10 +61,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnStartExportClick(sender As Object, e As EventArgs) Handles ButtonEksportPr.Click
-        If BackgroundWorkerExport.IsBusy Then
-            BackgroundWorkerExport.CancelAsync()
+        If BackgroundWorkerExportVat.IsBusy Then
+            BackgroundWorkerExportVat.CancelAsync()
         Else
-            Me.BackgroundWorkerExport.RunWorkerAsync()
+            _exportStartTime = DateTime.Now
+            Me.BackgroundWorkerExportVat.RunWorkerAsync()
             btnStartExport.Enabled = False
             ButtonEksportPr.Enabled = False
             btnSettings.Enabled = False

@@ -91,7 +91,7 @@ Namespace fenreNor
                 ' This runs whether or not the delete above succeeded.
                 Dim dt_lista_sygn_rozlicz As DataTable = optimaBaza.querryDataTable("SELECT DISTINCT WS_RozliczenieOpis FROM Waluta_Sigen WHERE WS_RozliczenieOpis IS NOT NULL AND WS_DokEwID=0")
                 For Each DR As DataRow In dt_lista_sygn_rozlicz.Rows
-                    If optimaBaza.querryOnly("UPDATE Waluta_Sigen SET WS_RozliczenieOpis = NULL WHERE WS_RozliczenieOpis = '" & DR("WS_RozliczenieOpis").ToString.Replace("'", "''"), 0) = False Then
+                    If optimaBaza.querryOnly("UPDATE Waluta_Sigen SET WS_RozliczenieOpis = NULL WHERE WS_RozliczenieOpis = '" & DR("WS_RozliczenieOpis").ToString.Replace("'", "''") & "'", 0) = False Then
                         MessageBox.Show("Nie udało się wyczyścić rozliczenia " & DR("WS_RozliczenieOpis").ToString)
                     End If
 
@@ -244,7 +244,7 @@ Namespace fenreNor
                 ' costs no database query on each selection change.
                 If TextBoxdgDocPcmInfo.Visible Then
                     Dim qlbaza As New xenix.sql.mssql_connector(My.Settings.ConneciotnStringSygnity, False, False, "")
-                    Dim dt As DataTable = qlbaza.querryDataTable("select KntNazwa1 from r_kontrahenci where Kntkod='" & SelectIdOpiek.Replace("'", "''"))
+                    Dim dt As DataTable = qlbaza.querryDataTable("select KntNazwa1 from r_kontrahenci where Kntkod='" & SelectIdOpiek.Replace("'", "''") & "'")
                     If dt.Rows.Count > 0 Then
                         kontraName = dt.Rows(0)(0).ToString
                     End If

@@ -33,7 +33,7 @@ Partial Public Class MainForm
         ButtonEksportPr.Enabled = True
         btnSettings.Enabled = True
 
-        ' _exportStartTime must be set before the worker starts.
+        ' OnStartExportClick sets _exportStartTime before it starts the worker.
         LabelStatus.Text = "Vrijeme izvršavanja: " & WorkDateSpan(_exportStartTime).ToString
 
         ProgressBar1.Value = 0
