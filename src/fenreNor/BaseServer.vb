@@ -67,13 +67,15 @@ Partial Public Class BaseServer
 
                 ' Accept a new client connection
                 Dim userConn As New UserConnection(listener.AcceptTcpClient)
-                clients.Add(userConn, userConn)
-                ' Raised on the listener thread, before the handlers below are attached.
-                OnClientConnect(userConn)
 
                 ' Add the event handler for incoming data from the user
+                ' (at once: the read already runs, and data arriving before them would be lost)
                 AddHandler userConn.DataReceived, AddressOf Me.OnDataReceived
                 AddHandler userConn.ClientClose, AddressOf Me.OnClientDisconnect
+
+                clients.Add(userConn, userConn)
+                ' Raised on the listener thread.
+                OnClientConnect(userConn)
 
                 ' Let the server know about the new connection
                 RaiseEvent StatusUpdate("客人通過: ")

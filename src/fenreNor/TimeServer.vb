@@ -24,7 +24,8 @@ Public Class TimeServer
 
     ' Client Handlers
     Private Sub cServer_ClientConnected(ByVal sender As UserConnection) Handles cServer.ClientConnected ' Called when a client connects
-        ' Runs on the listener thread before the base server attaches its data and close handlers.
+        ' Runs on the listener thread after the base server attached its data and close handlers,
+        ' so CloseClient below raises ClientDisConnected.
         ' The time is sent as text in the current culture's date format.
         RaiseEvent ClientConnected(sender)
 
