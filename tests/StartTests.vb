@@ -29,3 +29,24 @@ Public Class StartTests
         End Try
     End Sub
 End Class
+
+Public Class SettingsWindowTests
+    <Fact>
+    Public Sub SettingsButtonOpensTheSettingsWindowWithItsSections()
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            Dim heights As New List(Of Integer)
+            Dim closer As New DialogCloser(
+                Sub(dialog)
+                    Dim settings As fenreNor.frmSettings = CType(dialog, fenreNor.frmSettings)
+                    heights.Add(settings.PanelConnections.Height)
+                    heights.Add(settings.PanelDane.Height)
+                End Sub)
+            form.btnSettings.PerformClick()
+            Assert.IsType(Of fenreNor.frmSettings)(closer.Seen)
+            Assert.True(heights(0) > heights(1), "Load opens the connections section and collapses the others")
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+End Class
