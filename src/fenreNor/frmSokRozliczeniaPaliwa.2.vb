@@ -34,6 +34,12 @@ Namespace fenreNor
         Private Loading As Boolean = False
 
         Public Sub New()
+            MyConnection = cn_opt
+            myRemoteConnection = cnb
+            _sqlOptima = cn_opt
+            _sqlBrarivik = cnb
+            _conSQL_CDN = cn_opt
+            _conHAP_MAH = cnb
             InitializeComponent()
         End Sub
 

@@ -25,7 +25,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' <summary>
     ''' table for orders
     ''' </summary>
-    Private WydanieZamowienia As DataTable
+    Private WydanieZamowienia As New DataTable
 
     ''' <summary>
     ''' table for drivers
@@ -57,7 +57,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' </summary>
     Private Naczepy As DataTable
 
-    Private RozliczeniaPaliwaKolumny As List(Of String)
+    Private RozliczeniaPaliwaKolumny As New List(Of String)
 
     ''' <summary>
     ''' my connection
@@ -69,7 +69,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' </summary>
     Private MyConnection As mssql_connector
 
-    Private mydict As Dictionary(Of String, String)
+    Private mydict As New Dictionary(Of String, String)
 
 #End Region
 
@@ -149,6 +149,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         ' before anything that looks up those columns by name, such as WydanieDgplu and the F6 and
         ' F9 shortcuts.
         FillFromMagazyn()
+        PrepareColumnsFromDestination()
 
         ' DateTimePicker.Value throws if the saved date lies outside the picker's MinDate and
         ' MaxDate. The end date is assigned before the start date.
@@ -167,7 +168,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End Try
 
         WydanieDgplu()
-        FilterWydanieZamowienia("")
+        dataFetchOptimaZamowienia("")
 
         ToolStripData.Visible = False
 
@@ -181,7 +182,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
         FillCategoryFilterCheckedListBox()
         FillCategoryCombobox()
-        FillNaczepy()
+        FillCategoryFilterCheckedListBox()
 
         dgKartyWydanPozycje.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
 
@@ -260,7 +261,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         If e.KeyCode = Keys.F6 Then
             WydanieDgPozycje.Rows.Clear()
             WydanieDgPozycje.Columns(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)).HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
-            WydaniaToolStripBtn_Click(Me, Nothing)
+            WydanieButtonPobierzPozycjeZamowien_Click(Me, Nothing)
         End If
 
         If e.KeyCode = Keys.F9 Then

@@ -10,14 +10,14 @@ Partial Public Class frmSokRozliczeniaPaliwa
     Private Sub PrepareColumnsFromDestination()
         Me.InDataGridPrzyjeciaPzPoz.Columns.Clear()
         Me.InDataGridPrzyjeciaPzPoz.Columns.Clear()
-        Me.DaneRozliczenia_Produkty = dbPetroMain.querryDataTable(sql.Reklamacje_DostepneTowaryOptima())
+        Me.PetroTowar = cnb.querryDataTable(sql.Reklamacje_DostepneTowaryOptima())
 
         Dim t_comboBoxProduktyFaktury As New DataGridViewComboBoxColumn()
         t_comboBoxProduktyFaktury.HeaderText = "Produkt"
         t_comboBoxProduktyFaktury.Name = "comboBoxProduktyZFaktury"
-        t_comboBoxProduktyFaktury.DisplayMember = "Nazwa"
+        t_comboBoxProduktyFaktury.DisplayMember = "Text"
 
-        For Each row As DataRow In Me.DaneRozliczenia_Produkty.Rows
+        For Each row As DataRow In Me.PetroTowar.Rows
             t_comboBoxProduktyFaktury.Items.Add(New PetroItem(row("Nazwa"), row("Id"), 0))
         Next
 
@@ -39,14 +39,14 @@ Partial Public Class frmSokRozliczeniaPaliwa
         t_IloscFaktury.DefaultCellStyle.ForeColor = Color.Black
         Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_IloscFaktury)
         '---------------------------------------------------------------------------------------------------------------------------------
-        Me.DaneRozliczenia_Magazyny = dbPetroMain.querryDataTable(sql.Explorer_DostepneMagazyny())
+        Me.Magazynek = cnb.querryDataTable(sql.Explorer_DostepneMagazyny())
 
         Dim t_comboBoxMagazynyFaktury As New DataGridViewComboBoxColumn()
         t_comboBoxMagazynyFaktury.HeaderText = "Magazyn"
         t_comboBoxMagazynyFaktury.Name = "comboBoxMagazynuZFaktury"
-        t_comboBoxMagazynyFaktury.DisplayMember = "Nazwa"
+        t_comboBoxMagazynyFaktury.DisplayMember = "Text"
 
-        For Each row As DataRow In Me.DaneRozliczenia_Magazyny.Rows
+        For Each row As DataRow In Me.Magazynek.Rows
             t_comboBoxMagazynyFaktury.Items.Add(New PetroItem(row("Nazwa"), row("Id"), 0))
         Next
         Dim tx As Integer = Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_comboBoxMagazynyFaktury)
@@ -154,16 +154,16 @@ Partial Public Class frmSokRozliczeniaPaliwa
         buildemquerry = finalquerry
         buildemquerry = buildemquerry.Replace("aaac271a26a9f34fccf51fa3535c59480", dataKoniec)
         buildemquerry = buildemquerry.Replace("Cd602436d9ce29365508f0a43964a1a975", dataStart)
-        ' Only buildemquerry runs against dbOptima. It holds finalquerry with both placeholders
+        ' Only buildemquerry runs against cn_opt. It holds finalquerry with both placeholders
         ' replaced.
-        Me.dt_OptimaZamowienia = dbOptima.querryDataTable(buildemquerry)
+        Me.WydanieZamowienia = cn_opt.querryDataTable(buildemquerry)
 
     End Sub
 
     Private Sub dataFetchOptimaZamowienia(Optional kierowca As String = "")
         ' A table with no columns means no fetch has produced data yet, so there is nothing to
         ' bind.
-        If Me.dt_OptimaZamowienia.Columns.Count <= 0 Then Exit Sub
+        If Me.WydanieZamowienia.Columns.Count <= 0 Then Exit Sub
 
         ' The checkbox column is added only once, so repeated calls do not duplicate it.
         If Not Me.WydanieDgOptimaZamowienia.Columns.Contains("Zrobiony") Then
@@ -179,13 +179,13 @@ Partial Public Class frmSokRozliczeniaPaliwa
         If kierowca.Length > 0 Then
             ' Single quotes in the driver text are doubled so the DataView filter stays valid, for
             ' example a'b becomes a''b. The issue date is compared as yyyy-MM-dd text.
-            Dim dftw As New DataView(Me.dt_OptimaZamowienia, "[Kierowca] like '%" + kierowca.Replace("'", "''") + "%' AND ([Data wystawienia] = '" + datwyd + "')", "", DataViewRowState.CurrentRows)
+            Dim dftw As New DataView(Me.WydanieZamowienia, "[Kierowca] like '%" + kierowca.Replace("'", "''") + "%' AND ([Data wystawienia] = '" + datwyd + "')", "", DataViewRowState.CurrentRows)
 
             Me.WydanieDgOptimaZamowienia.DataSource = dftw
         Else
             ' With no driver text the table is bound whole, and the issue date is not applied
             ' either.
-            Me.WydanieDgOptimaZamowienia.DataSource = Me.dt_OptimaZamowienia
+            Me.WydanieDgOptimaZamowienia.DataSource = Me.WydanieZamowienia
         End If
 
         Me.WydanieDgOptimaZamowienia.Refresh()
@@ -194,7 +194,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
 
     Private Sub WydanieComboKierowcy_SelectedIndexChanged(sender As Object, e As EventArgs) Handles WydanieComboKierowcy.SelectedIndexChanged
-        If Me.isInitialized = True Then
+        If Me.FormLoaded = True Then
             Me.dataFetchOptimaZamowienia(Me.WydanieComboKierowcy.Text)
             If Me.WydanieDgOptimaZamowienia.Rows.Count > 0 Then
                 ' The vehicle id is taken from the first row that passes the filter.
@@ -204,13 +204,13 @@ Partial Public Class frmSokRozliczeniaPaliwa
     End Sub
 
     Private Sub WydanieDataWystawienia_ValueChanged(sender As Object, e As EventArgs) Handles WydanieDataWystawienia.ValueChanged
-        If Me.isInitialized = True Then
+        If Me.FormLoaded = True Then
             Me.dataFetchOptimaZamowienia(Me.WydanieComboKierowcy.Text)
         End If
     End Sub
 
     ''' <summary>
-    ''' Columns whose name is a key in dgvOptimaZamowieniaComumtToHeaders are shown under the mapped
+    ''' Columns whose name is a key in mydict are shown under the mapped
     ''' header. All other columns are hidden. An empty mapped header keeps the existing header text.
     ''' </summary>
     Private Sub WydanieDgOptimaZamowienia_DataSourceChanged(sender As Object, e As EventArgs) Handles WydanieDgOptimaZamowienia.DataSourceChanged
@@ -220,9 +220,9 @@ Partial Public Class frmSokRozliczeniaPaliwa
         Dim vizible As String
         For idx = 0 To dgvr_cnt
             coln = String.Empty
-            If Me.dgvOptimaZamowieniaComumtToHeaders.ContainsKey(Me.WydanieDgOptimaZamowienia.Columns(idx).Name.ToString()) Then
+            If Me.mydict.ContainsKey(Me.WydanieDgOptimaZamowienia.Columns(idx).Name.ToString()) Then
 
-                coln = Me.dgvOptimaZamowieniaComumtToHeaders.Item(Me.WydanieDgOptimaZamowienia.Columns(idx).Name)
+                coln = Me.mydict.Item(Me.WydanieDgOptimaZamowienia.Columns(idx).Name)
                 If coln.Length > 0 Then
                     Me.WydanieDgOptimaZamowienia.Columns(idx).HeaderText = coln
                 End If
@@ -345,7 +345,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
                 Dim xdt As DataTable
                 ' The order id is appended to the end of the query text, so that text must end
                 ' where an integer value fits.
-                xdt = dbOptima.querryDataTable(sql.qryZamowieniaTowaryWydane() + optimazamowienieid.ToString())
+                xdt = cn_opt.querryDataTable(sql.qryZamowieniaTowaryWydane() + optimazamowienieid.ToString())
 
                 ' An order with no goods only produces a warning. The remaining ticked orders are
                 ' still collected.

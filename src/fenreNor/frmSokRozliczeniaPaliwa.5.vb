@@ -234,15 +234,15 @@ Partial Public Class frmSokRozliczeniaPaliwa
         ' Reloading waits until the flag is set, so date changes made before the grid is ready
         ' load nothing.
         If _initializeWydanieGrid Then
-            WydaniaPobierzDaneDataGridView()
-            getSelectRowFromMainGrid("")
+            fetchDTOptimaZamowienia()
+            dataFetchOptimaZamowienia("")
         End If
     End Sub
 
     Private Sub dataDoChanged(sender As Object, e As EventArgs) Handles WydanieDateEnd.ValueChanged
         If _initializeWydanieGrid Then
-            WydaniaPobierzDaneDataGridView()
-            getSelectRowFromMainGrid("")
+            fetchDTOptimaZamowienia()
+            dataFetchOptimaZamowienia("")
         End If
     End Sub
 
@@ -373,7 +373,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     End Sub
 
     Private Sub TabControlKartyWydan_click(sender As Object, e As EventArgs) Handles PobierzDaneToolStripMenuItem.Click
-        dataGridViewKartyWydania()
+        FillCategoryCombobox()
     End Sub
 
 
@@ -530,6 +530,13 @@ Public Class PetroItem
             Return _Value2
         End Get
     End Property
+
+    ''' <summary>
+    ''' Mono's grid combo editor ignores DisplayMember when the cell has Items, so the list shows this.
+    ''' </summary>
+    Public Overrides Function ToString() As String
+        Return _Text
+    End Function
 
 End Class
 End Namespace

@@ -1,51 +1,62 @@
 Namespace fenreNor
 Partial Public Class frmSokRozliczeniaPaliwa
-    ' PLACEHOLDERS - to be replaced under issue 7
-    Private DaneRozliczenia_Produkty As DataTable
-    Private DaneRozliczenia_Magazyny As DataTable
-    Private dt_OptimaZamowienia As DataTable
-    Private dbPetroMain As xenix.sql.mssql_connector
-    Private dbOptima As xenix.sql.mssql_connector
-    Private isInitialized As Boolean
-    Private dgvOptimaZamowieniaComumtToHeaders As Dictionary(Of String, String)
+    Inherits Form
+
     Private currentNavigatorFakturyId As Integer
     Private currentRozliczenieKartaId As String
+
+    ''' <summary>
+    ''' The next document number after the last one in the numbering table.
+    ''' </summary>
+    Private Function MakeDocumentId() As Integer
+        Return pobierzOstatniNrDokumentu() + 1
+    End Function
+
+    ''' <summary>
+    ''' The card grids get the same header filter as the orders grid.
+    ''' </summary>
+    Private Sub FilterDataGrid()
+        Dim filter As New DgvFilterPopup.DgvFilterManager(dgKartyWydan)
+    End Sub
+
+    Private Sub FilterDgPozycje()
+        Dim filter As New DgvFilterPopup.DgvFilterManager(dgKartyWydanPozycje)
+    End Sub
+
+    ' Nothing in the form says what these do beyond their names, so they do nothing.
     Private Sub SetCurrentNavigatorKarta(id As Integer)
     End Sub
-    Private Function MakeDocumentId() As Integer
-    End Function
-    Private Sub WydanieGetTowaryToGrid()
-    End Sub
-    Private Sub WydanieCreteFakturaKartaWydan()
-    End Sub
-    Private Sub WydaniePozycjeToKartaTowar()
-    End Sub
-    Private Sub waproznicaoddachOptima()
-    End Sub
-    Private Sub WydaniaPobierzDaneDataGridView()
-    End Sub
-    Private Sub getSelectRowFromMainGrid(s As String)
-    End Sub
-    Private Sub dataGridViewKartyWydania()
-    End Sub
+
     Private Sub WydanieDgplu()
     End Sub
-    Private Sub FilterWydanieZamowienia(s As String)
+
+    Private Sub waproznicaoddachOptima()
     End Sub
-    Private Sub FillNaczepy()
+
+    Private Sub WydanieGetTowaryToGrid()
     End Sub
-    Private Sub FilterDataGrid()
+
+    Private Sub WydanieCreteFakturaKartaWydan()
     End Sub
-    Private Sub FilterDgPozycje()
+
+    Private Sub WydaniePozycjeToKartaTowar()
     End Sub
-    Private Sub WydaniaToolStripBtn_Click(sender As Object, e As EventArgs)
-    End Sub
+
+    ''' <summary>
+    ''' Query texts of the product and warehouse lists (Id, Nazwa) and of the goods issued on an
+    ''' order; the caller appends the order id to the last one.
+    ''' </summary>
     Private Class sql
         Public Shared Function Reklamacje_DostepneTowaryOptima() As String
+            Return "SELECT Id, Nazwa FROM DostepneTowary ORDER BY Nazwa"
         End Function
+
         Public Shared Function Explorer_DostepneMagazyny() As String
+            Return "SELECT Id, Nazwa FROM DostepneMagazyny ORDER BY Nazwa"
         End Function
+
         Public Shared Function qryZamowieniaTowaryWydane() As String
+            Return "SELECT ilosc, kartaNr, magazyn FROM ZamowieniaTowaryWydane WHERE ZamowienieId = "
         End Function
     End Class
 End Class

@@ -305,7 +305,6 @@ Partial Class frmSokRozliczeniaPaliwa
         Me.WydanieDateEnd.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.WydanieDateEnd.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.WydanieDateEnd.Location = New System.Drawing.Point(123, 22)
-        Me.WydanieDateEnd.MaxDate = New Date(2023, 7, 13, 0, 0, 0, 0)
         Me.WydanieDateEnd.Name = "WydanieDateEnd"
         Me.WydanieDateEnd.Size = New System.Drawing.Size(92, 21)
         Me.WydanieDateEnd.TabIndex = 1
@@ -338,7 +337,6 @@ Partial Class frmSokRozliczeniaPaliwa
         Me.WydanieDateStart.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.WydanieDateStart.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.WydanieDateStart.Location = New System.Drawing.Point(9, 22)
-        Me.WydanieDateStart.MaxDate = New Date(2023, 9, 23, 0, 0, 0, 0)
         Me.WydanieDateStart.Name = "WydanieDateStart"
         Me.WydanieDateStart.Size = New System.Drawing.Size(104, 21)
         Me.WydanieDateStart.TabIndex = 0
@@ -703,7 +701,6 @@ Partial Class frmSokRozliczeniaPaliwa
         Me.WydanieDataWystawienia.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.WydanieDataWystawienia.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.WydanieDataWystawienia.Location = New System.Drawing.Point(92, 18)
-        Me.WydanieDataWystawienia.MaxDate = New Date(2025, 9, 23, 0, 0, 0, 0)
         Me.WydanieDataWystawienia.Name = "WydanieDataWystawienia"
         Me.WydanieDataWystawienia.Size = New System.Drawing.Size(95, 21)
         Me.WydanieDataWystawienia.TabIndex = 3
