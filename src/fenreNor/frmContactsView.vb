@@ -37,10 +37,10 @@ Public Class frmContactsView
 
     Private Sub frmContactsView_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim dt As DataTable = App.TableFactory.get_config_table(False)
+        Dim dt As DataTable = App.TableFactory.getDtMagazyn(False)
         ' IIf evaluates both branches. A DBNull value becomes an empty string before decryption.
         ' Row 0 must exist.
-        Dim rcp As String = IIf(IsDBNull(dt.Rows(0)("conString")), String.Empty, dt.Rows(0)("conString"))
+        Dim rcp As String = IIf(IsDBNull(dt.Rows(0)("MsSqlConnectionString")), String.Empty, dt.Rows(0)("MsSqlConnectionString"))
         rcp = ConnectionStringCrypto.Decrypt_hex(rcp)
         Dim dbPcm As New xenix.sql.mssql_connector(rcp, True, App.AppConfig.Settings.SqlConnectionDebug, "")
         Dim dbOp As New xenix.sql.mssql_connector(App.AppConfig.Settings.ConnectionStringOptima, True, App.AppConfig.Settings.SqlConnectionDebug, "")

@@ -304,7 +304,7 @@ Public Class frmXlsImport
         sett2 = Nothing
 
         ' Dodanie wpisu do mapowania
-        Dim dtMapping As DataTable = TableFactory.cGetMapping(False)
+        Dim dtMapping As DataTable = TableFactory.GetMappingTable(False)
 
         ' Usunięcie z mapowania tego wpisu
 Usuwanie:
@@ -324,7 +324,7 @@ Usuwanie:
                 '(Type:Nazwa Pola:Nazwa Pola Danych)
                 Dim cColumn As String = cbox2.DataRegistry() + ":" + cbox2.DataRegistrySub() + ":" + cbox2.DataMappingName() + "^" + cbox2.ColumnComboBox.Text
                 ' Values are positional, so their order must match the column order of the table
-                ' returned by cGetMapping. The key is stored uppercased. The match above is exact
+                ' returned by GetMappingTable. The key is stored uppercased. The match above is exact
                 ' and finds it only because the key built at load is already uppercase.
                 dtMapping.Rows.Add(Me.CBoxTemlates.Text().ToUpper(), cbox2.DataMappingName(), cbox2.ColumnComboBox.Text(), cbox2.DataRegistry, cbox2.DataRegistrySub(), cbox2.Name(), cColumn)
 
@@ -363,7 +363,7 @@ Usuwanie:
     ''' for the same control.
     ''' </summary>
     Private Sub ButtonColumnDefinition_Click(sender As Object, e As EventArgs) Handles ButtonColumnDefinition.Click
-        Dim dtMapping As DataTable = TableFactory.cGetMapping(False)
+        Dim dtMapping As DataTable = TableFactory.GetMappingTable(False)
 
         ' Przypisuje każde warunek mapowania do kolumn
         For Each col As DataColumn In ImportedDT.Columns()

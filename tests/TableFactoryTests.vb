@@ -1,0 +1,157 @@
+Public Class TableFactoryTests
+    Private Const StandInConnection As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
+
+    ''' <summary>
+    ''' Acts on the first window of type T once it shows, as a user would in a modal dialog.
+    ''' </summary>
+    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If shown IsNot Nothing Then
+                    timer.Stop()
+                    timer.Dispose()
+                    act(shown)
+                End If
+            End Sub
+        timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub StationsSavedOnConnectionsTabComeBackOnReloadAndAfterRestart()
+        App.TableFactory.getDtMagazyn(True)
+        Dim form As fenreNor.MainForm = StartMainForm()
+        form.ToolStripStationsBtnReloadConfig.PerformClick()
+        CType(form.dgStationList.DataSource, DataTable).Rows.Add("ST01", True)
+        form.dgStationList.CurrentCell = form.dgStationList(0, 0)
+        WhenShown(Of xenix.sql.SQLServerConnectionDialog)(
+            Sub(d)
+                d.ConnectionString = StandInConnection
+                d.DialogResult = DialogResult.OK
+            End Sub)
+        form.ToolStripStationsBtnConnection.PerformClick()
+        form.ToolStripStationsBtnSave.PerformClick()
+        form.ToolStripStationsBtnReloadConfig.PerformClick()
+        Assert.Equal(1, CType(form.dgStationList.DataSource, DataTable).Rows.Count)
+        form.Dispose()
+
+        Dim again As fenreNor.MainForm = StartMainForm()
+        Try
+            again.ToolStripStationsBtnReloadConfig.PerformClick()
+            Dim station As DataRow = CType(again.dgStationList.DataSource, DataTable).Rows(0)
+            Assert.Equal("ST01", station(0))
+            Assert.Contains("127.0.0.1", New xenix.strings.crypt("4").Decrypt_hex(station("MsSqlConnectionString")))
+        Finally
+            again.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EachMapsMenuItemShowsItsTableAndItsName()
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            For Each item As ToolStripMenuItem In {form.MAINToolStripMenuItem, form.POSToolStripMenuItem, form.PAYToolStripMenuItem,
+                                                   form.MAINToolStripMenuItem1, form.POSToolStripMenuItem1, form.MAINToolStripMenuItem2,
+                                                   form.POSToolStripMenuItem2, form.MAINToolStripMenuItem3, form.POSToolStripMenuItem3}
+                item.PerformClick()
+                Dim shown As DataTable = CType(form.dgMaps.DataSource, DataTable)
+                Assert.True(shown.Columns.Count >= 4, item.OwnerItem.Text & " " & item.Text)
+                Assert.NotEqual("", shown.TableName)
+                Assert.Equal(shown.TableName, form.ToolStripLabelMapsName.Text)
+            Next
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SourceDefinitionWindowLoadsEditsAndSavesTheDocumentTypes()
+        App.TableFactory.LoadDocumentTypeTable(True)
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            WhenShown(Of fenreNor.frmSourceDefinition)(
+                Sub(d)
+                    Dim types As DataTable = CType(d.dgDocPcm.DataSource, DataTable)
+                    Dim row As DataRow = types.NewRow()
+                    row("Lp") = 12
+                    row("skad_nazwa") = "Faktura"
+                    types.Rows.Add(row)
+                    d.ButtonSave.PerformClick()
+                End Sub)
+            form.ToolStripButtonInddefiStations.PerformClick()
+
+            Dim shownAgain As DataTable = Nothing
+            WhenShown(Of fenreNor.frmSourceDefinition)(
+                Sub(d)
+                    shownAgain = CType(d.dgDocPcm.DataSource, DataTable)
+                    d.ButtonCancel.PerformClick()
+                End Sub)
+            form.ToolStripButtonInddefiStations.PerformClick()
+            Assert.Equal("Faktura", shownAgain.Select("Lp = 12").Single()("skad_nazwa"))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ContactsWindowMarksTheContactsThatTheContactPairsPair()
+        Dim sql As New xenix.sql.mssql_connector(StandInConnection, False, False, "")
+        For Each statement As String In {
+            "CREATE DATABASE IF NOT EXISTS dbo",
+            "CREATE TABLE IF NOT EXISTS dbo.Kontrahenci (KontrahId int, Nazwa varchar(100))",
+            "CREATE TABLE IF NOT EXISTS KntKartoteki (KntId int, KntNumer varchar(50), KntNazwa1 varchar(100), KntNazwa2 varchar(100), KntNip varchar(20))",
+            "CREATE TABLE IF NOT EXISTS KntDodatki (KtmId int, KnDKntId int)",
+            "DELETE FROM KntKartoteki WHERE KntId IN (9101, 9102)",
+            "DELETE FROM KntDodatki WHERE KnDKntId IN (9101, 9102)",
+            "INSERT INTO KntKartoteki (KntId, KntNumer, KntNazwa1) VALUES (9101, 'K9101', 'Paired'), (9102, 'K9102', 'Unpaired')",
+            "INSERT INTO KntDodatki (KtmId, KnDKntId) VALUES (9101, 9101), (9102, 9102)"}
+            Assert.True(sql.querryOnly(statement), statement)
+        Next
+        Dim stations As DataTable = App.TableFactory.getDtMagazyn(True)
+        stations.Rows.Add("ST01", True, New xenix.strings.crypt("4").Encrypt_hex(StandInConnection))
+        App.TableFactory.SaveDtMagazyn(stations)
+        Dim pairs As DataTable = App.TableFactory.LoadContacts(True)
+        pairs.Rows.Add("GUID-1", "ST01", 9101, "501", "Paired", "PAIRED", "1234563218", True)
+        App.TableFactory.CommitDataTable(pairs)
+
+        Dim optima As String = My.Settings.ConnectionStringOptima
+        My.Settings.ConnectionStringOptima = StandInConnection
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            form.ButtonContactsEditor.PerformClick()
+            Dim view As fenreNor.frmContactsView = Application.OpenForms.OfType(Of fenreNor.frmContactsView)().Single()
+            Dim colours As New Dictionary(Of Integer, Color)
+            AddHandler view.dgOptima.CellFormatting, Sub(s, e) colours(CInt(view.dgOptima.Rows(e.RowIndex).Cells("KtmId").Value)) = e.CellStyle.ForeColor
+            For Each row As DataGridViewRow In view.dgOptima.Rows
+                Dim shown As Object = row.Cells("KntNumer").FormattedValue
+            Next
+            view.Close()
+            Assert.Equal(Color.Blue, colours(9101))
+            Assert.NotEqual(Color.Blue, colours(9102))
+        Finally
+            form.Dispose()
+            My.Settings.ConnectionStringOptima = optima
+            My.Settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MappingRowsAddedAsTheImportWindowAddsThemAreSavedAndReadBack()
+        Dim mapping As DataTable = App.TableFactory.GetMappingTable(True)
+        mapping.Rows.Add("ABC123", "VAT_RATE", "2_Stawka", "RVS", "", "RVS: VAT_RATE", "RVS::VAT_RATE^2_Stawka")
+        App.TableFactory.cChangeMappingTable(mapping)
+
+        Dim saved As DataRow = App.TableFactory.GetMappingTable(False).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("2_Stawka", saved("mapping_column"))
+        Assert.Equal("VAT_RATE", saved("mapping_name"))
+        Assert.Equal("RVS::VAT_RATE^2_Stawka", saved(6))
+    End Sub
+
+    <Fact>
+    Public Sub DocumentNumberWithoutLetterOrDigitIsEmpty()
+        Assert.Equal("FV/12/2024", App.TableFactory.NormalizeDocumentNumber(" FV/12/2024 "))
+        Assert.Equal("", App.TableFactory.NormalizeDocumentNumber("*"))
+        Assert.Equal("", App.TableFactory.NormalizeDocumentNumber(""))
+    End Sub
+End Class
