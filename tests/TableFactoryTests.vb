@@ -1,23 +1,6 @@
 Public Class TableFactoryTests
     Private Const StandInConnection As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
 
-    ''' <summary>
-    ''' Acts on the first window of type T once it shows, as a user would in a modal dialog.
-    ''' </summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                If shown IsNot Nothing Then
-                    timer.Stop()
-                    timer.Dispose()
-                    act(shown)
-                End If
-            End Sub
-        timer.Start()
-    End Sub
-
     <Fact>
     Public Sub StationsSavedOnConnectionsTabComeBackOnReloadAndAfterRestart()
         App.TableFactory.getDtMagazyn(True)
@@ -26,9 +9,9 @@ Public Class TableFactoryTests
         CType(form.dgStationList.DataSource, DataTable).Rows.Add("ST01", True)
         form.ToolStripStationsBtnSave.PerformClick()
         form.ToolStripStationsBtnReloadConfig.PerformClick()
-        WhenShown(Of xenix.sql.SQLServerConnectionDialog)(
+        Dim closer As New DialogCloser(
             Sub(d)
-                d.ConnectionString = StandInConnection
+                CType(d, xenix.sql.SQLServerConnectionDialog).ConnectionString = StandInConnection
                 d.DialogResult = DialogResult.OK
             End Sub)
         form.ToolStripStationsBtnConnection.PerformClick()
