@@ -1,5 +1,6 @@
 ' Stand-in for the maker's SQL library (xenix.sql): the connector hands the program's SQL unchanged to the
 ' SQL Server stand-in (MariaDB, see sqlserver.sh) through MySqlConnector; the rest works on DataTables and grids.
+Imports System.Data.Common
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
 Imports System.IO
@@ -142,6 +143,8 @@ Namespace xenix.sql
         Private ReadOnly _user As New TextBox()
         Private ReadOnly _password As New TextBox() With {.UseSystemPasswordChar = True}
         Private _connectionString As String = ""
+        Private _builder As New SqlConnectionStringBuilder()
+        Private _rest As New DbConnectionStringBuilder()
 
         Public Sub New()
             Text = "SQL Server"
@@ -168,22 +171,31 @@ Namespace xenix.sql
             End Get
             Set(value As String)
                 _connectionString = value
-                Dim b As New SqlConnectionStringBuilder(If(value, ""))
-                _server.Text = b.DataSource
-                _database.Text = b.InitialCatalog
-                _user.Text = b.UserID
-                _password.Text = b.Password
+                ' Mono's builder rejects some keywords ("Connection Reset"): those are kept aside and added back.
+                Dim all As New DbConnectionStringBuilder() With {.ConnectionString = If(value, "")}
+                _builder = New SqlConnectionStringBuilder()
+                _rest = New DbConnectionStringBuilder()
+                For Each key As String In all.Keys
+                    Try
+                        _builder(key) = all(key)
+                    Catch ex As Exception
+                        _rest(key) = all(key)
+                    End Try
+                Next
+                _server.Text = _builder.DataSource
+                _database.Text = _builder.InitialCatalog
+                _user.Text = _builder.UserID
+                _password.Text = _builder.Password
             End Set
         End Property
 
         Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
             If DialogResult = DialogResult.OK Then
-                Dim b As New SqlConnectionStringBuilder(If(_connectionString, ""))
-                b.DataSource = _server.Text
-                b.InitialCatalog = _database.Text
-                b.UserID = _user.Text
-                b.Password = _password.Text
-                _connectionString = b.ConnectionString
+                _builder.DataSource = _server.Text
+                _builder.InitialCatalog = _database.Text
+                _builder.UserID = _user.Text
+                _builder.Password = _password.Text
+                _connectionString = _builder.ConnectionString & If(_rest.Count > 0, ";" & _rest.ConnectionString, "")
             End If
             MyBase.OnFormClosing(e)
         End Sub
