@@ -1,7 +1,7 @@
 ' Stand-in for the maker's SQL library (xenix.sql): the connector hands the program's SQL unchanged to the
 ' SQL Server stand-in (MariaDB, see sqlserver.sh) through MySqlConnector; the rest works on DataTables and grids.
+Imports System.Data.Common
 Imports System.Data.SqlClient
-Imports System.Drawing.Printing
 Imports System.IO
 Imports MySqlConnector
 
@@ -98,37 +98,41 @@ Namespace xenix.sql
     End Class
 
     Public Class Print
-        ' The printer is a device: the preview window stands in for it.
+        ' The printer is a device: a preview window of the laid-out pages stands in for it (Mono's own print preview
+        ' needs an installed printer).
         Public Shared Sub Print_DataGridView(grid As DataGridView, x As Boolean, title As String, footer As String)
             Dim cols As List(Of DataGridViewColumn) = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
             Dim rows As List(Of DataGridViewRow) = grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible AndAlso Not r.IsNewRow).ToList()
+            Dim pages As New FlowLayoutPanel() With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.Gray}
             Dim nextRow As Integer = 0
-            Dim doc As New PrintDocument()
-            AddHandler doc.BeginPrint, Sub() nextRow = 0
-            AddHandler doc.PrintPage,
-                Sub(sender As Object, e As PrintPageEventArgs)
+            Do
+                Dim page As New Bitmap(827, 1169)
+                Using g As Graphics = Graphics.FromImage(page)
+                    g.Clear(Color.White)
+                    Dim bounds As New Rectangle(60, 60, page.Width - 120, page.Height - 120)
                     Dim font As Font = grid.Font
-                    Dim lineHeight As Single = font.GetHeight(e.Graphics) + 4
-                    Dim colWidth As Single = e.MarginBounds.Width / Math.Max(1, cols.Count)
-                    Dim y As Single = e.MarginBounds.Top
-                    e.Graphics.DrawString(title, New Font(font, FontStyle.Bold), Brushes.Black, e.MarginBounds.Left, y)
+                    Dim lineHeight As Single = font.GetHeight(g) + 4
+                    Dim colWidth As Single = bounds.Width / Math.Max(1, cols.Count)
+                    Dim y As Single = bounds.Top
+                    g.DrawString(title, New Font(font, FontStyle.Bold), Brushes.Black, bounds.Left, y)
                     y += lineHeight * 2
                     For i As Integer = 0 To cols.Count - 1
-                        e.Graphics.DrawString(cols(i).HeaderText, font, Brushes.Black, New RectangleF(e.MarginBounds.Left + i * colWidth, y, colWidth, lineHeight))
+                        g.DrawString(cols(i).HeaderText, font, Brushes.Black, New RectangleF(bounds.Left + i * colWidth, y, colWidth, lineHeight))
                     Next
                     y += lineHeight
-                    While nextRow < rows.Count AndAlso y + lineHeight < e.MarginBounds.Bottom - lineHeight
+                    While nextRow < rows.Count AndAlso y + lineHeight < bounds.Bottom - lineHeight
                         For i As Integer = 0 To cols.Count - 1
-                            e.Graphics.DrawString(Convert.ToString(rows(nextRow).Cells(cols(i).Index).FormattedValue), font, Brushes.Black, New RectangleF(e.MarginBounds.Left + i * colWidth, y, colWidth, lineHeight))
+                            g.DrawString(Convert.ToString(rows(nextRow).Cells(cols(i).Index).FormattedValue), font, Brushes.Black, New RectangleF(bounds.Left + i * colWidth, y, colWidth, lineHeight))
                         Next
                         y += lineHeight
                         nextRow += 1
                     End While
-                    e.Graphics.DrawString(footer, font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Bottom)
-                    e.HasMorePages = nextRow < rows.Count
-                End Sub
-            Using preview As New PrintPreviewDialog()
-                preview.Document = doc
+                    g.DrawString(footer, font, Brushes.Black, bounds.Left, bounds.Bottom)
+                End Using
+                pages.Controls.Add(New PictureBox() With {.Image = page, .SizeMode = PictureBoxSizeMode.Zoom, .Size = New Size(413, 585)})
+            Loop While nextRow < rows.Count
+            Using preview As New Global.System.Windows.Forms.Form() With {.Text = title, .Size = New Size(900, 700)}
+                preview.Controls.Add(pages)
                 preview.ShowDialog()
             End Using
         End Sub
@@ -142,6 +146,8 @@ Namespace xenix.sql
         Private ReadOnly _user As New TextBox()
         Private ReadOnly _password As New TextBox() With {.UseSystemPasswordChar = True}
         Private _connectionString As String = ""
+        Private _builder As New SqlConnectionStringBuilder()
+        Private _rest As New DbConnectionStringBuilder()
 
         Public Sub New()
             Text = "SQL Server"
@@ -168,22 +174,31 @@ Namespace xenix.sql
             End Get
             Set(value As String)
                 _connectionString = value
-                Dim b As New SqlConnectionStringBuilder(If(value, ""))
-                _server.Text = b.DataSource
-                _database.Text = b.InitialCatalog
-                _user.Text = b.UserID
-                _password.Text = b.Password
+                ' Mono's builder rejects some keywords ("Connection Reset"): those are kept aside and added back.
+                Dim all As New DbConnectionStringBuilder() With {.ConnectionString = If(value, "")}
+                _builder = New SqlConnectionStringBuilder()
+                _rest = New DbConnectionStringBuilder()
+                For Each key As String In all.Keys
+                    Try
+                        _builder(key) = all(key)
+                    Catch ex As Exception
+                        _rest(key) = all(key)
+                    End Try
+                Next
+                _server.Text = _builder.DataSource
+                _database.Text = _builder.InitialCatalog
+                _user.Text = _builder.UserID
+                _password.Text = _builder.Password
             End Set
         End Property
 
         Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
             If DialogResult = DialogResult.OK Then
-                Dim b As New SqlConnectionStringBuilder(If(_connectionString, ""))
-                b.DataSource = _server.Text
-                b.InitialCatalog = _database.Text
-                b.UserID = _user.Text
-                b.Password = _password.Text
-                _connectionString = b.ConnectionString
+                _builder.DataSource = _server.Text
+                _builder.InitialCatalog = _database.Text
+                _builder.UserID = _user.Text
+                _builder.Password = _password.Text
+                _connectionString = _builder.ConnectionString & If(_rest.Count > 0, ";" & _rest.ConnectionString, "")
             End If
             MyBase.OnFormClosing(e)
         End Sub

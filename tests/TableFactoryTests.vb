@@ -35,9 +35,6 @@ Public Class TableFactoryTests
     Public Sub EachMapsMenuItemShowsItsTableAndItsName()
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
-            ' Mono 6.8's DataGridView throws when it binds a grid that sizes its columns to all cells and keeps a
-            ' row for new entries; the size mode only lays the grid out.
-            form.dgMaps.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             For Each item As ToolStripMenuItem In {form.MAINToolStripMenuItem, form.POSToolStripMenuItem, form.PAYToolStripMenuItem,
                                                    form.MAINToolStripMenuItem1, form.POSToolStripMenuItem1, form.MAINToolStripMenuItem2,
                                                    form.POSToolStripMenuItem2, form.MAINToolStripMenuItem3, form.POSToolStripMenuItem3}
@@ -56,8 +53,6 @@ Public Class TableFactoryTests
     Public Sub SourceDefinitionWindowLoadsEditsAndSavesTheDocumentTypes()
         App.TableFactory.LoadDocumentTypeTable(True)
         Dim window As New fenreNor.frmSourceDefinition
-        ' See EachMapsMenuItemShowsItsTableAndItsName: Mono cannot bind this grid in its designed size mode.
-        window.dgDocPcm.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         window.Show()
         Try
             Dim types As DataTable = CType(window.dgDocPcm.DataSource, DataTable)

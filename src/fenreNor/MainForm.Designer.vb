@@ -843,7 +843,7 @@ Partial Class MainForm
         '
         'DocPcmGrid
         '
-        Me.DocPcmGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DocPcmGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DocPcmGrid.BackgroundColor = System.Drawing.Color.White
         Me.DocPcmGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DocPcmGrid.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1536,7 +1536,7 @@ Partial Class MainForm
         '
         'dgMaps
         '
-        Me.dgMaps.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgMaps.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgMaps.BackgroundColor = System.Drawing.Color.White
         Me.dgMaps.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgMaps.Dock = System.Windows.Forms.DockStyle.Fill

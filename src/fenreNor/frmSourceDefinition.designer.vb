@@ -47,7 +47,7 @@ Partial Class frmSourceDefinition
         '
         'dgDocPcm
         '
-        Me.dgDocPcm.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgDocPcm.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgDocPcm.BackgroundColor = System.Drawing.Color.White
         Me.dgDocPcm.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgDocPcm.Dock = System.Windows.Forms.DockStyle.Fill

@@ -131,7 +131,7 @@ Partial Class frmXmlEditor
         '
         'dgColumns
         '
-        Me.dgColumns.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgColumns.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgColumns.BackgroundColor = System.Drawing.Color.White
         Me.dgColumns.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgColumns.Dock = System.Windows.Forms.DockStyle.Fill
@@ -170,7 +170,7 @@ Partial Class frmXmlEditor
         '
         'dg_relations
         '
-        Me.dg_relations.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dg_relations.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dg_relations.BackgroundColor = System.Drawing.Color.White
         Me.dg_relations.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dg_relations.Dock = System.Windows.Forms.DockStyle.Fill
