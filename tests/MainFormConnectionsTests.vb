@@ -1,39 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>
-''' Answers the next window the program opens (within 10 seconds), as a user does: a timer, ticking inside the window's
-''' own modal loop, finds it among the open forms and hands it to the answer, which fills it in and presses its buttons.
-''' An answer that fails closes the window and prints why, so the test fails on its checks instead of hanging.
-''' </summary>
-Friend Module DialogAnswer
-    Sub WhenShown(isIt As Func(Of Form, Boolean), answer As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 100}
-        Dim deadline As Date = DateTime.Now.AddSeconds(10)
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso isIt(f))
-                                   If dialog Is Nothing And DateTime.Now < deadline Then Exit Sub
-                                   timer.Dispose()
-                                   If dialog Is Nothing Then Exit Sub
-                                   Try
-                                       answer(dialog)
-                                   Catch ex As Exception
-                                       Console.WriteLine("Answering " & dialog.GetType.Name & " failed: " & ex.ToString)
-                                       dialog.Close()
-                                   End Try
-                               End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Presses the button of the next message box (Mono shows it as a form of its own) that has this text.
-    ''' </summary>
-    Sub AnswerMessageBox(buttonText As String)
-        WhenShown(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = buttonText).PerformClick())
-    End Sub
-End Module
-
 Public Class MainFormConnectionsTests
-    Private Const StandIn As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
     ' The cipher MainForm's Load makes for the stations' connection strings.
     Private ReadOnly _cipher As New xenix.strings.crypt("4")
 

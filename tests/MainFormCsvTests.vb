@@ -1,27 +1,23 @@
-Imports System.Reflection
-
 Public Class MainFormCsvTests
 
     ''' <summary>
     ''' Loads a two-row CSV file as a user does: eleven clicks on the progress bar open the diagnostics panel, its
     ''' button "Laduj listę bramek indefi :: VAT CSV" asks for the file (typed into the open dialog), then the CSV tab is shown.
     ''' </summary>
-    Private Shared Sub LoadCsv(form As fenreNor.MainForm)
+    Private Shared Function StartWithCsv() As fenreNor.MainForm
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "bramki_" & Guid.NewGuid.ToString("N") & ".csv")
         IO.File.WriteAllText(file, "Kod;Nazwa;Cena" & vbLf & "A1;Pierwsza;10" & vbLf & "B2;Druga;20")
+        Dim form As fenreNor.MainForm = StartMainForm()
         form.tabCtrl.SelectedTab = form.TabTest
         For i As Integer = 1 To 11
-            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.ProgressBar1, {EventArgs.Empty})
+            Click(form.ProgressBar1)
         Next
-        WhenShown(Function(f) f.GetType.Name = "DialogForm" And f.Text = "Open",
-                  Sub(f)
-                      f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) And c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                      f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                  End Sub)
+        AnswerFileDialog(file)
         form.Button1.PerformClick()
         form.tabCtrl.SelectedTab = form.TabPageImpCsv
         Application.DoEvents()
-    End Sub
+        Return form
+    End Function
 
     Private Shared Function Cells(grid As DataGridView) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString)).ToList
@@ -29,9 +25,8 @@ Public Class MainFormCsvTests
 
     <Fact>
     Public Sub BulkInsertLoadsTheChosenCsvIntoTheCsvTab()
-        Dim form As fenreNor.MainForm = StartMainForm()
+        Dim form As fenreNor.MainForm = StartWithCsv()
         Try
-            LoadCsv(form)
             Assert.Equal({"0_Kod", "1_Nazwa", "2_Cena"}, form.DataGridViewImpCsv.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name))
             Assert.Equal({"A1", "Pierwsza", "10", "B2", "Druga", "20"}, Cells(form.DataGridViewImpCsv))
         Finally
@@ -41,9 +36,8 @@ Public Class MainFormCsvTests
 
     <Fact>
     Public Sub RefreshShowsTheImportedTableAgain()
-        Dim form As fenreNor.MainForm = StartMainForm()
+        Dim form As fenreNor.MainForm = StartWithCsv()
         Try
-            LoadCsv(form)
             form.ToolStripImpRefresh.PerformClick()
             Assert.Equal({"A1", "Pierwsza", "10", "B2", "Druga", "20"}, Cells(form.DataGridViewImpCsv))
         Finally
@@ -53,9 +47,8 @@ Public Class MainFormCsvTests
 
     <Fact>
     Public Sub CheckDataColoursEachRowDifferently()
-        Dim form As fenreNor.MainForm = StartMainForm()
+        Dim form As fenreNor.MainForm = StartWithCsv()
         Try
-            LoadCsv(form)
             AnswerMessageBox("OK")
             form.ToolStripImpCheckData.PerformClick()
             Dim colours As List(Of Color) = form.DataGridViewImpCsv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.DefaultCellStyle.BackColor).ToList

@@ -1,62 +1,4 @@
 Imports System.IO
-Imports MySqlConnector
-
-''' <summary>
-''' What the main window's tests share: the SQL Server stand-in, answers to modal dialogs, waiting for background work.
-''' </summary>
-Friend Module MainFormTestHelp
-    Public Const StandIn As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
-
-    ''' <summary>Runs SQL on the stand-in, with values as parameters @p0, @p1 ...</summary>
-    Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New MySqlConnection(StandIn), cmd As New MySqlCommand(sql, con)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    ''' <summary>Once a modal form that matches shows, hands it to answer (from a timer: the dialog blocks); gives up after 10 s.</summary>
-    Sub WhenShown(match As Func(Of Form, Boolean), answer As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 200}
-        Dim limit As Date = Now.AddSeconds(10)
-        AddHandler timer.Tick,
-            Sub()
-                If Now > limit Then timer.Stop()
-                Dim shown As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(match)
-                If shown Is Nothing OrElse Not shown.Visible OrElse Now > limit Then Exit Sub
-                timer.Stop()
-                answer(shown)
-            End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>Answers the next open/save file dialog with fileName.</summary>
-    Sub AnswerFileDialog(fileName As String)
-        WhenShown(Function(f) f.GetType().Name = "DialogForm",
-                  Sub(dialog)
-                      Dim nameBox As ComboBox = AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                      nameBox.Text = fileName
-                      CType(dialog.AcceptButton, Button).PerformClick()
-                  End Sub)
-    End Sub
-
-    Function AllControls(parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
-
-    ''' <summary>Lets the window work until done is true (at most 30 s).</summary>
-    Sub WaitFor(done As Func(Of Boolean))
-        Dim limit As Date = Now.AddSeconds(30)
-        While Not done() AndAlso Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Assert.True(done())
-    End Sub
-End Module
 
 Public Class MainFormDataTabTests
 
@@ -148,19 +90,8 @@ Public Class MainFormDataTabTests
     <Fact>
     Public Sub PrintShowsPreviewOfTheList()
         Dim form As fenreNor.MainForm = OpenDataTabWithList()
-        Dim preview As PrintPreviewDialog = Nothing
         Try
-            ' Without an installed printer, Mono's preview reports "No printers are installed." in a message box.
-            WhenShown(Function(f) TypeOf f Is PrintPreviewDialog,
-                      Sub(f)
-                          preview = CType(f, PrintPreviewDialog)
-                          For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.GetType().Name = "MessageBoxForm").ToList()
-                              box.Close()
-                          Next
-                          f.Close()
-                      End Sub)
-            form.PrintToolStripButton1.PerformClick()
-            Assert.NotNull(preview)
+            AssertPrintPreview(form.PrintToolStripButton1, App.StringResources.GetString(51765))
             Assert.True(form.Visible)
         Finally
             CloseWindow(form)

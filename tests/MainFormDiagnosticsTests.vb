@@ -1,13 +1,6 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class MainFormDiagnosticsTests
-
-    ''' <summary>A click on the progress bar, as the mouse gives it (a progress bar has no PerformClick).</summary>
-    Private Sub ClickProgressBar(form As fenreNor.MainForm)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.ProgressBar1, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub ElevenClicksOnProgressBarShowThePanelWhoseCsvButtonLoadsAFile()
         Dim file As String = Path.Combine(Path.GetTempPath(), "diag_" & Guid.NewGuid().ToString("N") & ".csv")
@@ -16,10 +9,10 @@ Public Class MainFormDiagnosticsTests
         Try
             form.tabCtrl.SelectedTab = form.TabTest
             For i As Integer = 1 To 10
-                ClickProgressBar(form)
+                Click(form.ProgressBar1)
             Next
             Assert.False(form.PanelDiagMenu.Visible)
-            ClickProgressBar(form)
+            Click(form.ProgressBar1)
             Assert.True(form.PanelDiagMenu.Visible)
 
             AnswerFileDialog(file)
@@ -28,8 +21,8 @@ Public Class MainFormDiagnosticsTests
             Assert.Equal({"0_Kod", "1_Cena"}, loaded.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName))
             Assert.Equal("B2", loaded.Rows(1)(0))
 
-            ClickProgressBar(form)
-            ClickProgressBar(form)
+            Click(form.ProgressBar1)
+            Click(form.ProgressBar1)
             Assert.False(form.PanelDiagMenu.Visible)
         Finally
             form.Dispose()

@@ -1,6 +1,5 @@
 Public Class MainFormDocTypesTests
     Implements IDisposable
-    Private Const StandIn As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
 
     ''' <summary>
     ''' Each test's saved types are removed after it, so that other tests can switch tabs (see LoadWithSavedType).
@@ -89,17 +88,10 @@ Public Class MainFormDocTypesTests
 
     <Fact>
     Public Sub PrintShowsThePreviewOfTheGrid()
-        Dim preview As PrintPreviewDialog = Nothing
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
             LoadWithSavedType(form, 904, "Faktura do druku")
-            WhenShown(Function(f) TypeOf f Is PrintPreviewDialog,
-                      Sub(f)
-                          preview = f
-                          f.Close()
-                      End Sub)
-            form.PrintToolStripButton.PerformClick()
-            Assert.NotNull(preview)
+            AssertPrintPreview(form.PrintToolStripButton, "Lista Masowa do eksportu")
         Finally
             form.Dispose()
         End Try
@@ -108,9 +100,8 @@ Public Class MainFormDocTypesTests
     <Fact>
     Public Sub FillNumbersPutsTheStationsCounterpartyCodeBeforeItsSlash()
         Dim before As String = My.Settings.ConneciotnStringSygnity
-        Dim station As New xenix.sql.mssql_connector(StandIn, False, False, "")
-        station.querryOnly("CREATE TABLE IF NOT EXISTS r_dokumentynag (DokOpiekunKodApex varchar(50), KntKod varchar(50))")
-        station.querryOnly("INSERT INTO r_dokumentynag (DokOpiekunKodApex, KntKod) VALUES ('905', 'KNT905/01')")
+        Exec("CREATE TABLE IF NOT EXISTS r_dokumentynag (DokOpiekunKodApex varchar(50), KntKod varchar(50))")
+        Exec("INSERT INTO r_dokumentynag (DokOpiekunKodApex, KntKod) VALUES (@p0, @p1)", "905", "KNT905/01")
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
             My.Settings.ConneciotnStringSygnity = StandIn
@@ -121,7 +112,7 @@ Public Class MainFormDocTypesTests
         Finally
             form.Dispose()
             My.Settings.ConneciotnStringSygnity = before
-            station.querryOnly("DELETE FROM r_dokumentynag WHERE DokOpiekunKodApex = '905'")
+            Exec("DELETE FROM r_dokumentynag WHERE DokOpiekunKodApex = @p0", "905")
         End Try
     End Sub
 
@@ -143,9 +134,8 @@ Public Class MainFormDocTypesTests
     <Fact>
     Public Sub SelectedRowShowsItsNameAndItsCounterpartysName()
         Dim before As String = My.Settings.ConneciotnStringSygnity
-        Dim station As New xenix.sql.mssql_connector(StandIn, False, False, "")
-        station.querryOnly("CREATE TABLE IF NOT EXISTS r_kontrahenci (Kntkod varchar(50), KntNazwa1 varchar(100))")
-        station.querryOnly("INSERT INTO r_kontrahenci (Kntkod, KntNazwa1) VALUES ('907', 'Firma Siedem')")
+        Exec("CREATE TABLE IF NOT EXISTS r_kontrahenci (Kntkod varchar(50), KntNazwa1 varchar(100))")
+        Exec("INSERT INTO r_kontrahenci (Kntkod, KntNazwa1) VALUES (@p0, @p1)", "907", "Firma Siedem")
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
             My.Settings.ConneciotnStringSygnity = StandIn
@@ -156,7 +146,7 @@ Public Class MainFormDocTypesTests
         Finally
             form.Dispose()
             My.Settings.ConneciotnStringSygnity = before
-            station.querryOnly("DELETE FROM r_kontrahenci WHERE Kntkod = '907'")
+            Exec("DELETE FROM r_kontrahenci WHERE Kntkod = @p0", "907")
         End Try
     End Sub
 End Class

@@ -1,6 +1,4 @@
 Public Class SettlementTests
-    Private Const StandIn As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
-
     Private Shared Function OpenSettlement() As fenreNor.frmSokRozliczeniaPaliwa
         My.Settings.ConnectionStringRozliczenia = StandIn
         My.Settings.ConnectionStringOptima = StandIn

@@ -1,27 +1,14 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Jobs that reach the SQL Server stand-in (MariaDB on 127.0.0.1, see stubs/sqlserver.sh) with the connection settings
 ''' pointed at it, as the settings window stores them.
 ''' </summary>
 Public Class SqlServerStandInTests
-    Private Const StandIn As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;Max Pool Size=10000;Connection Reset=true;Connect Timeout=10;"
-
     ''' <summary>Every 100 ms hands each open window to answer (to close message boxes and dialogs).</summary>
     Private Shared Function Answer(handler As Action(Of Form)) As Timer
         Dim t As New Timer() With {.Interval = 100}
         AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().ToList().ForEach(handler)
         t.Start()
         Return t
-    End Function
-
-    ''' <summary>Raises a control's Click as a mouse click does (also on a tab page not shown).</summary>
-    Private Shared Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function IsMessageBox(f As Form) As Boolean
-        Return f.GetType().Name = "MessageBoxForm"
     End Function
 
     <Fact>
@@ -93,25 +80,21 @@ Public Class SqlServerStandInTests
 
     <Fact>
     Public Sub SettingsConnectionButtonEditsStringThroughDialog()
-        My.Settings.ConneciotnStringSygnity = StandIn.Replace("127.0.0.1", "baza_serwer")
+        My.Settings.ConneciotnStringSygnity = StandIn.Replace("127.0.0.1", "baza_serwer") & "Connection Reset=true;"
         Dim form As fenreNor.MainForm = StartMainForm()
-        Dim stage As Integer = 0, edited As String = Nothing
-        Dim steps As Timer = Answer(Sub(f)
-                                        Dim dialog As xenix.sql.SQLServerConnectionDialog = TryCast(f, xenix.sql.SQLServerConnectionDialog)
-                                        Dim settings As fenreNor.frmSettings = TryCast(f, fenreNor.frmSettings)
-                                        If settings IsNot Nothing AndAlso stage = 0 Then
-                                            stage = 1
-                                            settings.BeginInvoke(New Action(AddressOf settings.btnSelectSqlSygnity.PerformClick))
-                                        ElseIf dialog IsNot Nothing AndAlso dialog.Visible AndAlso stage = 1 Then
-                                            stage = 2
-                                            dialog.Controls(0).Controls.OfType(Of TextBox)().First().Text = "127.0.0.1"
-                                            dialog.AcceptButton.PerformClick()
-                                        ElseIf settings IsNot Nothing AndAlso stage = 2 AndAlso Not Application.OpenForms.OfType(Of xenix.sql.SQLServerConnectionDialog)().Any() Then
-                                            stage = 3
-                                            edited = settings.txtConnectionStringInputSygnity.Text
-                                            settings.btnClose.PerformClick()
-                                        End If
-                                    End Sub)
+        Dim edited As String = Nothing
+        WhenShown(Function(f) TypeOf f Is fenreNor.frmSettings,
+                  Sub(f)
+                      Dim settings As fenreNor.frmSettings = CType(f, fenreNor.frmSettings)
+                      WhenShown(Function(d) TypeOf d Is xenix.sql.SQLServerConnectionDialog,
+                                Sub(d)
+                                    d.Controls(0).Controls.OfType(Of TextBox)().First().Text = "127.0.0.1"
+                                    d.AcceptButton.PerformClick()
+                                End Sub)
+                      settings.btnSelectSqlSygnity.PerformClick()
+                      edited = settings.txtConnectionStringInputSygnity.Text
+                      settings.btnClose.PerformClick()
+                  End Sub)
         Try
             form.btnSettings.PerformClick()
             Dim b As New Data.Common.DbConnectionStringBuilder() With {.ConnectionString = edited}
@@ -119,7 +102,6 @@ Public Class SqlServerStandInTests
             Assert.Equal("baza", b("Initial Catalog"))
             Assert.Equal("true", b("Connection Reset"))
         Finally
-            steps.Dispose()
             form.Dispose()
             My.Settings.Reload()
         End Try

@@ -36,14 +36,17 @@ Public Class SettingsWindowTests
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
             Dim heights As New List(Of Integer)
-            Dim closer As New DialogCloser(
-                Sub(dialog)
-                    Dim settings As fenreNor.frmSettings = CType(dialog, fenreNor.frmSettings)
-                    heights.Add(settings.PanelConnections.Height)
-                    heights.Add(settings.PanelDane.Height)
-                End Sub)
+            Dim seen As Form = Nothing
+            WhenShown(Function(f) f.Modal,
+                      Sub(dialog)
+                          seen = dialog
+                          Dim settings As fenreNor.frmSettings = CType(dialog, fenreNor.frmSettings)
+                          heights.Add(settings.PanelConnections.Height)
+                          heights.Add(settings.PanelDane.Height)
+                          dialog.Close()
+                      End Sub)
             form.btnSettings.PerformClick()
-            Assert.IsType(Of fenreNor.frmSettings)(closer.Seen)
+            Assert.IsType(Of fenreNor.frmSettings)(seen)
             Assert.True(heights(0) > heights(1), "Load opens the connections section and collapses the others")
         Finally
             form.Dispose()

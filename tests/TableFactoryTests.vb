@@ -1,6 +1,4 @@
 Public Class TableFactoryTests
-    Private Const StandInConnection As String = "Data Source=127.0.0.1;Initial Catalog=baza;User Id=sa;Password=sa_haslo;"
-
     <Fact>
     Public Sub StationsSavedOnConnectionsTabComeBackOnReloadAndAfterRestart()
         App.TableFactory.getDtMagazyn(True)
@@ -9,11 +7,11 @@ Public Class TableFactoryTests
         CType(form.dgStationList.DataSource, DataTable).Rows.Add("ST01", True)
         form.ToolStripStationsBtnSave.PerformClick()
         form.ToolStripStationsBtnReloadConfig.PerformClick()
-        Dim closer As New DialogCloser(
-            Sub(d)
-                CType(d, xenix.sql.SQLServerConnectionDialog).ConnectionString = StandInConnection
-                d.DialogResult = DialogResult.OK
-            End Sub)
+        WhenShown(Function(f) TypeOf f Is xenix.sql.SQLServerConnectionDialog,
+                  Sub(d)
+                      CType(d, xenix.sql.SQLServerConnectionDialog).ConnectionString = StandIn
+                      d.DialogResult = DialogResult.OK
+                  End Sub)
         form.ToolStripStationsBtnConnection.PerformClick()
         form.ToolStripStationsBtnSave.PerformClick()
         form.ToolStripStationsBtnReloadConfig.PerformClick()
@@ -68,12 +66,13 @@ Public Class TableFactoryTests
             Assert.Equal("Faktura", reloaded.Select("Lp = 12").Single()("skad_nazwa"))
         Finally
             window.Close()
+            IO.File.Delete(App.TableFactory.DocTypesFilePath)
         End Try
     End Sub
 
     <Fact>
     Public Sub ContactsWindowMarksTheContactsThatTheContactPairsPair()
-        Dim sql As New xenix.sql.mssql_connector(StandInConnection, False, False, "")
+        Dim sql As New xenix.sql.mssql_connector(StandIn, False, False, "")
         For Each statement As String In {
             "CREATE DATABASE IF NOT EXISTS dbo",
             "CREATE TABLE IF NOT EXISTS dbo.Kontrahenci (KontrahId int, Nazwa varchar(100))",
@@ -86,14 +85,14 @@ Public Class TableFactoryTests
             Assert.True(sql.querryOnly(statement), statement)
         Next
         Dim stations As DataTable = App.TableFactory.getDtMagazyn(True)
-        stations.Rows.Add("ST01", True, New xenix.strings.crypt("4").Encrypt_hex(StandInConnection))
+        stations.Rows.Add("ST01", True, New xenix.strings.crypt("4").Encrypt_hex(StandIn))
         App.TableFactory.SaveDtMagazyn(stations)
         Dim pairs As DataTable = App.TableFactory.LoadContacts(True)
         pairs.Rows.Add("GUID-1", "ST01", 9101, "501", "Paired", "PAIRED", "1234563218", True)
         App.TableFactory.CommitDataTable(pairs)
 
         Dim optima As String = My.Settings.ConnectionStringOptima
-        My.Settings.ConnectionStringOptima = StandInConnection
+        My.Settings.ConnectionStringOptima = StandIn
         ' Opened as MainForm's ButtonContactsEditor opens it; entering MainForm's tabs stops at the hidden document-type
         ' columns that GetNamesByKind reads.
         Dim view As New fenreNor.frmContactsView
