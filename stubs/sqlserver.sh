@@ -3,6 +3,7 @@
 # creates the login of the default connection strings (sa / sa_haslo) and, empty, the databases and tables that the
 # program's plain SQL names. A stand-in that already answers is left as it is.
 set -e
+export PATH="$PATH:/usr/sbin:/sbin"
 DATADIR="${SQLSERVER_STANDIN_DIR:-/var/lib/mysql-standin}"
 if mariadb-admin --protocol=tcp -h127.0.0.1 -P3306 -usa -psa_haslo ping >/dev/null 2>&1; then
     exit 0
