@@ -1,6 +1,5 @@
 ' Stand-in for the maker's settings library (xenix.settings): key/value pairs of one section, kept in an XML file.
 Imports System.IO
-Imports System.Xml.Linq
 
 Namespace xenix.settings
 
