@@ -100,7 +100,6 @@ Public Class MainFormDocTypesTests
     <Fact>
     Public Sub FillNumbersPutsTheStationsCounterpartyCodeBeforeItsSlash()
         Dim before As String = My.Settings.ConneciotnStringSygnity
-        Exec("CREATE TABLE IF NOT EXISTS r_dokumentynag (DokOpiekunKodApex varchar(50), KntKod varchar(50))")
         Exec("INSERT INTO r_dokumentynag (DokOpiekunKodApex, KntKod) VALUES (@p0, @p1)", "905", "KNT905/01")
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
@@ -134,7 +133,6 @@ Public Class MainFormDocTypesTests
     <Fact>
     Public Sub SelectedRowShowsItsNameAndItsCounterpartysName()
         Dim before As String = My.Settings.ConneciotnStringSygnity
-        Exec("CREATE TABLE IF NOT EXISTS r_kontrahenci (Kntkod varchar(50), KntNazwa1 varchar(100))")
         Exec("INSERT INTO r_kontrahenci (Kntkod, KntNazwa1) VALUES (@p0, @p1)", "907", "Firma Siedem")
         Dim form As fenreNor.MainForm = StartMainForm()
         Try

@@ -74,10 +74,6 @@ Public Class TableFactoryTests
     Public Sub ContactsWindowMarksTheContactsThatTheContactPairsPair()
         Dim sql As New xenix.sql.mssql_connector(StandIn, False, False, "")
         For Each statement As String In {
-            "CREATE DATABASE IF NOT EXISTS dbo",
-            "CREATE TABLE IF NOT EXISTS dbo.Kontrahenci (KontrahId int, Nazwa varchar(100))",
-            "CREATE TABLE IF NOT EXISTS KntKartoteki (KntId int, KntNumer varchar(50), KntNazwa1 varchar(100), KntNazwa2 varchar(100), KntNip varchar(20))",
-            "CREATE TABLE IF NOT EXISTS KntDodatki (KtmId int, KnDKntId int)",
             "DELETE FROM KntKartoteki WHERE KntId IN (9101, 9102)",
             "DELETE FROM KntDodatki WHERE KnDKntId IN (9101, 9102)",
             "INSERT INTO KntKartoteki (KntId, KntNumer, KntNazwa1) VALUES (9101, 'K9101', 'Paired'), (9102, 'K9102', 'Unpaired')",

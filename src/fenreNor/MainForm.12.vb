@@ -70,11 +70,12 @@ Partial Public Class MainForm
     Private Sub Bulk_Insert()
         Dim openFile As New OpenFileDialog With {.Filter = "CSV (*.csv)|*.csv|*.*|*.*"}
         If openFile.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Dim importer As New frmXlsImport
-        If importer.LoadCsvFile(openFile.FileName) Then
-            _importedTable = importer.ImportedDataTable.Copy
-            DataGridViewImpCsv.DataSource = _importedTable
-        End If
+        Using importer As New frmXlsImport
+            If importer.LoadCsvFile(openFile.FileName) Then
+                _importedTable = importer.ImportedDataTable.Copy
+                DataGridViewImpCsv.DataSource = _importedTable
+            End If
+        End Using
     End Sub
 
     ''' <summary>
