@@ -52,4 +52,70 @@ Public Class SettingsWindowTests
             form.Dispose()
         End Try
     End Sub
+    ''' <summary>Opens Settings from the main window and hands it to work, which closes it.</summary>
+    Private Shared Sub InSettings(form As fenreNor.MainForm, work As Action(Of fenreNor.frmSettings))
+        WhenShown(Function(f) TypeOf f Is fenreNor.frmSettings, Sub(f) work(CType(f, fenreNor.frmSettings)))
+        form.btnSettings.PerformClick()
+    End Sub
+
+    Private Shared Sub SaveWithPassword(settings As fenreNor.frmSettings)
+        WhenShown(Function(f) TypeOf f Is fenreNor.frmUnlockOption,
+                  Sub(f)
+                      CType(f, fenreNor.frmUnlockOption).TextBoxPass.Text = My.Settings.AppSettingsPassword
+                      CType(f, fenreNor.frmUnlockOption).ButtonSave.PerformClick()
+                  End Sub)
+        settings.btnSettingsSave.PerformClick()
+    End Sub
+
+    Private Shared Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub ExportedSettingsComeBackThroughImport()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ustawienia-testu.config")
+        IO.File.Delete(file)
+        Dim before As String() = {My.Settings.DocNameColumn, My.Settings.DocTypColumn}
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            InSettings(form, Sub(s)
+                                 s.DocNameColumn.Text = "nr_eksportu"
+                                 s.DocTypColumn.Text = "typ_eksportu"
+                                 SaveWithPassword(s)
+                             End Sub)
+            InSettings(form, Sub(s)
+                                 AnswerFileDialog(file)
+                                 ClickLink(s.LinkExportSettings)
+                                 s.Close()
+                             End Sub)
+            Assert.Contains("nr_eksportu", IO.File.ReadAllText(file))
+            Assert.Contains("typ_eksportu", IO.File.ReadAllText(file))
+            InSettings(form, Sub(s)
+                                 s.DocNameColumn.Text = "nr_po_eksporcie"
+                                 SaveWithPassword(s)
+                             End Sub)
+            Assert.Equal("nr_po_eksporcie", My.Settings.DocNameColumn)
+            Dim stillOpen As Boolean = True
+            InSettings(form, Sub(s)
+                                 AnswerFileDialog(file)
+                                 ClickLink(s.LinkImportSettings)
+                                 stillOpen = s.Visible
+                             End Sub)
+            Assert.False(stillOpen)
+            Dim shown As String = Nothing
+            InSettings(form, Sub(s)
+                                 shown = s.DocNameColumn.Text
+                                 s.Close()
+                             End Sub)
+            Assert.Equal("nr_eksportu", shown)
+            My.Settings.Reload()
+            Assert.Equal("nr_eksportu", My.Settings.DocNameColumn)
+            Assert.Equal("typ_eksportu", My.Settings.DocTypColumn)
+        Finally
+            form.Dispose()
+            My.Settings.DocNameColumn = before(0)
+            My.Settings.DocTypColumn = before(1)
+            My.Settings.Save()
+        End Try
+    End Sub
 End Class
