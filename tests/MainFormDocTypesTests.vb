@@ -42,11 +42,7 @@ Public Class MainFormDocTypesTests
             LoadWithSavedType(form, 901, "Faktura")
             RowOf(form, 901).Cells("skad_nazwa").Value = "Faktura poprawiona"
             My.Settings.AppSettingsPassword = "haslo-testu"
-            WhenShown(Function(f) TypeOf f Is fenreNor.frmUnlockOption,
-                      Sub(f)
-                          CType(f, fenreNor.frmUnlockOption).TextBoxPass.Text = "haslo-testu"
-                          CType(f, fenreNor.frmUnlockOption).ButtonSave.PerformClick()
-                      End Sub)
+            AnswerUnlock("haslo-testu")
             form.ToolStripButtonSaveDocsTypes.PerformClick()
             form.ToolStripButtonLoadDocsTypes.PerformClick()
             Assert.Equal("Faktura poprawiona", RowOf(form, 901).Cells("skad_nazwa").Value)

@@ -68,6 +68,15 @@ Friend Module Program
         WhenShown(AddressOf IsMessageBox, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = buttonText).PerformClick())
     End Sub
 
+    ''' <summary>Answers the next password window with this password and presses Save.</summary>
+    Sub AnswerUnlock(password As String)
+        WhenShown(Function(f) TypeOf f Is fenreNor.frmUnlockOption,
+                  Sub(f)
+                      CType(f, fenreNor.frmUnlockOption).TextBoxPass.Text = password
+                      CType(f, fenreNor.frmUnlockOption).ButtonSave.PerformClick()
+                  End Sub)
+    End Sub
+
     ''' <summary>Answers the next open/save file dialog with fileName.</summary>
     Sub AnswerFileDialog(fileName As String)
         WhenShown(Function(f) f.GetType().Name = "DialogForm",

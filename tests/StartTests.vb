@@ -59,11 +59,7 @@ Public Class SettingsWindowTests
     End Sub
 
     Private Shared Sub SaveWithPassword(settings As fenreNor.frmSettings)
-        WhenShown(Function(f) TypeOf f Is fenreNor.frmUnlockOption,
-                  Sub(f)
-                      CType(f, fenreNor.frmUnlockOption).TextBoxPass.Text = My.Settings.AppSettingsPassword
-                      CType(f, fenreNor.frmUnlockOption).ButtonSave.PerformClick()
-                  End Sub)
+        AnswerUnlock(My.Settings.AppSettingsPassword)
         settings.btnSettingsSave.PerformClick()
     End Sub
 
