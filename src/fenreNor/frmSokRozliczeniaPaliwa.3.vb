@@ -182,7 +182,6 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
         FillCategoryFilterCheckedListBox()
         FillCategoryCombobox()
-        FillCategoryFilterCheckedListBox()
 
         dgKartyWydanPozycje.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
 
