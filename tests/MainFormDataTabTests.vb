@@ -68,6 +68,10 @@ Public Class MainFormDataTabTests
             WaitFor(Function() form.ToolStripBottomSum.ForeColor = Color.Green)
             Application.DoEvents()
             Assert.Equal("Kwota --> 30.75", form.ToolStripBottomSum.Items("Kwota").Text)
+            ' Loading the list again drops the sums of the data they were taken from.
+            form.PobierzDaneSprzedażyToolStripMenuItem1.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(0, form.ToolStripBottomSum.Items.Count)
         Finally
             CloseWindow(form)
         End Try
@@ -113,9 +117,48 @@ Public Class MainFormDataTabTests
             AnswerFileDialog(file)
             form.XMLPracaZdalnaToolStripMenuItem.PerformClick()
             Assert.Equal({"FV/7/X", "FV/8/Y"}, CType(form.DataGrid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("NrDok").ToString()))
+
+            ' A file that holds no table is reported, and the grid keeps what it showed.
+            IO.File.WriteAllText(file, "<Dane />")
+            AnswerFileDialog(file)
+            AnswerMessageBox("OK")
+            form.XMLPracaZdalnaToolStripMenuItem.PerformClick()
+            Assert.Equal(2, CType(form.DataGrid.DataSource, DataTable).Rows.Count)
         Finally
             CloseWindow(form)
             IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub XmlEditorKeepsTheOpenFileWhenAnotherFailsToLoad()
+        Dim good As String = Path.Combine(Path.GetTempPath(), "xmled_" & Guid.NewGuid().ToString("N") & ".xml")
+        Dim bad As String = good.Replace(".xml", "_bad.xml")
+        Dim saved As String = good.Replace(".xml", "_saved.xml")
+        Dim data As New DataSet("Dane")
+        data.Tables.Add("Dok").Columns.Add("NrDok")
+        data.Tables(0).Rows.Add("FV/7/X")
+        data.WriteXml(good)
+        IO.File.WriteAllText(bad, "<Dane><Dok><NrDok>FV/9")
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            Click(form.ButtonXmlEditor)
+            Dim editor As fenreNor.frmXmlEditor = Application.OpenForms.OfType(Of fenreNor.frmXmlEditor)().Single()
+            AnswerFileDialog(good)
+            editor.OpenToolStripButton.PerformClick()
+            AnswerFileDialog(bad)
+            AnswerMessageBox("OK")
+            editor.OpenToolStripButton.PerformClick()
+            Assert.Equal({"Dok"}, editor.ListBoxTables.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+            AnswerFileDialog(saved)
+            editor.SaveToolStripButton.PerformClick()
+            Assert.Contains("FV/7/X", IO.File.ReadAllText(saved))
+            editor.Close()
+        Finally
+            CloseWindow(form)
+            For Each file As String In {good, bad, saved, saved & ".xml"}
+                IO.File.Delete(file)
+            Next
         End Try
     End Sub
 End Class

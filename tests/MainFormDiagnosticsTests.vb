@@ -31,6 +31,24 @@ Public Class MainFormDiagnosticsTests
     End Sub
 
     <Fact>
+    Public Sub PaymentSyncThatFailsShowsItsErrorWhenItEnds()
+        Dim stations As DataTable = App.TableFactory.getDtMagazyn(True)
+        stations.Rows.Add("ST01", True, New xenix.strings.crypt("4").Encrypt_hex(StandIn))
+        App.TableFactory.SaveDtMagazyn(stations)
+        Dim form As fenreNor.MainForm = StartMainForm()
+        Try
+            ClickLink(form.ExportPaymamentsFromOptToPcm)
+            Assert.False(form.btnSettings.Enabled)
+            WaitFor(Function() form.btnSettings.Enabled)
+            ' It stops at the first hidden column name of the stations table, and says so instead of its duration.
+            Assert.Contains(App.StringResources.GetString(8889), form.LabelStatus.Text)
+        Finally
+            form.Dispose()
+            App.TableFactory.getDtMagazyn(True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VatExportFromItsButtonRunsAndTheWindowReturnsToNormal()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "vat_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)

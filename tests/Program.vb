@@ -24,6 +24,11 @@ Friend Module Program
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Raises a link's LinkClicked as a click on its link does.</summary>
+    Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
     ''' <summary>Runs SQL on the stand-in, with values as parameters @p0, @p1 ...</summary>
     Sub Exec(sql As String, ParamArray values() As Object)
         Using con As New MySqlConnection(StandIn), cmd As New MySqlCommand(sql, con)

@@ -32,13 +32,16 @@ Public Class ServerTests
         Try
             Using client As TcpClient = Connect(port)
                 Assert.Equal(server.WelcomeMessage, ReadText(client, server.WelcomeMessage.Length))
-                For Each key As String In {"d", "i", "r", vbCr}
+                ' Keys one by one, a backspace among them, then a whole line in one packet as a line-mode client sends it.
+                For Each key As String In {"d", "i", "r", vbCr, "c", "x", vbBack, "d", vbCr, "ls" & vbCrLf}
                     Threading.Thread.Sleep(100)
                     Send(client, key)
                 Next
-                Dim command As String = Nothing
-                Assert.True(commands.TryTake(command, Timeout))
-                Assert.Equal("dir", command)
+                For Each expected As String In {"dir", "cd", "ls"}
+                    Dim command As String = Nothing
+                    Assert.True(commands.TryTake(command, Timeout))
+                    Assert.Equal(expected, command)
+                Next
             End Using
         Finally
             server.StopServer()

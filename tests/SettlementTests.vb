@@ -33,6 +33,19 @@ Public Class SettlementTests
     End Sub
 
     <Fact>
+    Public Sub NewCardTakesTheNumberAfterTheLastOneOfItsType()
+        Exec("DELETE FROM CDN_Pomocnicza")
+        Exec("INSERT INTO CDN_Pomocnicza (numer1, typ) VALUES (@p0, 5), (@p1, 5), (@p2, 6)", 40, 41, 70)
+        Dim form As fenreNor.frmSokRozliczeniaPaliwa = OpenSettlement()
+        Try
+            Click(form.WydanieNowaKartaBtn)
+            Assert.Equal("Nowa faktura42 " & Date.Now.ToString("yyyy-MM-dd"), form.TabPageOut.Text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DatesSavedOnCloseComeBackAtNextOpening()
         Dim form As fenreNor.frmSokRozliczeniaPaliwa = OpenSettlement()
         form.WydanieDateEnd.Value = New Date(2024, 3, 20)

@@ -63,22 +63,23 @@ Public Class SettingsWindowTests
         settings.btnSettingsSave.PerformClick()
     End Sub
 
-    Private Shared Sub ClickLink(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
     <Fact>
     Public Sub ExportedSettingsComeBackThroughImport()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ustawienia-testu.config")
         IO.File.Delete(file)
         Dim before As String() = {My.Settings.DocNameColumn, My.Settings.DocTypColumn}
+        Dim emptyNumbers As Boolean = Not My.Settings.DocEDPemptyDocNum
         Dim form As fenreNor.MainForm = StartMainForm()
         Try
             InSettings(form, Sub(s)
                                  s.DocNameColumn.Text = "nr_eksportu"
                                  s.DocTypColumn.Text = "typ_eksportu"
+                                 s.DocEDPemptyDocNum.Checked = emptyNumbers
+                                 s.DocEDKemptyDocNum.Checked = emptyNumbers
                                  SaveWithPassword(s)
                              End Sub)
+            Assert.Equal(emptyNumbers, My.Settings.DocEDPemptyDocNum)
+            Assert.Equal(emptyNumbers, My.Settings.DocEDKemptyDocNum)
             InSettings(form, Sub(s)
                                  AnswerFileDialog(file)
                                  ClickLink(s.LinkExportSettings)
@@ -111,6 +112,8 @@ Public Class SettingsWindowTests
             form.Dispose()
             My.Settings.DocNameColumn = before(0)
             My.Settings.DocTypColumn = before(1)
+            My.Settings.DocEDPemptyDocNum = Not emptyNumbers
+            My.Settings.DocEDKemptyDocNum = Not emptyNumbers
             My.Settings.Save()
         End Try
     End Sub

@@ -74,9 +74,9 @@ Public Class TableFactoryTests
     Public Sub ContactsWindowMarksTheContactsThatTheContactPairsPair()
         Dim sql As New xenix.sql.mssql_connector(StandIn, False, False, "")
         For Each statement As String In {
-            "DELETE FROM KntKartoteki WHERE KntId IN (9101, 9102)",
+            "DELETE FROM KntKartoteki WHERE KntId IN (9101, 9102, 9103)",
             "DELETE FROM KntDodatki WHERE KnDKntId IN (9101, 9102)",
-            "INSERT INTO KntKartoteki (KntId, KntNumer, KntNazwa1) VALUES (9101, 'K9101', 'Paired'), (9102, 'K9102', 'Unpaired')",
+            "INSERT INTO KntKartoteki (KntId, KntNumer, KntNazwa1) VALUES (9101, 'K9101', 'Paired'), (9102, 'K9102', 'Unpaired'), (9103, 'K9103', 'No extras')",
             "INSERT INTO KntDodatki (KtmId, KnDKntId) VALUES (9101, 9101), (9102, 9102)"}
             Assert.True(sql.querryOnly(statement), statement)
         Next
@@ -94,13 +94,15 @@ Public Class TableFactoryTests
         Dim view As New fenreNor.frmContactsView
         Try
             view.Show()
-            Dim colours As New Dictionary(Of Integer, Color)
-            AddHandler view.dgOptima.CellFormatting, Sub(s, e) colours(CInt(view.dgOptima.Rows(e.RowIndex).Cells("KtmId").Value)) = e.CellStyle.ForeColor
-            For Each row As DataGridViewRow In view.dgOptima.Rows
+            Dim colours As New Dictionary(Of String, Color)
+            AddHandler view.dgOptima.CellFormatting, Sub(s, e) colours(CStr(view.dgOptima.Rows(e.RowIndex).Cells("KntNumer").Value)) = e.CellStyle.ForeColor
+            For Each row As DataGridViewRow In view.dgOptima.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow)
                 Dim shown As Object = row.Cells("KntNumer").FormattedValue
             Next
-            Assert.Equal(Color.Blue, colours(9101))
-            Assert.NotEqual(Color.Blue, colours(9102))
+            Assert.Equal(Color.Blue, colours("K9101"))
+            Assert.NotEqual(Color.Blue, colours("K9102"))
+            ' A contractor without an extras row (null KtmId) is shown, unmarked.
+            Assert.NotEqual(Color.Blue, colours("K9103"))
         Finally
             view.Close()
             My.Settings.ConnectionStringOptima = optima

@@ -32,9 +32,9 @@ Partial Module TableFactory
             ' them.
             zapytaniedrokowe += "SELECT " & wiersz("Typ_ID").ToString & " AS typ_ID , " & NormalizeTypeName(wiersz("Typ_nazwa").ToString) & " AS typ_nazwa UNION "
         Next
-        ' With an empty type list the string is empty, the length argument becomes -2, and
-        ' Substring throws.
-        zapytaniedrokowe = zapytaniedrokowe.Substring(0, (zapytaniedrokowe.Length - 2))
+        ' The trailing "UNION " is cut off. With an empty type list the string is empty, the length
+        ' argument becomes -6, and Substring throws.
+        zapytaniedrokowe = zapytaniedrokowe.Substring(0, (zapytaniedrokowe.Length - 6))
         ' Dropping any earlier copy first lets the CREATE below succeed when this runs again.
         cn.querryOnly("IF OBJECT_ID('tmpTypynTab') IS NOT NULL DROP TABLE tmpTypynTab", 0)
         If cn.querryOnly("CREATE TABLE tmpTypynTab ( typ_id int, typ_nazwa varchar(255) )
@@ -234,7 +234,7 @@ INSERT INTO  tmpTypynTab
             ' (Chr(59)). Each kept line has the form number=name; for example "12=Letter" gives Lp
             ' 12 and skad_nazwa "Letter". CInt throws if the part before '=' is not a number. Only
             ' the text between the first and second '=' is kept.
-            If line.Length > 1 And Not line.Substring(0, 1) = Chr(59) Then
+            If line.Length > 1 AndAlso Not line.Substring(0, 1) = Chr(59) Then
                 Dim retTable_rrr As DataRow = retTable.NewRow
                 retTable_rrr("Lp") = CInt(line.Split("=")(0))
                 retTable_rrr("skad_nazwa") = line.Split("=")(1)

@@ -243,12 +243,16 @@ Partial Module TableFactory
                 Select Case xml_validator.NodeType
                     Case XmlNodeType.Element
                         nd = xml_validator.Name
+                        Dim isEmpty As Boolean = xml_validator.IsEmptyElement
                         xml_wrt.WriteStartElement(nd)
                         ' Attributes are copied onto the element just opened, before any of its
                         ' text.
                         While xml_validator.MoveToNextAttribute
                             xml_wrt.WriteAttributeString(xml_validator.Name, xml_validator.Value)
                         End While
+                        ' An empty element, such as an empty string value, has no end node to
+                        ' close it.
+                        If isEmpty Then xml_wrt.WriteEndElement()
                     Case XmlNodeType.Text
 
                         ' With an empty b the second test fails, so every text node is written as

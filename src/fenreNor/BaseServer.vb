@@ -66,16 +66,21 @@ Partial Public Class BaseServer
             While True
 
                 ' Accept a new client connection
-                Dim userConn As New UserConnection(listener.AcceptTcpClient)
+                Dim tcpClient As TcpClient = listener.AcceptTcpClient
+                ' The read starts in the constructor, and its callback first takes this same lock on
+                ' the stream: data or a close that comes at once waits until the connection is set
+                ' up and known.
+                SyncLock tcpClient.GetStream
+                    Dim userConn As New UserConnection(tcpClient)
 
-                ' Add the event handler for incoming data from the user
-                ' (at once: the read already runs, and data arriving before them would be lost)
-                AddHandler userConn.DataReceived, AddressOf Me.OnDataReceived
-                AddHandler userConn.ClientClose, AddressOf Me.OnClientDisconnect
+                    ' Add the event handler for incoming data from the user
+                    AddHandler userConn.DataReceived, AddressOf Me.OnDataReceived
+                    AddHandler userConn.ClientClose, AddressOf Me.OnClientDisconnect
 
-                clients.Add(userConn, userConn)
-                ' Raised on the listener thread.
-                OnClientConnect(userConn)
+                    clients.Add(userConn, userConn)
+                    ' Raised on the listener thread.
+                    OnClientConnect(userConn)
+                End SyncLock
 
                 ' Let the server know about the new connection
                 RaiseEvent StatusUpdate("客人通過: ")
@@ -174,17 +179,19 @@ Public Class UserConnection
 
         Dim _maxRead As Integer
         Dim _totalSent As Integer = 0
-        Do Until _totalSent >= oFile.Length
-            _maxRead = oStream.Read(bWellfile, 0, bWellfile.Length)
-            stream.Write(bWellfile, 0, _maxRead)
-            _totalSent += _maxRead
+        Try
+            Do Until _totalSent >= oFile.Length
+                _maxRead = oStream.Read(bWellfile, 0, bWellfile.Length)
+                stream.Write(bWellfile, 0, _maxRead)
+                _totalSent += _maxRead
+                stream.Flush()
+            Loop
+
             stream.Flush()
-        Loop
-
-        stream.Flush()
-
-        oStream.Close()
-        oReader.Close()
+        Finally
+            oStream.Close()
+            oReader.Close()
+        End Try
 
     End Sub
 
@@ -214,8 +221,11 @@ Public Class UserConnection
                 ' for one connection never overlap.
                 Dim result As IAsyncResult = client.GetStream.BeginRead(readBuffer, 0, UserConnection.BufferSize, AddressOf ReadCallBack, Nothing)
             End SyncLock
+        Catch ex As ObjectDisposedException
+            ' Closed on this side: CloseClientConenction has already raised ClientClose.
         Catch ex As Exception
-
+            ' A reset by the remote side or a failed send in a handler ends the connection.
+            RaiseEvent ClientClose(Me)
         End Try
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class MainForm
                 ButtonEksportPr.Enabled = False
                 btnSettings.Enabled = False
                 ToolStripImpExport.Text = "Anuluj"
-                ToolStripImpExport.Enabled = False
+                ToolStripImpExport.Enabled = True
                 btnClose.Text = "Anuluj"
             End If
         End If
@@ -118,7 +118,7 @@ Partial Public Class MainForm
 
         Dim s As New mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
         Dim xmlstr As String
-        xmlstr = AppConfig.Settings.SqlListDocs
+        xmlstr = AppConfig.Settings.Properties("SqlListDocs").DefaultValue
         If AppConfig.Settings.SqlCustomEnable Then xmlstr = AppConfig.Settings.SqlListDocs
         _queryResultTable = s.querryDataTable(xmlstr)
         DataGrid.DataSource = _queryResultTable
@@ -170,8 +170,9 @@ Partial Public Class MainForm
             Dim myFullXMLstr As String = o.FileName
             Dim ds As New DataSet
             ' ReadXml infers the schema from the file and only the first table is shown. A file
-            ' that yields no table makes Tables(0) throw.
+            ' that yields no table is reported and leaves the grid as it was.
             ds.ReadXml(myFullXMLstr)
+            If ds.Tables.Count = 0 Then MessageBox.Show("Plik nie zawiera tabel") : Exit Sub
             mdt = ds.Tables(0)
             DataGrid.DataSource = ds.Tables(0)
         End If
@@ -185,6 +186,7 @@ Partial Public Class MainForm
 
             Dim ds As New DataSet
             Dim isok As XmlReadMode = ds.ReadXml(myFullXMLstr)
+            If ds.Tables.Count = 0 Then MessageBox.Show("Plik nie zawiera tabel") : Exit Sub
             mdt = ds.Tables(0)
             DataGrid.DataSource = ds.Tables(0)
         End If
@@ -318,11 +320,11 @@ Partial Public Class MainForm
         For i As Integer = 0 To mcount
             Dim cellStr As String = IIf(IsDBNull(dgStationList.Rows(i).Cells("MsSqlConnectionString").Value), "", dgStationList.Rows(i).Cells("MsSqlConnectionString").Value)
             cellStr = _cipher.Decrypt_hex(cellStr)
-            ' An empty connection string marks the row red and ends the loop. Rows after it keep
-            ' whatever color they had.
+            ' An empty connection string marks the row red without a test, and the loop goes on
+            ' with the next row.
             If cellStr.Length = 0 Then
                 dgStationList.Rows(i).DefaultCellStyle.ForeColor = Color.Red
-                Exit For
+                Continue For
             End If
             Dim i2 As New mssql_connector(cellStr, False, False, "")
             If i2.testConnection(Nothing) Then
@@ -383,7 +385,7 @@ Partial Public Class MainForm
     ''' Rebinding this grid cancels any running sum and removes its labels, because the old totals
     ''' would no longer match the data.
     ''' </summary>
-    Private Sub OnGridBindingCompleteUpdateSums(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgListTables.DataBindingComplete
+    Private Sub OnGridBindingCompleteUpdateSums(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DataGrid.DataBindingComplete
 
         Try
             DataGrid.AlternatingRowsDefaultCellStyle.BackColor = _alternatingRowColor
@@ -436,8 +438,9 @@ Partial Public Class MainForm
         Next
 
         If BackgroundDgSumRows.IsBusy <> True Then
-            ' Start the asynchronous operation.
-            BackgroundDgSumRows.RunWorkerAsync()
+            ' Start the asynchronous operation on the column names and the cell values as they are
+            ' now, so the worker reads no control while the grid may be rebound.
+            BackgroundDgSumRows.RunWorkerAsync(Tuple.Create(_vatRateNames, DataGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) _vatRateNames.Select(Function(n) r.Cells(n).Value).ToArray()).ToArray()))
 
         End If
         ' Red marks totals still being computed. The completed handler switches to green.
@@ -450,18 +453,21 @@ Partial Public Class MainForm
     ''' Keeps one running total per entry in _vatRateNames, in the same order. The index passed to
     ''' ReportProgress is that position, not a percentage. Null cells are skipped. Partial totals
     ''' are sent after every 101 rows, and final totals after the loop. For example, 250 rows give
-    ''' updates after rows 101 and 202, then the final set.
+    ''' updates after rows 101 and 202, then the final set. A cancel stops it before the next row.
     ''' </summary>
     Private Sub OnSumRowsDoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundDgSumRows.DoWork
+        Dim names As List(Of String) = e.Argument.Item1
+        Dim rows As Object()() = e.Argument.Item2
         Dim results As New List(Of Decimal)
-        For Each s As String In _vatRateNames
+        For Each s As String In names
             results.Add(0)
         Next
         Dim cnt As Integer = 0
-        For i As Integer = 0 To DataGrid.Rows.Count - 1
-            For j As Integer = 0 To _vatRateNames.Count - 1
-                If IsDBNull(DataGrid.Rows(i).Cells(_vatRateNames(j)).Value) = False Then
-                    results(j) = DataGrid.Rows(i).Cells(_vatRateNames(j)).Value + results(j)
+        For i As Integer = 0 To rows.Length - 1
+            If BackgroundDgSumRows.CancellationPending Then e.Cancel = True : Exit Sub
+            For j As Integer = 0 To names.Count - 1
+                If IsDBNull(rows(i)(j)) = False Then
+                    results(j) = rows(i)(j) + results(j)
                 End If
             Next
             cnt += 1
@@ -480,7 +486,9 @@ Partial Public Class MainForm
 
     Private Sub OnSumRowsProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundDgSumRows.ProgressChanged
         ' Looks up the label by its Name, which OnBuildSumLabelsClick set to the column name.
-        ' Those labels must exist before the worker reports.
+        ' Those labels must exist before the worker reports; reports of a cancelled sum, whose
+        ' labels were removed with the rebinding, are dropped.
+        If BackgroundDgSumRows.CancellationPending Then Exit Sub
         ToolStripBottomSum.Items(_vatRateNames(e.ProgressPercentage)).Text = _vatRateNames(e.ProgressPercentage) & " --> " & e.UserState.ToString
     End Sub
 

@@ -266,8 +266,9 @@ Namespace fenreNor
                 Else
                     If e.Value Then
                         ' Formatting can be raised for an index past the last row; such calls are
-                        ' ignored.
+                        ' ignored. A selected row loses the pink of an unselected one.
                         If e.RowIndex > DocPcmGrid.Rows.Count - 1 Then Exit Sub
+                        DocPcmGrid.Rows(e.RowIndex).Cells(dgm.F_Wybor).Style.BackColor = Color.Empty
                     Else
                         If e.RowIndex > DocPcmGrid.Rows.Count - 1 Then Exit Sub
                         DocPcmGrid.Rows(e.RowIndex).Cells(dgm.F_Wybor).Style.BackColor = Color.LightPink
@@ -339,7 +340,7 @@ Namespace fenreNor
                 ButtonEksportPr.Enabled = False
                 btnSettings.Enabled = False
                 ToolStripImpExport.Text = "CANCEL"
-                ToolStripImpExport.Enabled = False
+                ToolStripImpExport.Enabled = True
                 btnClose.Text = "CANCEL"
 
             End If

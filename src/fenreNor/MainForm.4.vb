@@ -162,10 +162,16 @@ Partial Public Class MainForm
                     _logger.dodaj(ex, "Blad Data_wystaw lub Data_plat dla ID: ")
                 End Try
 
-                If operationIdentyficator.Length > 0 Then
-                    ' Sent as eight digits in yyyyMMdd form.
-                    operationIdentyficator = DateTime.Parse(headerInsertDT.Rows(0)("Data_plat").ToString()).ToString("yyyy-MM-dd").Replace("-", "")
-                End If
+                Try
+                    If operationIdentyficator.Length > 0 Then
+                        ' Sent as eight digits in yyyyMMdd form.
+                        operationIdentyficator = DateTime.Parse(headerInsertDT.Rows(0)("Data_plat").ToString()).ToString("yyyy-MM-dd").Replace("-", "")
+                    End If
+                Catch ex As Exception
+                    ' A payment date that does not parse is logged and sent empty, as a missing one.
+                    _logger.dodaj(ex, "Blad Data_plat dla ID: " + colId)
+                    operationIdentyficator = String.Empty
+                End Try
 
                 Dim warehouseDiscount As Decimal = 0, warehouseDiscountCurrency As Decimal = 0,
                   warehouseDescription As String = ""
@@ -216,8 +222,8 @@ Partial Public Class MainForm
 
                 For Each rowCostTable As Object In dtCostsTable.Rows
                     ' Each row adds Fk, PozNag, WartoscDomyslna, Wartosc, so 9 rows give 36
-                    ' values. Commas are stripped so each value stays one list item.
-                    querrySySer &= rowCostTable("Fk") & "," & rowCostTable("PozNag").ToString().Replace(",", "") & "," & rowCostTable("WartoscDomyslna").ToString().Replace(",", "") & "," & rowCostTable("Wartosc").ToString().Replace(",", "") & ","
+                    ' values. A decimal comma becomes a point, so each value stays one list item.
+                    querrySySer &= rowCostTable("Fk") & "," & rowCostTable("PozNag").ToString().Replace(",", ".") & "," & rowCostTable("WartoscDomyslna").ToString().Replace(",", ".") & "," & rowCostTable("Wartosc").ToString().Replace(",", ".") & ","
 
                 Next
 
@@ -244,7 +250,7 @@ Partial Public Class MainForm
 
                     If readonly_Type Then
 
-                        mssql.querryDataTable("SELECT * FROM CDN.DefNagWwrt('" + sqlValue(header_Type) + "','" + sqlValue(nrDokumentu) + "','" + DateTime.Parse(headerInsertDT.Rows(0)("Data_wystaw").ToString()).ToString("yyyy-MM-dd").Replace("-", "") + "'")
+                        mssql.querryDataTable("SELECT * FROM CDN.DefNagWwrt('" + sqlValue(header_Type) + "','" + sqlValue(nrDokumentu) + "','" + DateTime.Parse(headerInsertDT.Rows(0)("Data_wystaw").ToString()).ToString("yyyy-MM-dd").Replace("-", "") + "')")
 
                         Dim querryInsKpf = mssql.querryOnly(querryInsertHead2, 0)
                         If Not querryInsKpf Then

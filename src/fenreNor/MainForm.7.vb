@@ -93,7 +93,7 @@ Partial Public Class MainForm
         ' are searched.
         If dt.Rows.Count = 0 And NIP.Length > 3 And Szukaj Then
 
-            dt = sOptima.querryDataTable("select Akronim,UNIP,Kod from CDN.Kontrahenci where UNIP='" + NIP.Replace("-", "").Replace("'", "''") + "'" & IIf(AppConfig.Settings.NipOnlyActiveContacts, " and Status in(1,3)", ""))
+            dt = sOptima.querryDataTable("select * from CDN.Kontrahenci where UNIP='" + NIP.Replace("-", "").Replace("'", "''") + "'" & IIf(AppConfig.Settings.NipOnlyActiveContacts, " and Status in(1,3)", ""))
             _logger.dodaj("Znaleziono " + dt.Rows.Count.ToString + " kontrahentow o numerze NIP:" + NIP + " NIP:" + NIP)
             If dt.Rows.Count > 0 Then
                 ' With a single match only the acronym is taken, and OptUUID stays empty.

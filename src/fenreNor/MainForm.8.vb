@@ -24,6 +24,7 @@ Partial Public Class MainForm
         Else
             Dim MUO_Result As DialogResult = MessageBox.Show("Brak połączenia z serwerem")
             _logger.dodaj("Przerywam export dla arkusza" & " " & KodXieg)
+            Exit Sub
         End If
 
         ' Both resources are written to the application directory on every run, overwriting
@@ -474,9 +475,9 @@ Partial Public Class MainForm
             BackgroundWorkerExportCsv.ReportProgress(progressValue, StringResources.GetString(90946) + DocNumber)
             '
             lp = lp + 1
-            ' When _isExporting is True the sub returns here, before contacts, the XML file and
-            ' the summary are written.
-            If _isExporting = True Then Exit Sub
+            ' When _isExporting is True or a cancel is pending the sub returns here, before
+            ' contacts, the XML file and the summary are written.
+            If _isExporting = True Or BackgroundWorkerExportCsv.CancellationPending Then Exit Sub
         Next
         '
         If CheckSyncContacts.Checked = True Or CheckSyncContactsAll.Checked = True Then
@@ -495,6 +496,8 @@ Partial Public Class MainForm
                     _contactNames.Add(DtC(0).ToString)
                 Next
             End If
+            ' Contact progress counts from zero again.
+            lp = 0
             For Each Kontrahent As String In _contactNames
                 Dim NazwaKontrahenta As String
                 If Kontrahent.Length = 0 Then
@@ -562,7 +565,7 @@ Partial Public Class MainForm
                     Else
                         _logger.dodaj("Kontrahent" & " " & Kontrahent & " " & " nie istnije")
                     End If
-                    If _isExporting = True Then Exit Sub
+                    If _isExporting = True Or BackgroundWorkerExportCsv.CancellationPending Then Exit Sub
                 End If
                 Dim progressValue As Integer = Convert.ToInt32((lp * 100 / _contactNames.Count))
                 BackgroundWorkerExportCsv.ReportProgress(progressValue, "Synchronizowanie " + Kontrahent + StringResources.GetString(7268) + NazwaKontrahenta)

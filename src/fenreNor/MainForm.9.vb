@@ -38,6 +38,8 @@ Partial Public Class MainForm
         btnSettings.Enabled = True
         _isExporting = False
         LabelStatus.Text = App.StringResources.GetString(58035) & WorkDateSpan(_exportStartTime).ToString & App.StringResources.GetString(91242) & _contactNames.Count.ToString
+        ' A failed export shows its error in place of the duration.
+        If e.Error IsNot Nothing Then LabelStatus.Text = e.Error.Message
         ProgressBar1.Value = 0
         btnClose.Text = App.StringResources.GetString(6453)
         ToolStripImpExport.Text = App.StringResources.GetString(91289)
@@ -58,8 +60,8 @@ Partial Public Class MainForm
         Dim polaczenia As DataTable = App.TableFactory.LoadConnectionsTable(False)
         Dim typyDokumentow As DataTable = App.TableFactory.LoadDocumentTypeTable(False)
 
+        _exportStartTime = Now
         For Each polaczenie As Object In polaczenia.Rows
-            _exportStartTime = Now
             Dim connectionString As String = CStr(IIf(IsDBNull(polaczenie(App.StringResources.GetString(8889))), String.Empty, polaczenie(App.StringResources.GetString(8889))))
             Dim typy As New List(Of String)
             Dim kolumnaTypu As String = App.StringResources.GetString(16735)
@@ -128,7 +130,7 @@ Partial Public Class MainForm
                             postep = Convert.ToInt32(licznik * 100 / platnosci.Rows.Count)
                             BackgroundWorkerSyncPaymament.ReportProgress(postep, App.StringResources.GetString(96975) & dokument)
                             licznik += 1
-                            If _isExporting Then Return
+                            If _isExporting Or BackgroundWorkerSyncPaymament.CancellationPending Then Return
                         Next
                     Else
                         If App.AppConfig.Settings.DebugShowMessages Then MessageBox.Show(App.StringResources.GetString(58836))
@@ -175,6 +177,8 @@ Partial Public Class MainForm
         btnSettings.Enabled = True
         _isExporting = False
         LabelStatus.Text = App.StringResources.GetString(58035) & WorkDateSpan(_exportStartTime).ToString
+        ' A failed synchronisation shows its error in place of the duration.
+        If e.Error IsNot Nothing Then LabelStatus.Text = e.Error.Message
         ProgressBar1.Value = 0
         btnClose.Text = App.StringResources.GetString(6453)
         ToolStripImpExport.Enabled = True

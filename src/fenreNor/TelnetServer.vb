@@ -50,18 +50,19 @@ Public Class TelnetServer
         RaiseEvent DataReceived(sender, Data)
 
 
-        ' Chunks are compared whole, so only a chunk that is exactly CR, LF or backspace counts as
-        ' a control key.
+        ' A chunk that is exactly CR, LF or backspace is a control key; any other chunk, such as a
+        ' whole line "dir" & CR & LF from a line-mode client, is added to the buffer.
         If (Data <> Chr(13) And Data <> Chr(10) And Data <> Chr(8)) Then
             sender.sExtraData = sender.sExtraData & Data
         End If
 
-        ' Whitespace-only buffers raise nothing, so CR then LF gives one command:
-        ' "d","i","r",CR,LF raises "dir" once.
-        If (Data = Chr(10) Or Data = Chr(13) Or Data = Chr(8)) Then
-            Replace(sender.sExtraData, Chr(13), "")
-            Replace(sender.sExtraData, Chr(10), "")
-            Replace(sender.sExtraData, Chr(8), "")
+        ' A chunk holding CR or LF ends the command. Whitespace-only buffers raise nothing, so CR
+        ' then LF gives one command: "d","i","r",CR,LF raises "dir" once. Backspace removes the
+        ' last character typed.
+        If (Data.Contains(Chr(10)) Or Data.Contains(Chr(13))) Then
+            sender.sExtraData = Replace(sender.sExtraData, Chr(13), "")
+            sender.sExtraData = Replace(sender.sExtraData, Chr(10), "")
+            sender.sExtraData = Replace(sender.sExtraData, Chr(8), "")
 
             sender.sExtraData = Trim(sender.sExtraData)
 
@@ -69,6 +70,8 @@ Public Class TelnetServer
                 RaiseEvent CommandReceived(sender, sender.sExtraData)
                 sender.sExtraData = ""
             End If
+        ElseIf Data = Chr(8) AndAlso Len(sender.sExtraData) > 0 Then
+            sender.sExtraData = Left(sender.sExtraData, Len(sender.sExtraData) - 1)
         End If
     End Sub
 

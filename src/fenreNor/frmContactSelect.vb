@@ -37,8 +37,8 @@ Public Class frmContactSelect
     Sub DoChoice(ByVal SavePair As Boolean)
         If dgOptima.SelectedCells.Count.ToString > 0 Then
             ' The id comes from the row of the first selected cell, and a DBNull id is turned into
-            ' an empty string.
-            SelectedId = IIf(IsDBNull(dgOptima.Item(StringResources.GetString(7080), dgOptima.SelectedCells.Item(0).RowIndex).Value), "", dgOptima.Item(StringResources.GetString(7080), dgOptima.SelectedCells.Item(0).RowIndex).Value)
+            ' -1, the id of no choice.
+            SelectedId = IIf(IsDBNull(dgOptima.Item(StringResources.GetString(7080), dgOptima.SelectedCells.Item(0).RowIndex).Value), -1, dgOptima.Item(StringResources.GetString(7080), dgOptima.SelectedCells.Item(0).RowIndex).Value)
             ' Callers should read SelectedId and SavePair only after an OK result; otherwise
             ' SelectedId keeps its default of -1.
             Me.DialogResult = DialogResult.OK

@@ -133,8 +133,9 @@ left join KntDodatki as kd on kr.KntId = kd.KnDKntId")
     Private Sub DgOptima_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgOptima.CellFormatting
         '   style cell for exist kontrahenc
         If e.ColumnIndex >= 0 And e.RowIndex >= 0 Then
-            Dim xv As Integer = dgOptima.Rows(e.RowIndex).Cells("KtmId").Value
-            If intlKidForDgOptima.Contains(xv) Then
+            ' A contractor without an extras row has a null KtmId and is never marked.
+            Dim xv As Object = dgOptima.Rows(e.RowIndex).Cells("KtmId").Value
+            If Not IsDBNull(xv) AndAlso intlKidForDgOptima.Contains(xv) Then
                 e.CellStyle.ForeColor = Color.Blue
             End If
 

@@ -220,6 +220,8 @@ Partial Public Class frmSettings
         AppConfig.Settings.RVskipIDK = RVskipIDK.Checked
 
 
+        AppConfig.Settings.DocEDPemptyDocNum = DocEDPemptyDocNum.Checked
+        AppConfig.Settings.DocEDKemptyDocNum = DocEDKemptyDocNum.Checked
         AppConfig.Settings.EDKfSymbol = EDKfSymbol.Text
         AppConfig.Settings.DocEDKforceSymbol = DocEDKforceSymbol.Checked
         AppConfig.Settings.EDPfSymbol = EDPfSymbol.Text

@@ -94,9 +94,9 @@ Partial Public Class frmSokRozliczeniaPaliwa
         Dim dataWybrana As Date = Me.WydanieDateStart.Value
         ' The fixed yyyy-MM-dd pattern keeps the date text the same whatever the user's regional
         ' settings.
-        dataStart = dataWybrana.ToString("yyyy-MM-dd") + "'"
+        dataStart = "'" + dataWybrana.ToString("yyyy-MM-dd") + "'"
         dataWybrana = Me.WydanieDateEnd.Value
-        dataKoniec = dataWybrana.ToString("yyyy-MM-dd") + "'"
+        dataKoniec = "'" + dataWybrana.ToString("yyyy-MM-dd") + "'"
 
         Dim xml As New XElement(XName.Get("querry", ""))
         xml.Add("")

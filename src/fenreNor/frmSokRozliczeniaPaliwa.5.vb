@@ -34,7 +34,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     Private Function pobierzOstatniNrDokumentu() As Integer
         Dim lastNumber As Integer = -1
         Dim i As Integer = 0
-        Dim sqlQ As String = String.Format("select max(numer1) as numer1 from bazy.dbo.CDN_Pomocnicza.dbo.numer1 where typ={0}", "5")
+        Dim sqlQ As String = String.Format("select max(numer1) as numer1 from CDN_Pomocnicza where typ={0}", "5")
         Dim dtNumer As DataTable = _sqlBrarivik.querryDataTable(sqlQ)
         If dtNumer.Rows.Count > 0 Then
             ' TryParse sets lastNumber to 0 when it fails, and MAX over no rows still returns one
@@ -121,7 +121,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 		                            @kodKarty = '{3}',
 		                            @productIdOptima = {4},
 		                            @magId = {5},
-		                            @KodDoKreseczki = {6}", _rozliczenieID, _optimaid, _ilosc.ToString.Replace(",", "."), selItem.Value2, selItem.Value1, "'" & Replace(_kod, "'", "''") & "'", _productid)
+		                            @KodDoKreseczki = {6}", _rozliczenieID, _productid, _ilosc.ToString.Replace(",", "."), selItem.Value2, selItem.Value1, _magazynid, "'" & Replace(_kod, "'", "''") & "'")
                 If Not _sqlBrarivik.querryOnly(sqlQ) Then
                     Dim dr As DialogResult = MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
                 End If

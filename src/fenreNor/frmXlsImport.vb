@@ -66,6 +66,7 @@ Public Class frmXlsImport
                 While (_RandomColorList.Contains(color_rnd))
                     color_rnd = _RandomColor.NextColor().ToArgb()
                 End While
+                _RandomColorList.Add(color_rnd)
                 _cbox.BackColor = Color.FromArgb(color_rnd)
 
                 If (dt.Columns.Contains("description")) Then
@@ -97,6 +98,7 @@ Public Class frmXlsImport
                 While ((_RandomColorList.Contains(color_rnd)))
                     color_rnd = _RandomColor.NextColor().ToArgb()
                 End While
+                _RandomColorList.Add(color_rnd)
                 _cbox.BackColor = Color.FromArgb(color_rnd)
 
                 If (dt.Columns.Contains("description")) Then
@@ -128,6 +130,7 @@ Public Class frmXlsImport
                     While ((_RandomColorList.Contains(color_rnd)))
                         color_rnd = _RandomColor.NextColor().ToArgb()
                     End While
+                    _RandomColorList.Add(color_rnd)
                     _cbox.BackColor = Color.FromArgb(color_rnd)
 
                     If (dtTax.Columns.Contains("description")) Then
@@ -162,9 +165,10 @@ Public Class frmXlsImport
                 While ((_RandomColorList.Contains(color_rnd)))
                     color_rnd = _RandomColor.NextColor().ToArgb()
                 End While
+                _RandomColorList.Add(color_rnd)
                 _cbox.BackColor = Color.FromArgb(color_rnd)
 
-                If (dtTax.Columns.Contains("description")) Then
+                If (dtOther.Columns.Contains("description")) Then
                     _cbox.DataDescription = dr.Item("description").ToString()
                 End If
 
@@ -387,9 +391,10 @@ Usuwanie:
     End Sub
 
     Public Function LoadExcelFile(FileName As String) As Boolean
-        ' The Exception returned through Err is not passed on here. The caller sees only False.
-        If (Not DataTableFromExcel(FileName, ImportedDT)) Then
-            Dim rrr As DialogResult = MessageBox.Show("")
+        ' The Exception returned through Err is shown here. The caller sees only False.
+        Dim loadError As Exception = Nothing
+        If (Not DataTableFromExcel(FileName, ImportedDT, , , loadError)) Then
+            Dim rrr As DialogResult = MessageBox.Show(loadError?.Message)
             Return False
         End If
 
@@ -413,9 +418,9 @@ Usuwanie:
             reader.Dispose()
 
             ' Lines are split on LF only. CR is stripped only from data rows below, while the
-            ' header line is split as read. A file ending in a line feed yields a final empty
-            ' string, which is added as a row with an empty first cell.
-            sRows = sFileContent.Split(CChar(vbLf))
+            ' header line is split as read. Line breaks that end the file are cut first, so they
+            ' add no empty row.
+            sRows = sFileContent.TrimEnd(CChar(vbCr), CChar(vbLf)).Split(CChar(vbLf))
 
             sColumns = sRows(0).Split(";"c)
             Dim cCount As Integer = 0
@@ -768,15 +773,18 @@ Usuwanie:
     End Sub
 
     Private Sub PrzypiszToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrzypiszToolStripMenuItem.Click
+        Dim copyError As Exception = Nothing
         For i As Integer = 0 To ImportedDT.Rows.Count() - 1 Step 1
             Try
                 ' Rows whose copy fails, through type conversion, a missing column, a read-only
-                ' target or a deleted row, are skipped silently. Other rows are still copied.
+                ' target or a deleted row, are skipped. Other rows are still copied, and the last
+                ' failure is shown afterwards.
                 ImportedDT.Rows(i).Item(ToolStripComboBoxDocelowa.Text()) = ImportedDT.Rows(i).Item(ToolStripComboBoxZrodlowa.Text())
             Catch ex As Exception
-
+                copyError = ex
             End Try
         Next
+        If copyError IsNot Nothing Then MessageBox.Show(copyError.Message)
     End Sub
 
     Private Sub ToolStripMenuItem1_DropDown(sender As Object, e As EventArgs) Handles ToolStripComboBoxFormulaDropDown.DropDown

@@ -14,9 +14,14 @@ Public Class frmXmlEditor
             Dim openFileDialog = New OpenFileDialog()
 
             If openFileDialog.ShowDialog() = DialogResult.OK Then
-                DS = New DataSet
-                DS.DataSetName = "xml"
-                DS.ReadXml(openFileDialog.FileName)
+                ' The file is read into a new set first, so a file that fails to load leaves the
+                ' current set and its table list as they were.
+                Dim loaded As New DataSet
+                loaded.DataSetName = "xml"
+                loaded.ReadXml(openFileDialog.FileName)
+                DS = loaded
+                ' The grid no longer shows a table of the set just replaced.
+                dg.DataSource = Nothing
                 ListBoxTables.Items.Clear()
                 For i = 0 To DS.Tables.Count - 1
                     ListBoxTables.Items.Add(DS.Tables(i).TableName)
