@@ -24,13 +24,3 @@ Namespace App
     End Module
 
 End Namespace
-
-Namespace A
-
-    Friend Class cabccba3bb3986c7269da5348666e8a51
-        Public Shared Function c2335c7bd100a08ec7bd8ff0501178e72(id As Integer) As String
-            Return App.StringResources.GetString(id)
-        End Function
-    End Class
-
-End Namespace

@@ -89,34 +89,34 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
         ' Dictionary.Add throws ArgumentException on a key already present, so this must run only
         ' once per dictionary instance, and every key below must be distinct.
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(43454), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(118997))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119004), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(59647))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119033), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119060))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119081), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119102))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119119), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(10511))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119134), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(6729))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119157), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(118517))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119172), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119187))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119202), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(14348))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119225), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119248))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119269), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119292))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119301), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(6757))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119324), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114953))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119347), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119372))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119389), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(10511))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119412), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119441))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119464), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(6757))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119485), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(79471))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119506), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(21298))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119533), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119546))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119553), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119574))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119595), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119618), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119633))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119644), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119657))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119668), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119693))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119718), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119737))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119750), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(22627))
-        mydict.Add(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119771), A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119818))
+        mydict.Add(App.StringResources.GetString(43454), App.StringResources.GetString(118997))
+        mydict.Add(App.StringResources.GetString(119004), App.StringResources.GetString(59647))
+        mydict.Add(App.StringResources.GetString(119033), App.StringResources.GetString(119060))
+        mydict.Add(App.StringResources.GetString(119081), App.StringResources.GetString(119102))
+        mydict.Add(App.StringResources.GetString(119119), App.StringResources.GetString(10511))
+        mydict.Add(App.StringResources.GetString(119134), App.StringResources.GetString(6729))
+        mydict.Add(App.StringResources.GetString(119157), App.StringResources.GetString(118517))
+        mydict.Add(App.StringResources.GetString(119172), App.StringResources.GetString(119187))
+        mydict.Add(App.StringResources.GetString(119202), App.StringResources.GetString(14348))
+        mydict.Add(App.StringResources.GetString(119225), App.StringResources.GetString(119248))
+        mydict.Add(App.StringResources.GetString(119269), App.StringResources.GetString(119292))
+        mydict.Add(App.StringResources.GetString(119301), App.StringResources.GetString(6757))
+        mydict.Add(App.StringResources.GetString(119324), App.StringResources.GetString(114953))
+        mydict.Add(App.StringResources.GetString(119347), App.StringResources.GetString(119372))
+        mydict.Add(App.StringResources.GetString(119389), App.StringResources.GetString(10511))
+        mydict.Add(App.StringResources.GetString(119412), App.StringResources.GetString(119441))
+        mydict.Add(App.StringResources.GetString(119464), App.StringResources.GetString(6757))
+        mydict.Add(App.StringResources.GetString(119485), App.StringResources.GetString(79471))
+        mydict.Add(App.StringResources.GetString(119506), App.StringResources.GetString(21298))
+        mydict.Add(App.StringResources.GetString(119533), App.StringResources.GetString(119546))
+        mydict.Add(App.StringResources.GetString(119553), App.StringResources.GetString(119574))
+        mydict.Add(App.StringResources.GetString(119595), App.StringResources.GetString(114931))
+        mydict.Add(App.StringResources.GetString(119618), App.StringResources.GetString(119633))
+        mydict.Add(App.StringResources.GetString(119644), App.StringResources.GetString(119657))
+        mydict.Add(App.StringResources.GetString(119668), App.StringResources.GetString(119693))
+        mydict.Add(App.StringResources.GetString(119718), App.StringResources.GetString(119737))
+        mydict.Add(App.StringResources.GetString(119750), App.StringResources.GetString(22627))
+        mydict.Add(App.StringResources.GetString(119771), App.StringResources.GetString(119818))
 
     End Sub
 
@@ -173,7 +173,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         ToolStripData.Visible = False
 
         WydanieDgOptimaZamowienia.DataSource = WydanieZamowienia
-        WydanieNowaKartaBtn.Text = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(116058)
+        WydanieNowaKartaBtn.Text = App.StringResources.GetString(116058)
         MyConnection.DialogWaitClose()
         ' Set only after the main grids are bound and the wait dialog is closed. The loads after
         ' Activate run without the wait dialog.
@@ -185,7 +185,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
         dgKartyWydanPozycje.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
 
-        dgKartyPrzyjec.DataSource = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119847))
+        dgKartyPrzyjec.DataSource = myRemoteConnection.querryDataTable(App.StringResources.GetString(119847))
         dgKartyPrzyjec.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
 
         FilterDataGrid()
@@ -259,13 +259,13 @@ Partial Public Class frmSokRozliczeniaPaliwa
         ' action.
         If e.KeyCode = Keys.F6 Then
             WydanieDgPozycje.Rows.Clear()
-            WydanieDgPozycje.Columns(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)).HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
+            WydanieDgPozycje.Columns(App.StringResources.GetString(119894)).HeaderText = App.StringResources.GetString(114931)
             WydanieButtonPobierzPozycjeZamowien_Click(Me, Nothing)
         End If
 
         If e.KeyCode = Keys.F9 Then
             WydanieDgPozycje.Rows.Clear()
-            WydanieDgPozycje.Columns(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)).HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
+            WydanieDgPozycje.Columns(App.StringResources.GetString(119894)).HeaderText = App.StringResources.GetString(114931)
         End If
 
     End Sub
@@ -301,12 +301,12 @@ Partial Public Class frmSokRozliczeniaPaliwa
     Private Sub FillOptimaCbs()
         ' One query result feeds both company lists, and each entry is a PetroItem with both
         ' numbers set to zero.
-        FirmyOptima = MyConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119905))
+        FirmyOptima = MyConnection.querryDataTable(App.StringResources.GetString(119905))
 
         WydanieComboKierowcy.Items.Clear()
-        WydanieComboKierowcy.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+        WydanieComboKierowcy.DisplayMember = App.StringResources.GetString(120051)
         For Each row As DataRow In FirmyOptima.Rows
-            Dim firma As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            Dim firma As Object = row(App.StringResources.GetString(120060))
             WydanieComboKierowcy.Items.Add(New PetroItem(firma.ToString(), 0, 0))
         Next
         ' Setting SelectedIndex to 0 on an empty list throws, so an empty result leaves the list
@@ -316,9 +316,9 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End If
 
         PrzyjeciaComboBoxKierowcy.Items.Clear()
-        PrzyjeciaComboBoxKierowcy.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+        PrzyjeciaComboBoxKierowcy.DisplayMember = App.StringResources.GetString(120051)
         For Each row As DataRow In FirmyOptima.Rows
-            Dim firma As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            Dim firma As Object = row(App.StringResources.GetString(120060))
             PrzyjeciaComboBoxKierowcy.Items.Add(New PetroItem(firma.ToString(), 0, 0))
         Next
         If PrzyjeciaComboBoxKierowcy.Items.Count > 0 Then
@@ -337,11 +337,11 @@ Partial Public Class frmSokRozliczeniaPaliwa
     Private Sub FillKierowcyCbs()
         ' Items are appended without clearing the lists first, so each call adds another full copy
         ' of every entry.
-        Kierowcy = MyConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120089))
+        Kierowcy = MyConnection.querryDataTable(App.StringResources.GetString(120089))
         ' A NULL in the column becomes an empty entry, because DBNull.ToString returns an empty
         ' string.
         For Each row As DataRow In Kierowcy.Rows
-            Dim Kierowca As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            Dim Kierowca As Object = row(App.StringResources.GetString(120060))
             WydanieComboBoxAuta.Items.Add(Kierowca.ToString())
         Next
         If WydanieComboBoxAuta.Items.Count > 0 Then
@@ -349,7 +349,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End If
 
         For Each row As DataRow In Kierowcy.Rows
-            Dim Kierowca As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            Dim Kierowca As Object = row(App.StringResources.GetString(120060))
             PrzyjeciaComboBoxAuto.Items.Add(Kierowca.ToString())
         Next
         If PrzyjeciaComboBoxAuto.Items.Count > 0 Then
@@ -367,10 +367,10 @@ Partial Public Class frmSokRozliczeniaPaliwa
     Private Sub FillAutoCbs()
 
         ' Items are appended here too without clearing, so call this once per form.
-        Auta = MyConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120235))
+        Auta = MyConnection.querryDataTable(App.StringResources.GetString(120235))
 
         For Each row As DataRow In Auta.Rows
-            Dim Auto As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            Dim Auto As Object = row(App.StringResources.GetString(120060))
             WydanieComboBoxNaczepa.Items.Add(Auto.ToString())
         Next
         If WydanieComboBoxNaczepa.Items.Count > 0 Then
@@ -378,7 +378,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End If
 
         For Each row As DataRow In Auta.Rows
-            Dim Auto As Object = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120060))
+            Dim Auto As Object = row(App.StringResources.GetString(120060))
             PrzyjeciaComboBoxNaczepa.Items.Add(Auto.ToString())
         Next
         If PrzyjeciaComboBoxNaczepa.Items.Count > 0 Then
@@ -393,14 +393,14 @@ Partial Public Class frmSokRozliczeniaPaliwa
 #Region "Drivers"
 
     Private Sub FillCategoryFilterCheckedListBox()
-        Naczepy = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120381))
+        Naczepy = myRemoteConnection.querryDataTable(App.StringResources.GetString(120381))
         ' The list is cleared first, so it always mirrors the latest query. Duplicate values are
         ' kept.
         RozliczeniaPaliwaKolumny.Clear()
 
         For Each row As DataRow In Naczepy.Rows
             Dim value As String
-            value = row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(8373)).ToString()
+            value = row(App.StringResources.GetString(8373)).ToString()
 
 
             RozliczeniaPaliwaKolumny.Add(value)
@@ -413,7 +413,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 #Region "Fill Datagrids"
 
     Private Sub FillCategoryCombobox()
-        Me.dgKartyWydan.DataSource = Me.myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120601))
+        Me.dgKartyWydan.DataSource = Me.myRemoteConnection.querryDataTable(App.StringResources.GetString(120601))
         Me.dgKartyWydan.AlternatingRowsDefaultCellStyle.BackColor = System.Drawing.Color.AntiqueWhite
         ' Clicking any cell selects the whole row.
         Me.dgKartyWydan.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -432,20 +432,20 @@ Partial Public Class frmSokRozliczeniaPaliwa
         ' table.
         WydanieDgOptimaZamowienia.Columns.Clear()
 
-        PetroTowar = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120640))
+        PetroTowar = myRemoteConnection.querryDataTable(App.StringResources.GetString(120640))
 
 
         Dim petro_id As DataGridViewComboBoxColumn = New DataGridViewComboBoxColumn()
-        petro_id.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114875)
-        petro_id.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120683)
-        petro_id.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+        petro_id.HeaderText = App.StringResources.GetString(114875)
+        petro_id.Name = App.StringResources.GetString(120683)
+        petro_id.DisplayMember = App.StringResources.GetString(120051)
 
 
         For Each row As DataRow In PetroTowar.Rows
             ' CStr and CInt throw InvalidCastException on a NULL field, so both columns must be
             ' non-null in every returned row.
-            Dim ID As String = CStr(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(56922)))
-            Dim towar_ID As Integer = CInt(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(77941)))
+            Dim ID As String = CStr(row(App.StringResources.GetString(56922)))
+            Dim towar_ID As Integer = CInt(row(App.StringResources.GetString(77941)))
             Dim i As Integer = petro_id.Items.Add(New PetroItem(ID, towar_ID, 0))
         Next
 
@@ -464,8 +464,8 @@ Partial Public Class frmSokRozliczeniaPaliwa
         ' The grid column order is product, quantity, second product, two hidden ids, then the
         ' 200-pixel column. Code that reads cells by index relies on this order.
         Dim zaladowano As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
-        zaladowano.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114931)
-        zaladowano.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(119894)
+        zaladowano.HeaderText = App.StringResources.GetString(114931)
+        zaladowano.Name = App.StringResources.GetString(119894)
         zaladowano.DefaultCellStyle.Alignment = DataGridViewContentAlignment.TopRight
         ' With a Decimal value type, the grid parses typed text into Decimal. Text that does not
         ' parse raises the grid's DataError event instead of storing a value.
@@ -475,41 +475,41 @@ Partial Public Class frmSokRozliczeniaPaliwa
         WydanieDgPozycje.Columns.Add(zaladowano)
 
 
-        Magazynek = myRemoteConnection.querryDataTable(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120698))
+        Magazynek = myRemoteConnection.querryDataTable(App.StringResources.GetString(120698))
 
         ' This column is filled from a different query but reads the same two fields and uses the
         ' same display member as the first product column.
         Dim petro_idPrzyjecie As DataGridViewComboBoxColumn = New DataGridViewComboBoxColumn()
-        petro_idPrzyjecie.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114953)
-        petro_idPrzyjecie.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120737)
-        petro_idPrzyjecie.DisplayMember = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120051)
+        petro_idPrzyjecie.HeaderText = App.StringResources.GetString(114953)
+        petro_idPrzyjecie.Name = App.StringResources.GetString(120737)
+        petro_idPrzyjecie.DisplayMember = App.StringResources.GetString(120051)
 
         ' Unlike the first product column, this one gets no NullValue, so a new row shows it
         ' empty.
         For Each row As DataRow In Magazynek.Rows
-            Dim ID As String = CStr(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(56922)))
-            Dim towar_ID As Integer = CInt(row(A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(77941)))
+            Dim ID As String = CStr(row(App.StringResources.GetString(56922)))
+            Dim towar_ID As Integer = CInt(row(App.StringResources.GetString(77941)))
             petro_idPrzyjecie.Items.Add(New PetroItem(ID, towar_ID, 0))
         Next
 
         WydanieDgPozycje.Columns.Add(petro_idPrzyjecie)
 
         Dim przyjecie_id As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
-        przyjecie_id.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120748)
-        przyjecie_id.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120765)
+        przyjecie_id.HeaderText = App.StringResources.GetString(120748)
+        przyjecie_id.Name = App.StringResources.GetString(120765)
         ' Hidden columns still hold values and can be read and written from code.
         przyjecie_id.Visible = False
         WydanieDgPozycje.Columns.Add(przyjecie_id)
 
         Dim dostawa_id As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
-        dostawa_id.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120780)
-        dostawa_id.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120801)
+        dostawa_id.HeaderText = App.StringResources.GetString(120780)
+        dostawa_id.Name = App.StringResources.GetString(120801)
         dostawa_id.Visible = False
         WydanieDgPozycje.Columns.Add(dostawa_id)
 
         Dim optima As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
-        optima.HeaderText = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(114979)
-        optima.Name = A.cabccba3bb3986c7269da5348666e8a51.c2335c7bd100a08ec7bd8ff0501178e72(120826)
+        optima.HeaderText = App.StringResources.GetString(114979)
+        optima.Name = App.StringResources.GetString(120826)
         optima.Visible = True
         optima.Width = 200
         Dim dab As Integer = WydanieDgPozycje.Columns.Add(optima)
