@@ -354,7 +354,7 @@ Partial Public Class frmSettings
                 ' The third argument allows overwrite, because the target is the live user file.
                 System.IO.File.Copy(fp.FileName, fileUser.FullName, True)
             Catch ex As Exception
-                Dim x = MessageBox.Show(ex.Message)
+                MessageBox.Show(ex.Message)
             End Try
         End If
         ' Reload and Close run even when the dialog was cancelled or the copy failed. Closing
@@ -363,7 +363,7 @@ Partial Public Class frmSettings
         Close()
     End Sub
 
-    Private Sub OnUnusedClick(sender As System.Object, e As System.EventArgs) Handles DocRvsSumFromPossition.CheckedChanged
+    Private Sub DocRvsSumFromPossition_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles DocRvsSumFromPossition.CheckedChanged
 
     End Sub
 

@@ -69,7 +69,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' </summary>
     Private MyConnection As mssql_connector
 
-    Private mydict As New Dictionary(Of String, String)
+    Private dgvOptimaZamowieniaColumnToHeaders As New Dictionary(Of String, String)
 
 #End Region
 
@@ -89,34 +89,34 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
         ' Dictionary.Add throws ArgumentException on a key already present, so this must run only
         ' once per dictionary instance, and every key below must be distinct.
-        mydict.Add(App.StringResources.GetString(43454), App.StringResources.GetString(118997))
-        mydict.Add(App.StringResources.GetString(119004), App.StringResources.GetString(59647))
-        mydict.Add(App.StringResources.GetString(119033), App.StringResources.GetString(119060))
-        mydict.Add(App.StringResources.GetString(119081), App.StringResources.GetString(119102))
-        mydict.Add(App.StringResources.GetString(119119), App.StringResources.GetString(10511))
-        mydict.Add(App.StringResources.GetString(119134), App.StringResources.GetString(6729))
-        mydict.Add(App.StringResources.GetString(119157), App.StringResources.GetString(118517))
-        mydict.Add(App.StringResources.GetString(119172), App.StringResources.GetString(119187))
-        mydict.Add(App.StringResources.GetString(119202), App.StringResources.GetString(14348))
-        mydict.Add(App.StringResources.GetString(119225), App.StringResources.GetString(119248))
-        mydict.Add(App.StringResources.GetString(119269), App.StringResources.GetString(119292))
-        mydict.Add(App.StringResources.GetString(119301), App.StringResources.GetString(6757))
-        mydict.Add(App.StringResources.GetString(119324), App.StringResources.GetString(114953))
-        mydict.Add(App.StringResources.GetString(119347), App.StringResources.GetString(119372))
-        mydict.Add(App.StringResources.GetString(119389), App.StringResources.GetString(10511))
-        mydict.Add(App.StringResources.GetString(119412), App.StringResources.GetString(119441))
-        mydict.Add(App.StringResources.GetString(119464), App.StringResources.GetString(6757))
-        mydict.Add(App.StringResources.GetString(119485), App.StringResources.GetString(79471))
-        mydict.Add(App.StringResources.GetString(119506), App.StringResources.GetString(21298))
-        mydict.Add(App.StringResources.GetString(119533), App.StringResources.GetString(119546))
-        mydict.Add(App.StringResources.GetString(119553), App.StringResources.GetString(119574))
-        mydict.Add(App.StringResources.GetString(119595), App.StringResources.GetString(114931))
-        mydict.Add(App.StringResources.GetString(119618), App.StringResources.GetString(119633))
-        mydict.Add(App.StringResources.GetString(119644), App.StringResources.GetString(119657))
-        mydict.Add(App.StringResources.GetString(119668), App.StringResources.GetString(119693))
-        mydict.Add(App.StringResources.GetString(119718), App.StringResources.GetString(119737))
-        mydict.Add(App.StringResources.GetString(119750), App.StringResources.GetString(22627))
-        mydict.Add(App.StringResources.GetString(119771), App.StringResources.GetString(119818))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(43454), App.StringResources.GetString(118997))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119004), App.StringResources.GetString(59647))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119033), App.StringResources.GetString(119060))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119081), App.StringResources.GetString(119102))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119119), App.StringResources.GetString(10511))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119134), App.StringResources.GetString(6729))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119157), App.StringResources.GetString(118517))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119172), App.StringResources.GetString(119187))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119202), App.StringResources.GetString(14348))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119225), App.StringResources.GetString(119248))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119269), App.StringResources.GetString(119292))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119301), App.StringResources.GetString(6757))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119324), App.StringResources.GetString(114953))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119347), App.StringResources.GetString(119372))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119389), App.StringResources.GetString(10511))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119412), App.StringResources.GetString(119441))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119464), App.StringResources.GetString(6757))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119485), App.StringResources.GetString(79471))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119506), App.StringResources.GetString(21298))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119533), App.StringResources.GetString(119546))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119553), App.StringResources.GetString(119574))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119595), App.StringResources.GetString(114931))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119618), App.StringResources.GetString(119633))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119644), App.StringResources.GetString(119657))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119668), App.StringResources.GetString(119693))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119718), App.StringResources.GetString(119737))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119750), App.StringResources.GetString(22627))
+        dgvOptimaZamowieniaColumnToHeaders.Add(App.StringResources.GetString(119771), App.StringResources.GetString(119818))
 
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
         ' The filter manager is attached to the grid here, before the table is bound at the
         ' DataSource assignment further down.
-        _dgvv1 = New DgvFilterPopup.DgvFilterManager(WydanieDgOptimaZamowienia)
+        _dgvvZamowienia = New DgvFilterPopup.DgvFilterManager(WydanieDgOptimaZamowienia)
 
         FillOptimaCbs()
 
@@ -180,8 +180,8 @@ Partial Public Class frmSokRozliczeniaPaliwa
         FormLoaded = True
         Activate()
 
-        FillCategoryFilterCheckedListBox()
-        FillCategoryCombobox()
+        FillNaczepy()
+        dataGridViewKartyWydania()
 
         dgKartyWydanPozycje.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
 
@@ -255,8 +255,8 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End If
 
         ' F6 empties the lines, restores the quantity column header to the same text set in
-        ' FillFromMagazyn, then runs the issue toolbar action. F9 does the same without that
-        ' action.
+        ' FillFromMagazyn, then fetches the lines of the ticked orders. F9 does the same without
+        ' the fetch.
         If e.KeyCode = Keys.F6 Then
             WydanieDgPozycje.Rows.Clear()
             WydanieDgPozycje.Columns(App.StringResources.GetString(119894)).HeaderText = App.StringResources.GetString(114931)
@@ -392,18 +392,14 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
 #Region "Drivers"
 
-    Private Sub FillCategoryFilterCheckedListBox()
+    Private Sub FillNaczepy()
         Naczepy = myRemoteConnection.querryDataTable(App.StringResources.GetString(120381))
         ' The list is cleared first, so it always mirrors the latest query. Duplicate values are
         ' kept.
         RozliczeniaPaliwaKolumny.Clear()
 
         For Each row As DataRow In Naczepy.Rows
-            Dim value As String
-            value = row(App.StringResources.GetString(8373)).ToString()
-
-
-            RozliczeniaPaliwaKolumny.Add(value)
+            RozliczeniaPaliwaKolumny.Add(row(App.StringResources.GetString(8373)).ToString())
         Next
 
     End Sub
@@ -412,7 +408,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
 #Region "Fill Datagrids"
 
-    Private Sub FillCategoryCombobox()
+    Private Sub dataGridViewKartyWydania()
         Me.dgKartyWydan.DataSource = Me.myRemoteConnection.querryDataTable(App.StringResources.GetString(120601))
         Me.dgKartyWydan.AlternatingRowsDefaultCellStyle.BackColor = System.Drawing.Color.AntiqueWhite
         ' Clicking any cell selects the whole row.
@@ -446,7 +442,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
             ' non-null in every returned row.
             Dim ID As String = CStr(row(App.StringResources.GetString(56922)))
             Dim towar_ID As Integer = CInt(row(App.StringResources.GetString(77941)))
-            Dim i As Integer = petro_id.Items.Add(New PetroItem(ID, towar_ID, 0))
+            petro_id.Items.Add(New PetroItem(ID, towar_ID, 0))
         Next
 
         Dim select0 As PetroItem
@@ -512,7 +508,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         optima.Name = App.StringResources.GetString(120826)
         optima.Visible = True
         optima.Width = 200
-        Dim dab As Integer = WydanieDgPozycje.Columns.Add(optima)
+        WydanieDgPozycje.Columns.Add(optima)
 
     End Sub
 

@@ -28,7 +28,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
             t_comboBoxProduktyFaktury.DefaultCellStyle.NullValue = x.Text
         End If
 
-        Dim idx As Integer = Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_comboBoxProduktyFaktury)
+        Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_comboBoxProduktyFaktury)
 
         Dim t_IloscFaktury As New DataGridViewTextBoxColumn()
         t_IloscFaktury.HeaderText = "Ilość"
@@ -49,14 +49,14 @@ Partial Public Class frmSokRozliczeniaPaliwa
         For Each row As DataRow In Me.Magazynek.Rows
             t_comboBoxMagazynyFaktury.Items.Add(New PetroItem(row("Nazwa"), row("Id"), 0))
         Next
-        Dim tx As Integer = Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_comboBoxMagazynyFaktury)
+        Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_comboBoxMagazynyFaktury)
 
         Dim t_Odpady As New DataGridViewTextBoxColumn()
         t_Odpady.HeaderText = "Nr zleceń"
         t_Odpady.Name = "kartawanr"
         ' Hidden columns carry the order number and card id with each line without showing them.
         t_Odpady.Visible = False
-        Dim iddgvppoz As Integer = Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_Odpady)
+        Me.InDataGridPrzyjeciaPzPoz.Columns.Add(t_Odpady)
 
         Dim t_Odpadyid As New DataGridViewTextBoxColumn()
         t_Odpadyid.HeaderText = "Nr kartoteki"
@@ -210,26 +210,26 @@ Partial Public Class frmSokRozliczeniaPaliwa
     End Sub
 
     ''' <summary>
-    ''' Columns whose name is a key in mydict are shown under the mapped
+    ''' Columns whose name is a key in dgvOptimaZamowieniaColumnToHeaders are shown under the mapped
     ''' header. All other columns are hidden. An empty mapped header keeps the existing header text.
     ''' </summary>
     Private Sub WydanieDgOptimaZamowienia_DataSourceChanged(sender As Object, e As EventArgs) Handles WydanieDgOptimaZamowienia.DataSourceChanged
-        Dim dgvr_cnt As Integer = Me.WydanieDgOptimaZamowienia.Columns.Count - 1
+        Dim lastColumnIndex As Integer = Me.WydanieDgOptimaZamowienia.Columns.Count - 1
         Dim idx As Integer
-        Dim coln As String
-        Dim vizible As String
-        For idx = 0 To dgvr_cnt
-            coln = String.Empty
-            If Me.mydict.ContainsKey(Me.WydanieDgOptimaZamowienia.Columns(idx).Name.ToString()) Then
+        Dim headerText As String
+        Dim columnName As String
+        For idx = 0 To lastColumnIndex
+            headerText = String.Empty
+            If Me.dgvOptimaZamowieniaColumnToHeaders.ContainsKey(Me.WydanieDgOptimaZamowienia.Columns(idx).Name) Then
 
-                coln = Me.mydict.Item(Me.WydanieDgOptimaZamowienia.Columns(idx).Name)
-                If coln.Length > 0 Then
-                    Me.WydanieDgOptimaZamowienia.Columns(idx).HeaderText = coln
+                headerText = Me.dgvOptimaZamowieniaColumnToHeaders.Item(Me.WydanieDgOptimaZamowienia.Columns(idx).Name)
+                If headerText.Length > 0 Then
+                    Me.WydanieDgOptimaZamowienia.Columns(idx).HeaderText = headerText
                 End If
                 Me.WydanieDgOptimaZamowienia.Columns(idx).Visible = True
 
-                vizible = Me.WydanieDgOptimaZamowienia.Columns(idx).Name.ToString()
-                Select Case vizible
+                columnName = Me.WydanieDgOptimaZamowienia.Columns(idx).Name
+                Select Case columnName
                     Case "Uwagi"
                         Me.WydanieDgOptimaZamowienia.Columns(idx).DefaultCellStyle.ForeColor = Color.DarkBlue
                 End Select
@@ -385,7 +385,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
             Else
                 ' A warehouse missing from the loaded list is added to this row's cell with id -1.
                 ' The card number is passed as the third value.
-                Dim customSelectionMagazyn As Integer = cbx.Items.Add(New PetroItem(xrow("magazyn").ToString(), -1, xrow("kartaNr")))
+                cbx.Items.Add(New PetroItem(xrow("magazyn").ToString(), -1, xrow("kartaNr")))
                 drow.Cells("comboBoxMagazynuZFaktury").Value = xrow("magazyn").ToString()
             End If
         Next
@@ -395,8 +395,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
             ' The text boxes are converted to numbers implicitly. Non-numeric or empty text throws
             ' and is reported in the catch. Example: end 1250, start 1200 and issued 48 give 1250
             ' - 1200 - 48 = 2.
-            Dim xl As Double = TextBoxLicznikKoniec.Text - TextBoxLicznikStart.Text
-            TextBoxLicznikRoznica.Text = xl - Convert.ToDouble(suma_ilosci)
+            TextBoxLicznikRoznica.Text = (TextBoxLicznikKoniec.Text - TextBoxLicznikStart.Text) - Convert.ToDouble(suma_ilosci)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

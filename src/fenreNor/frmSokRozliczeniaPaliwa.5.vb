@@ -21,7 +21,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' save.
     ''' </summary>
     Private Sub dodajModulOddajNalewy(sender As Object, e As EventArgs) Handles ButtonSaveAndClose.Click
-        Dim ret = OddajNalew()
+        OddajNalew()
         waproznicaoddachOptima()
         WydanieNowaKartaBtn.Text = "Kup następną"
         WydanieNowaKartaBtn.Enabled = True
@@ -33,7 +33,6 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
     Private Function pobierzOstatniNrDokumentu() As Integer
         Dim lastNumber As Integer = -1
-        Dim i As Integer = 0
         Dim sqlQ As String = String.Format("select max(numer1) as numer1 from CDN_Pomocnicza where typ={0}", "5")
         Dim dtNumer As DataTable = _sqlBrarivik.querryDataTable(sqlQ)
         If dtNumer.Rows.Count > 0 Then
@@ -70,14 +69,14 @@ Partial Public Class frmSokRozliczeniaPaliwa
                 ' A position that fails the check is reported and skipped; the remaining ticked
                 ' orders are still sent.
                 If Not jestCzesciaNazwyObiektu(nrPozycji) Then
-                    Dim drNazwa As DialogResult = MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
+                    MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
                     Continue For
                 End If
                 ' The object name is D, the settlement ID, l, the order ID, an underscore and the
                 ' position. For example, settlement 12, order 345 and position 7 give D12l345_7.
                 Dim sqlQ As String = String.Format("exec dbo.dodajZamowienie Brarivik_PKNORLEN.dbo.D{0}l{1}_{2}", _rozliczenieID, nrZamowienia, nrPozycji)
                 If Not _sqlBrarivik.querryOnly(sqlQ) Then
-                    Dim dr As DialogResult = MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
+                    MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
                 End If
             End If
         Next
@@ -123,7 +122,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
 		                            @magId = {5},
 		                            @KodDoKreseczki = {6}", _rozliczenieID, _productid, _ilosc.ToString.Replace(",", "."), selItem.Value2, selItem.Value1, _magazynid, "'" & Replace(_kod, "'", "''") & "'")
                 If Not _sqlBrarivik.querryOnly(sqlQ) Then
-                    Dim dr As DialogResult = MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
+                    MessageBox.Show("Błąd prostowania zamówień wchodzących w atrybucie")
                 End If
             End If
         Next
@@ -166,14 +165,11 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' </summary>
     Private Function insertOrUpdateMssqlPare(atrybutId As Integer, Atrybut As String, value As String, type As Type) As Boolean
         Dim sqlQ As String
-        Dim type2 As Type
 
-        type2 = type
-
-        If type2 = GetType(String) Then
+        If type = GetType(String) Then
             ' Single quotes are doubled inside the literal, so a'b is written as 'a''b'.
             value = "'" & Replace(value, "'", "''") & "'"
-        ElseIf type2 = GetType(Decimal) Then
+        ElseIf type = GetType(Decimal) Then
             Dim val As New Decimal(-2)
             ' Parsing follows the current culture. Under a comma-decimal culture 12,5 becomes
             ' 12.5, and Decimal.ToString writes no group separators, so the only comma to replace
@@ -197,7 +193,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' <summary>
     ''' Only the start reading is coloured; red marks text that IsNumeric rejects.
     ''' </summary>
-    Private Sub InsertLicznikStart(sender As Object, e As EventArgs) Handles TextBoxLicznikStart.TextChanged
+    Private Sub TextBoxLicznikStart_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLicznikStart.TextChanged
         If IsNumeric(TextBoxLicznikStart.Text) Then
             TextBoxLicznikStart.ForeColor = Color.Black
         Else
@@ -207,19 +203,19 @@ Partial Public Class frmSokRozliczeniaPaliwa
 
     End Sub
 
-    Private Sub InsertLicznikKoniec(sender As Object, e As EventArgs) Handles TextBoxLicznikKoniec.TextChanged
+    Private Sub TextBoxLicznikKoniec_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLicznikKoniec.TextChanged
 
     End Sub
 
-    Private Sub InsertLicznikRoznica(sender As Object, e As EventArgs) Handles TextBoxLicznikRoznica.TextChanged
+    Private Sub TextBoxLicznikRoznica_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLicznikRoznica.TextChanged
 
     End Sub
 
-    Private Sub InsertLicznikWylanych(sender As Object, e As EventArgs) Handles TextBoxLicznikWylanych.TextChanged
+    Private Sub TextBoxLicznikWylanych_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLicznikWylanych.TextChanged
 
     End Sub
 
-    Private Sub InsertLicznikDostawyOdZerowania(sender As Object, e As EventArgs) Handles TextBoxLicznikDostawyOdZerowania.TextChanged
+    Private Sub TextBoxLicznikDostawyOdZerowania_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLicznikDostawyOdZerowania.TextChanged
 
     End Sub
 
@@ -293,9 +289,8 @@ Partial Public Class frmSokRozliczeniaPaliwa
     End Sub
 
     Private Sub WydanieDgPozycjeComboboxchange(sender As Object, e As EventArgs)
-        Dim PetroItemKod = DirectCast(sender, ComboBox)
-        Dim selectedItem As PetroItem = CType(PetroItemKod.SelectedItem, PetroItem)
-        Dim value = selectedItem.Text
+        Dim comboBox = DirectCast(sender, ComboBox)
+        Dim selectedItem As PetroItem = CType(comboBox.SelectedItem, PetroItem)
         ' Red on the wlane cell is the flag przeliczRoznice reads: choosing a card item whose
         ' Value1 is above zero removes that row's quantity from the summed total.
         If selectedItem.Value1 > 0 Then
@@ -329,7 +324,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' With this handler attached, the grid does not show its default error dialog; the message is
     ''' read and dropped.
     ''' </summary>
-    Private Sub Test_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles WydanieDgPozycje.DataError
+    Private Sub WydanieDgPozycje_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles WydanieDgPozycje.DataError
         Dim er = e.Exception.Message
 
     End Sub
@@ -340,13 +335,13 @@ Partial Public Class frmSokRozliczeniaPaliwa
             rozId = CInt(dgKartyWydan.SelectedRows(0).Cells("atpatp_ID").Value)
 
         Else
-            Dim dr As DialogResult = MessageBox.Show("Nie zaznaczono zadnego wiersza")
+            MessageBox.Show("Nie zaznaczono zadnego wiersza")
             Exit Sub
         End If
 
         ' The list reloads whether or not the user confirmed the delete.
         If MessageBox.Show("Czy na pewno chcesz usunąć rozliczenie o id: " + rozId.ToString + "?", "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-            Dim ret = usun(rozId)
+            usun(rozId)
         End If
         dgKartyWydan.DataSource = _sqlBrarivik.querryDataTable("SELECT * FROM CDN_AtrybutyWskazniki")
         dgKartyWydan.Refresh()
@@ -372,8 +367,8 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End If
     End Sub
 
-    Private Sub TabControlKartyWydan_click(sender As Object, e As EventArgs) Handles PobierzDaneToolStripMenuItem.Click
-        FillCategoryCombobox()
+    Private Sub PobierzDaneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PobierzDaneToolStripMenuItem.Click
+        dataGridViewKartyWydania()
     End Sub
 
 
@@ -405,7 +400,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         End If
     End Sub
 
-    Private Sub WydanieDgPozycjeToogaleSelectedVisable(sender As Object, e As DataGridViewCellEventArgs) Handles WydanieDgPozycjePodglad.CellContentClick
+    Private Sub WydanieDgPozycjePodglad_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles WydanieDgPozycjePodglad.CellContentClick
 
     End Sub
     ''' <summary>
@@ -458,7 +453,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
             InDataGridPrzyjeciaPz.AlternatingRowsDefaultCellStyle.BackColor = Color.AntiqueWhite
         End If
     End Sub
-    Private Sub DataGridViewPr(sender As Object, e As DataGridViewCellEventArgs) Handles InDataGridPrzyjeciaPz.CellContentClick
+    Private Sub InDataGridPrzyjeciaPz_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles InDataGridPrzyjeciaPz.CellContentClick
 
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
         Dim filter As New DgvFilterPopup.DgvFilterManager(dgKartyWydanPozycje)
     End Sub
 
-    ' Nothing in the form says what these do beyond their names, so they do nothing.
+    ' These do nothing yet.
     Private Sub SetCurrentNavigatorKarta(id As Integer)
     End Sub
 

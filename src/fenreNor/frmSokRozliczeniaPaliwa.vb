@@ -112,7 +112,7 @@ Partial Public Class frmSokRozliczeniaPaliwa
     ''' with Add throws ArgumentException.
     ''' </summary>
     Dim _mssqlConSLAVE_server As Dictionary(Of String, String)
-    Friend WithEvents _dgvv1 As DgvFilterManager
+    Friend WithEvents _dgvvZamowienia As DgvFilterManager
     Dim _sql As xenix.sql.addon
     ''' <summary>
     ''' A Boolean field starts as False until code sets it.

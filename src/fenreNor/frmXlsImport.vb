@@ -222,7 +222,7 @@ Public Class frmXlsImport
             Case 0
                 LoadExcelFile(Me.TextBoxFileName.Text)
             Case 1
-                Dim rr As Boolean = LoadCsvFile(Me.TextBoxFileName.Text)
+                LoadCsvFile(Me.TextBoxFileName.Text)
             Case Else
         End Select
 
@@ -244,7 +244,7 @@ Public Class frmXlsImport
 
         dgv.DataSource() = ImportedDT
         CBoxTemlates.Text() = cKey
-        Dim rz As Object = LoadComboBoxFromTable()
+        LoadComboBoxFromTable()
 
 
         ' Filtry
@@ -292,7 +292,6 @@ Public Class frmXlsImport
             If (cbox.GetType() Is GetType(ctrlXlsImportComboBox)) Then
                 Dim cbox2 As ctrlXlsImportComboBox = CType(cbox, ctrlXlsImportComboBox)
                 '(Type:Nazwa Pola:Nazwa Pola Danych)
-                Dim cColumn As String = cbox2.DataRegistry() + ":" + cbox2.DataRegistrySub() + ":" + cbox2.DataMappingName() + "^" + cbox2.DataSelectedColumnText()
                 ' Each saved entry has the form "<control name>^<selected column text>", for
                 ' example "FIN: <name>^2_Cena". Entries are later joined with ';'. Control names
                 ' carry the "RVS: ", "FIN: ", "AUX/" or "Other: " prefix, so renaming those
@@ -335,7 +334,7 @@ Usuwanie:
             End If
         Next
 
-        Dim rx As Object = TableFactory.cChangeMappingTable(dtMapping)
+        TableFactory.cChangeMappingTable(dtMapping)
 
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -394,7 +393,7 @@ Usuwanie:
         ' The Exception returned through Err is shown here. The caller sees only False.
         Dim loadError As Exception = Nothing
         If (Not DataTableFromExcel(FileName, ImportedDT, , , loadError)) Then
-            Dim rrr As DialogResult = MessageBox.Show(loadError?.Message)
+            MessageBox.Show(loadError?.Message)
             Return False
         End If
 
@@ -442,7 +441,7 @@ Usuwanie:
                 Else
                     drNew = ImportedDT.NewRow()
 
-                    sRowTemp = sRow.Replace(Convert.ToString(ChrW(13)), "")
+                    sRowTemp = sRow.Replace(vbCr, "")
                     sColumns = (sRowTemp).Split(";"c)
                     For iCount = 0 To sColumns.Length - 1
                         ' Cells beyond the header's column count are dropped. A row with fewer
@@ -456,7 +455,7 @@ Usuwanie:
                 End If
             Next
         Catch ex As Exception
-            Dim rr As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return False
         End Try
 
@@ -477,9 +476,9 @@ Usuwanie:
             If (cbox.GetType() Is GetType(ctrlXlsImportComboBox)) Then
                 Dim cbox2 As ctrlXlsImportComboBox = CType(cbox, ctrlXlsImportComboBox)
                 ' Pusta
-                Dim ri1 As Integer = cbox2.ColumnComboBox.Items.Add(TableFactory.NieokreslonyText)
+                cbox2.ColumnComboBox.Items.Add(TableFactory.NieokreslonyText)
                 cbox2.ColumnComboBox.Items.Add(My.Resources.Form.List.ComboBoxItemDoNotImport)
-                Dim ri9 As Integer = cbox2.ColumnComboBox.Items.Add(My.Resources.Form.List.ComboBoxItemFormula)
+                cbox2.ColumnComboBox.Items.Add(My.Resources.Form.List.ComboBoxItemFormula)
             End If
         Next
 
@@ -498,7 +497,7 @@ Usuwanie:
                 ' Substring(0, 5) requires the control name to be at least five characters long.
                 Dim TagName As String = cbox2.Name().Substring(0, 5)
                 If (TagName = "Combo") Then
-                    Dim ri As Integer = cbox2.Items.Add(TableFactory.NieokreslonyText)
+                    cbox2.Items.Add(TableFactory.NieokreslonyText)
                 End If
             End If
         Next
@@ -509,7 +508,7 @@ Usuwanie:
                     Dim cbox2 As Windows.Forms.ComboBox = CType(cbox, ComboBox)
                     Dim TagName As String = cbox2.Name().Substring(0, 5)
                     If (TagName = "Combo") Then
-                        Dim ri As Integer = cbox2.Items.Add(col.ColumnName)
+                        cbox2.Items.Add(col.ColumnName)
                     End If
                 End If
             Next
@@ -532,7 +531,7 @@ Usuwanie:
         ' Rodzaj vat dla wiersza
         Me.ComboBoxRvType().Items().Clear()
         For Each col As DataColumn In ImportedDT.Columns()
-            Dim ricol1 As Integer = Me.ComboBoxRvType.Items.Add(col.ColumnName())
+            Me.ComboBoxRvType.Items.Add(col.ColumnName())
         Next
 
     End Function
@@ -583,7 +582,7 @@ Usuwanie:
             SheetList = Excelconn.GetSchema("Tables", TypesArray)
             If (SheetList.Rows.Count() <= 0) Then
                 If (SheetName.Length() <= 0) Then
-                    Dim rr As DialogResult = MessageBox.Show(My.Resources.Form.Notify.ExcelSheetNotFind)
+                    MessageBox.Show(My.Resources.Form.Notify.ExcelSheetNotFind)
                     Return False
                 End If
             End If
@@ -591,19 +590,19 @@ Usuwanie:
             Dim ExcelCMD As New OleDbCommand With {
                 .Connection = Excelconn
             }
-            Using ExcelAdapter As OleDbCommand = ExcelCMD
+            Using ExcelCommand As OleDbCommand = ExcelCMD
                 If (SheetName.Length() > 0) Then
-                    ExcelAdapter.CommandText = "Select * from [" + SheetName + "]"
+                    ExcelCommand.CommandText = "Select * from [" + SheetName + "]"
                 Else
                     ' Without an explicit sheet name, the first row of the provider's table schema
                     ' is read. When the schema lists no sheets but a name was given, the query
                     ' runs anyway.
-                    ExcelAdapter.CommandText = "Select * from [" + SheetList(0)("TABLE_NAME").ToString() + "]"
+                    ExcelCommand.CommandText = "Select * from [" + SheetList(0)("TABLE_NAME").ToString() + "]"
                 End If
 
                 Dim ExcelReader As IDataReader
                 Try
-                    ExcelReader = ExcelAdapter.ExecuteReader()
+                    ExcelReader = ExcelCommand.ExecuteReader()
                 Catch ex As Exception
                     Err = ex
                     Return False
@@ -667,7 +666,7 @@ Usuwanie:
                 Dim cbox2 As ComboBox = CType(cbox, ComboBox)
                 Dim TagName As String = cbox2.Name().Substring(0, 5)
                 If (TagName = "Combo") Then
-                    Dim ri As Integer = cbox2.Items.Add(ItemName)
+                    cbox2.Items.Add(ItemName)
                 End If
             End If
         Next
@@ -687,9 +686,8 @@ Usuwanie:
         Return False
     End Function
 
-    Public Function DatatableToXML(ByVal file_patch As String, ByVal DataTable_ As List(Of DataTable)) As Boolean
+    Public Function DatatableToXML(ByVal filePath As String, ByVal DataTable_ As List(Of DataTable)) As Boolean
         Try
-            Dim UseRelation As Boolean = False
             Dim DataSetX As New DataSet()
 
             DataSetX.DataSetName() = "DrameTo"
@@ -699,7 +697,7 @@ Usuwanie:
                 DataSetX.Tables.Add(DataTable_(i))
             Next
 
-            Dim sw As New StreamWriter(file_patch, False)
+            Dim sw As New StreamWriter(filePath, False)
             DataSetX.WriteXml(sw)
             sw.Close()
             sw.Dispose()
@@ -718,7 +716,7 @@ Usuwanie:
     End Sub
 
 #Region "Kolumny"
-    Private Sub DataGridView1_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgv.CellMouseClick
+    Private Sub dgv_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgv.CellMouseClick
         If (e.Button = System.Windows.Forms.MouseButtons.Right) Then
             Try
                 ' Header clicks (RowIndex -1) do not open the menu.
@@ -787,7 +785,7 @@ Usuwanie:
         If copyError IsNot Nothing Then MessageBox.Show(copyError.Message)
     End Sub
 
-    Private Sub ToolStripMenuItem1_DropDown(sender As Object, e As EventArgs) Handles ToolStripComboBoxFormulaDropDown.DropDown
+    Private Sub ToolStripComboBoxFormulaDropDown_DropDown(sender As Object, e As EventArgs) Handles ToolStripComboBoxFormulaDropDown.DropDown
         ToolStripComboBoxFormulaDropDown.Items.Clear()
 
         For Each col As DataColumn In ImportedDT.Columns()
@@ -795,7 +793,7 @@ Usuwanie:
         Next
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ZapiszToolStripMenuItem.Click
+    Private Sub ZapiszToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZapiszToolStripMenuItem.Click
         Try
             ' Setting Expression turns the column into a computed, read-only one whose values
             ' replace what was loaded. An invalid expression or an unknown column name is reported
@@ -850,7 +848,7 @@ Usuwanie:
             Dim dataRow As DataRow = Nothing
             Try
                 Dim rowView As DataRowView = CType(r.DataBoundItem, DataRowView)
-                dataRow = CType(rowView.Row, DataRow)
+                dataRow = rowView.Row
             Catch exception As Exception
                 System.Windows.Forms.MessageBox.Show(exception.ToString())
             End Try
