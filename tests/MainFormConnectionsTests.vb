@@ -53,7 +53,7 @@ Public Class MainFormConnectionsTests
     End Sub
 
     ''' <summary>
-    ''' Waits for TableFactory.LoadContacts / CommitDataTable (placeholders returning Nothing until that work lands).
+    ''' The editor saves its pairs with TableFactory.SaveContacts; LoadContacts reads them back.
     ''' </summary>
     <Fact>
     Public Sub ContactPairAddedInTheEditorIsSavedAndTheEditorClosesWithOk()

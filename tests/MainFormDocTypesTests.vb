@@ -11,7 +11,7 @@ Public Class MainFormDocTypesTests
     ''' <summary>
     ''' Opens the document-types tab and loads it, with one saved type (Lp, name) beside the bundled list. The type is
     ''' saved after the tab is entered: entering a tab first runs the main tab's Enter, which stops at the hidden
-    ''' column names of saved types (GetNamesByKind).
+    ''' column names of saved types (GetRegisterNumbersByKind).
     ''' </summary>
     Private Shared Sub LoadWithSavedType(form As fenreNor.MainForm, lp As Integer, name As String)
         IO.File.Delete(App.TableFactory.DocTypesFilePath)

@@ -85,12 +85,12 @@ Public Class TableFactoryTests
         App.TableFactory.SaveDtMagazyn(stations)
         Dim pairs As DataTable = App.TableFactory.LoadContacts(True)
         pairs.Rows.Add("GUID-1", "ST01", 9101, "501", "Paired", "PAIRED", "1234563218", True)
-        App.TableFactory.CommitDataTable(pairs)
+        App.TableFactory.SaveContacts(pairs)
 
         Dim optima As String = My.Settings.ConnectionStringOptima
         My.Settings.ConnectionStringOptima = StandIn
         ' Opened as MainForm's ButtonContactsEditor opens it; entering MainForm's tabs stops at the hidden document-type
-        ' columns that GetNamesByKind reads.
+        ' columns that GetRegisterNumbersByKind reads.
         Dim view As New fenreNor.frmContactsView
         Try
             view.Show()
@@ -114,7 +114,7 @@ Public Class TableFactoryTests
     Public Sub MappingRowsAddedAsTheImportWindowAddsThemAreSavedAndReadBack()
         Dim mapping As DataTable = App.TableFactory.GetMappingTable(True)
         mapping.Rows.Add("ABC123", "VAT_RATE", "2_Stawka", "RVS", "", "RVS: VAT_RATE", "RVS::VAT_RATE^2_Stawka")
-        App.TableFactory.cChangeMappingTable(mapping)
+        App.TableFactory.SaveMappingTable(mapping)
 
         Dim saved As DataRow = App.TableFactory.GetMappingTable(False).Rows.Cast(Of DataRow)().Single()
         Assert.Equal("2_Stawka", saved("mapping_column"))

@@ -6,17 +6,17 @@ Partial Module TableFactory
     ''' copy. Columns must exist before any row is added, because Rows.Add matches each value to a
     ''' column by its position in the array.
     ''' </summary>
-    Public Function Build() As DataTable
+    Public Function CreateRvzMainTable() As DataTable
         Dim dt As New DataTable(StringResources.GetString(23554))
 
         ' The order of these six Add calls fixes each value's slot in every row array below.
         ' Inserting, removing or moving a column shifts the values of every row into the wrong
         ' column. No primary key is set, so duplicate first-column values are accepted and
         ' Rows.Find cannot be used on this table.
-        Dim automatique As DataColumn = dt.Columns.Add(StringResources.GetString(8592), GetType(String))
+        dt.Columns.Add(StringResources.GetString(8592), GetType(String))
         dt.Columns.Add(StringResources.GetString(19433), GetType(String))
         dt.Columns.Add(StringResources.GetString(19448), GetType(String))
-        Dim libelle As DataColumn = dt.Columns.Add(StringResources.GetString(14535), GetType(String))
+        dt.Columns.Add(StringResources.GetString(14535), GetType(String))
         dt.Columns.Add(StringResources.GetString(14567), GetType(String))
         ' This is the only column that is not a String. A value placed in the sixth slot must
         ' convert to Boolean, or Rows.Add throws.
@@ -31,69 +31,69 @@ Partial Module TableFactory
         ' neither True nor False. Readers must test for DBNull before casting it to Boolean, or
         ' the cast fails.
         dt.Rows.Add(New Object() {StringResources.GetString(19701), StringResources.GetString(19712), StringResources.GetString(19723), StringResources.GetString(19746)})
-        Dim f11 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(19759), StringResources.GetString(19712), StringResources.GetString(23571), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(19759), StringResources.GetString(19712), StringResources.GetString(23571), StringResources.GetString(19746)})
         ' An empty string in the third slot is stored as "", not as DBNull. On these rows, a check
         ' for an empty format and a check for a missing value give different results. This differs
         ' from the fifth column, which is DBNull on every row except the first.
         dt.Rows.Add(New Object() {StringResources.GetString(19801), StringResources.GetString(19816), "", StringResources.GetString(19746)})
 
-        Dim f13 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(19924), StringResources.GetString(20066), StringResources.GetString(19957), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(19924), StringResources.GetString(20066), StringResources.GetString(19957), StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(23600), StringResources.GetString(20066), StringResources.GetString(19957), StringResources.GetString(19746)})
 
-        Dim f16 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(23623), StringResources.GetString(10730), StringResources.GetString(19957), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(23623), StringResources.GetString(10730), StringResources.GetString(19957), StringResources.GetString(19746)})
 
-        Dim f18 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(20130), StringResources.GetString(20143), StringResources.GetString(19957), StringResources.GetString(19746)})
-        Dim f19 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(20231), StringResources.GetString(20242), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(20130), StringResources.GetString(20143), StringResources.GetString(19957), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(20231), StringResources.GetString(20242), "", StringResources.GetString(19746)})
 
         dt.Rows.Add(New Object() {StringResources.GetString(20284), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
-        Dim f21 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(20353), StringResources.GetString(20299), StringResources.GetString(20380), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(20353), StringResources.GetString(20299), StringResources.GetString(20380), StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(20403), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
-        Dim f24 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(20536), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(20536), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
 
         dt.Rows.Add(New Object() {StringResources.GetString(20650), StringResources.GetString(23646), StringResources.GetString(20424), StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(20764), StringResources.GetString(19712), StringResources.GetString(20779), StringResources.GetString(19746)})
-        Dim f27 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(20786), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
-        Dim f28 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(23659), StringResources.GetString(19712), StringResources.GetString(23690), StringResources.GetString(19746)})
-        Dim f29 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(20885), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(20786), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(23659), StringResources.GetString(19712), StringResources.GetString(23690), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(20885), StringResources.GetString(19712), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(20975), StringResources.GetString(19712), StringResources.GetString(21000), StringResources.GetString(19746)})
-        Dim f31 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21021), StringResources.GetString(6976), StringResources.GetString(23697), StringResources.GetString(19746)})
-        Dim f32 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21107), StringResources.GetString(19712), "", StringResources.GetString(19746)})
-        Dim f33 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21128), StringResources.GetString(6893), "", StringResources.GetString(19746)})
-        Dim f34 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21190), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21021), StringResources.GetString(6976), StringResources.GetString(23697), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21107), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21128), StringResources.GetString(6893), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21190), StringResources.GetString(19712), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(21258), StringResources.GetString(19712), "", StringResources.GetString(19746)})
-        Dim f36 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21271), StringResources.GetString(19712), "", StringResources.GetString(19746)})
-        Dim f37 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(6976), StringResources.GetString(6976), StringResources.GetString(23697), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21271), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(6976), StringResources.GetString(6976), StringResources.GetString(23697), StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(21362), StringResources.GetString(19712), StringResources.GetString(23712), StringResources.GetString(19746)})
-        Dim f39 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21371), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21371), StringResources.GetString(19712), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(21394), StringResources.GetString(19712), "", StringResources.GetString(19746)})
-        Dim f41 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21407), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21407), StringResources.GetString(19712), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(21418), StringResources.GetString(21429), "", StringResources.GetString(19746)})
-        Dim f43 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21440), StringResources.GetString(21455), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21440), StringResources.GetString(21455), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(21468), StringResources.GetString(21487), "", StringResources.GetString(19746)})
-        Dim f45 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21504), StringResources.GetString(21517), "", StringResources.GetString(19746)})
-        Dim f46 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21530), StringResources.GetString(17763), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21504), StringResources.GetString(21517), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21530), StringResources.GetString(17763), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(21555), StringResources.GetString(19712), "", StringResources.GetString(19746)})
-        Dim f48 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21574), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21574), StringResources.GetString(19712), "", StringResources.GetString(19746)})
 
         dt.Rows.Add(New Object() {StringResources.GetString(21585), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
 
-        Dim f51 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21886), StringResources.GetString(21895), "", StringResources.GetString(19746)})
-        Dim f52 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(21937), StringResources.GetString(21968), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21886), StringResources.GetString(21895), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(21937), StringResources.GetString(21968), "", StringResources.GetString(19746)})
 
         dt.Rows.Add(New Object() {StringResources.GetString(22064), StringResources.GetString(19712), "", StringResources.GetString(19746)})
-        Dim f55 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22237), StringResources.GetString(19712), "", StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22237), StringResources.GetString(19712), "", StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(22250), StringResources.GetString(19712), StringResources.GetString(22273), StringResources.GetString(19746)})
-        Dim f57 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22280), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22280), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(22321), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
-        Dim f59 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22368), StringResources.GetString(10730), StringResources.GetString(22389), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22368), StringResources.GetString(10730), StringResources.GetString(22389), StringResources.GetString(19746)})
 
         dt.Rows.Add(New Object() {StringResources.GetString(22447), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
-        Dim f61 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22486), StringResources.GetString(19712), StringResources.GetString(22273), StringResources.GetString(19746)})
-        Dim f62 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22513), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
-        Dim f63 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22558), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
-        Dim f64 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22609), StringResources.GetString(10730), StringResources.GetString(22389), StringResources.GetString(19746)})
-        Dim f65 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22634), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
-        Dim f66 As DataRow = dt.Rows.Add(New Object() {StringResources.GetString(22671), StringResources.GetString(19712), StringResources.GetString(18332), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22486), StringResources.GetString(19712), StringResources.GetString(22273), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22513), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22558), StringResources.GetString(19712), StringResources.GetString(18397), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22609), StringResources.GetString(10730), StringResources.GetString(22389), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22634), StringResources.GetString(19712), StringResources.GetString(20424), StringResources.GetString(19746)})
+        dt.Rows.Add(New Object() {StringResources.GetString(22671), StringResources.GetString(19712), StringResources.GetString(18332), StringResources.GetString(19746)})
 
         dt.Rows.Add(New Object() {StringResources.GetString(22704), StringResources.GetString(19712), StringResources.GetString(22761), StringResources.GetString(19746)})
         dt.Rows.Add(New Object() {StringResources.GetString(22788), StringResources.GetString(19712), "", StringResources.GetString(19746)})

@@ -7,51 +7,51 @@ Partial Module TableFactory
 
         Dim dt As New DataTable
         dt.Columns.Add("COLUMNNAME", GetType(String))
-        Dim c2 As DataColumn = dt.Columns.Add("DESCRIPTION", GetType(String))
-        Dim c3 As DataColumn = dt.Columns.Add("DEFAULT", GetType(String))
+        dt.Columns.Add("DESCRIPTION", GetType(String))
+        dt.Columns.Add("DEFAULT", GetType(String))
         dt.Columns.Add("LABEL", GetType(String))
 
         ' Values are positional and follow the column order above.
-        Dim r1 As DataRow = dt.Rows.Add("VA_DATE_DOK", "DATA DOKUMENTU", "", "DATA")
-        Dim r2 As DataRow = dt.Rows.Add("VA_NR_DOK", "NUMER NA DOKUMENCIE", "", "NUMER")
+        dt.Rows.Add("VA_DATE_DOK", "DATA DOKUMENTU", "", "DATA")
+        dt.Rows.Add("VA_NR_DOK", "NUMER NA DOKUMENCIE", "", "NUMER")
         dt.Rows.Add("VA_STAN", "STAN KONTA", "", "STAN")
         dt.Rows.Add("VA_KARTA", "REJ-KARTA", "", "REJ-KARTA")
-        Dim r5 As DataRow = dt.Rows.Add("VA_URZAD", "KOD URZĘDU", "", "KOD URZĘDU")
+        dt.Rows.Add("VA_URZAD", "KOD URZĘDU", "", "KOD URZĘDU")
         dt.Rows.Add("CK_CECHA_LIST", "CECHA LISTY", "", "CECHA LISTY")
-        Dim r7 As DataRow = dt.Rows.Add("VA_SPOSOB_PLAT", "TYP WPŁATY", "", "TYP WPŁATY")
-        Dim r8 As DataRow = dt.Rows.Add("CK_TPLATN_NAZWA_1", "IMIĘ PŁATNIKA", "", "IMIĘ")
+        dt.Rows.Add("VA_SPOSOB_PLAT", "TYP WPŁATY", "", "TYP WPŁATY")
+        dt.Rows.Add("CK_TPLATN_NAZWA_1", "IMIĘ PŁATNIKA", "", "IMIĘ")
         dt.Rows.Add("CK_TPLATN_NAZWA_2", "NAZWISKO PŁATNIKA", "", "NAZWISKO")
-        Dim r10 As DataRow = dt.Rows.Add("D_PESEL", "PESEL PŁATNIKA", "", "PESEL")
+        dt.Rows.Add("D_PESEL", "PESEL PŁATNIKA", "", "PESEL")
         dt.Rows.Add("VA_TYP_ID", "TYP ID PŁATNIKA", "", "TYP ID")
-        Dim r12 As DataRow = dt.Rows.Add("VA_NR_ID_PLATNIKA", "N-R ID PŁATNIKA", "", "ID")
+        dt.Rows.Add("VA_NR_ID_PLATNIKA", "N-R ID PŁATNIKA", "", "ID")
         dt.Rows.Add("VA_REGON_PLATNIKA", "REGON PŁATNIKA", "", "REGON")
         dt.Rows.Add("CK_TPLATN_ULICA", "ULICA PŁATNIKA", "", "ULICA")
         dt.Rows.Add("CK_TPLATN_NUMER", "NUMER DOMU PŁATNIKA", "", "NR. DOMU")
-        Dim r16 As DataRow = dt.Rows.Add("CK_TPLATN_NR_LOK", "NUMER LOKALU PŁATNIKA", "", "NR. LOK")
+        dt.Rows.Add("CK_TPLATN_NR_LOK", "NUMER LOKALU PŁATNIKA", "", "NR. LOK")
         dt.Rows.Add("CK_TPLATN_KOD", "KOD POCZTOWY PŁATNIKA", "", "KOD POCZTOWY")
         dt.Rows.Add("CK_TPLATN_MIEJSC", "MIEJSCOWOŚC PŁATNIKA", "", "MIASTO")
         dt.Rows.Add("CK_TPLATN_PANSTWO", "PAŃSTWO PŁATNIKA", "", "PAŃSTWO")
-        Dim r20 As DataRow = dt.Rows.Add("CK_TRYB_PLATN", "TRYB PŁATNOŚCI", "", "TRYB PŁATNOŚCI")
-        Dim r21 As DataRow = dt.Rows.Add("CK_NR_RACH", "NUMER RACHUNKU PŁATNIKA BANKOWEGO", "", "NR BANK.")
+        dt.Rows.Add("CK_TRYB_PLATN", "TRYB PŁATNOŚCI", "", "TRYB PŁATNOŚCI")
+        dt.Rows.Add("CK_NR_RACH", "NUMER RACHUNKU PŁATNIKA BANKOWEGO", "", "NR BANK.")
 
         Return dt
 
     End Function
 
-    Function CreateNamedTable() As DataTable
+    Function CreateViewFieldBindingTable() As DataTable
 
         Dim dt As New DataTable("VIEW_FIELD_BINDING")
-        Dim c1 As DataColumn = dt.Columns.Add("COLUMNNAME", GetType(String))
-        Dim c2 As DataColumn = dt.Columns.Add("DESCRIPTION", GetType(String))
+        dt.Columns.Add("COLUMNNAME", GetType(String))
+        dt.Columns.Add("DESCRIPTION", GetType(String))
         dt.Columns.Add("DEFAULT", GetType(String))
         dt.Columns.Add("LABEL", GetType(String))
-        Dim c4 As DataColumn = dt.Columns.Add("VALUE_BINDINGPATH", GetType(String))
+        dt.Columns.Add("VALUE_BINDINGPATH", GetType(String))
         dt.Columns.Add("VALUE_BINDABLE", GetType(Boolean))
 
-        Dim r1 As DataRow = dt.Rows.Add("VA_DATE_DOK", "DATA DOKUMENTU", "", "", "FORMATTEDDATE", False)
+        dt.Rows.Add("VA_DATE_DOK", "DATA DOKUMENTU", "", "", "FORMATTEDDATE", False)
         dt.Rows.Add("VA_NR_DOK", "NUMER DOKUMENTU", "", "", "VA_NR_DOK", False)
         ' CK_TPLATN_NAZWA_1 appears twice; a lookup by COLUMNNAME finds only this first row.
-        Dim r3 As DataRow = dt.Rows.Add("CK_TPLATN_NAZWA_1", "DOBRA NAZWA PŁATNIKA", "", "", "APPROVEDNAME", False)
+        dt.Rows.Add("CK_TPLATN_NAZWA_1", "DOBRA NAZWA PŁATNIKA", "", "", "APPROVEDNAME", False)
         dt.Rows.Add("CK_TPLATN_NAZWA_1", "NAZWA PŁATNIKA /NIE TYKAĆ/", "", "", "CK_TPLATN_NAZWA_1", False)
 
         Return dt
@@ -62,37 +62,37 @@ Partial Module TableFactory
 
         Dim dt As New DataTable
         dt.Columns.Add("COLUMNNAME", GetType(String))
-        Dim c2 As DataColumn = dt.Columns.Add("DESCRIPTION", GetType(String))
-        Dim c3 As DataColumn = dt.Columns.Add("DEFAULT", GetType(String))
-        Dim c4 As DataColumn = dt.Columns.Add("LABEL", GetType(String))
+        dt.Columns.Add("DESCRIPTION", GetType(String))
+        dt.Columns.Add("DEFAULT", GetType(String))
+        dt.Columns.Add("LABEL", GetType(String))
 
-        Dim r1 As DataRow = dt.Rows.Add("LABEL01", "LABEL DO WPROWADZENIA ODBIORCY NA FAKTURZE", "", "ODBIORCA FAKTURY")
-        Dim r2 As DataRow = dt.Rows.Add("LABEL02", "1 LINIA NAZWA ODBIORCY", "", "")
-        Dim r3 As DataRow = dt.Rows.Add("LABEL03", "2 LINIA NUMERU", "", "")
-        Dim r4 As DataRow = dt.Rows.Add("COMBO", "TEST FIELD COMBO", "IMIĘ PŁATNIKA", "IMIĘ")
-        Dim r5 As DataRow = dt.Rows.Add("LABEL04", "PRZYCISK DO ODSWIEŻENIA SPRWDZONEGO ODBIORCY NA PODSTAWIE PODANEGO POD-NR", "", "")
+        dt.Rows.Add("LABEL01", "LABEL DO WPROWADZENIA ODBIORCY NA FAKTURZE", "", "ODBIORCA FAKTURY")
+        dt.Rows.Add("LABEL02", "1 LINIA NAZWA ODBIORCY", "", "")
+        dt.Rows.Add("LABEL03", "2 LINIA NUMERU", "", "")
+        dt.Rows.Add("COMBO", "TEST FIELD COMBO", "IMIĘ PŁATNIKA", "IMIĘ")
+        dt.Rows.Add("LABEL04", "PRZYCISK DO ODSWIEŻENIA SPRWDZONEGO ODBIORCY NA PODSTAWIE PODANEGO POD-NR", "", "")
         ' LABEL here carries a command name and a script path separated by a comma.
         dt.Rows.Add("CMD01", "ZAMIEŃ PODANY NUMER NA GARDERO", "", "CMD_CHANGE_NR_SYG,*Skrypty\ZAMIANA_NR_NA_SYG.py")
         dt.Rows.Add("LABEL05", "OD PLATNIKA", "", "")
-        Dim r8 As DataRow = dt.Rows.Add("WORLD", "ZARŁĄCZ PLIK ODBIORCARUIL (.CSV .EXCEL)", "REQ.CSV", "")
+        dt.Rows.Add("WORLD", "ZARŁĄCZ PLIK ODBIORCARUIL (.CSV .EXCEL)", "REQ.CSV", "")
         ' For this row LABEL holds the query for the grid.
-        Dim r9 As DataRow = dt.Rows.Add("LGRID", "DANE PLATNIKA", "", "SELECT * FROM NC_BACKUP_IDX WHERE NC_TYP = 'PLATNIKI_RUIL'")
+        dt.Rows.Add("LGRID", "DANE PLATNIKA", "", "SELECT * FROM NC_BACKUP_IDX WHERE NC_TYP = 'PLATNIKI_RUIL'")
 
         Return dt
 
     End Function
 
-    Function CreateFlaggedTable2() As DataTable
+    Function CreateBankImportRuilTable() As DataTable
 
         Dim dt As New DataTable("BANK_IMPORT_RUIL")
-        Dim c1 As DataColumn = dt.Columns.Add("COLUMNNAME", GetType(String))
+        dt.Columns.Add("COLUMNNAME", GetType(String))
         dt.Columns.Add("DESCRIPTION", GetType(String))
-        Dim c3 As DataColumn = dt.Columns.Add("DEFAULT", GetType(String))
+        dt.Columns.Add("DEFAULT", GetType(String))
         dt.Columns.Add("LABEL", GetType(String))
         dt.Columns.Add("VALUE", GetType(String))
         dt.Columns.Add("VALUE_BINDABLE", GetType(Boolean))
 
-        Dim r1 As DataRow = dt.Rows.Add("VA_COMBO_REJESTR", "REJESTR WPŁATY", "", "", "0", True)
+        dt.Rows.Add("VA_COMBO_REJESTR", "REJESTR WPŁATY", "", "", "0", True)
 
         Return dt
 
@@ -123,7 +123,7 @@ Partial Module TableFactory
     ''' Level0 is agent, Level1 RUIL, Level2 senior, Level3 POI; Level4 and any other value give an
     ''' empty list.
     ''' </summary>
-    Function GetNamesByKind(a As Level) As List(Of String)
+    Function GetRegisterNumbersByKind(a As Level) As List(Of String)
 
         Dim r62 As New List(Of String)
         Dim r64 As New List(Of String)

@@ -81,7 +81,7 @@ Partial Module TableFactory
         Return LoadContacts(DeleteXMl)
     End Function
 
-    Sub CommitDataTable(ByVal data As DataTable)
+    Sub SaveContacts(ByVal data As DataTable)
         _xmlTableStore.DataTableToXmlFile(ContactPairsFilePath, data, "")
     End Sub
 
@@ -110,7 +110,7 @@ Partial Module TableFactory
         Return LoadTableFile(MappingFilePath, DeleteXMl, retTable)
     End Function
 
-    Function cChangeMappingTable(ByVal data As DataTable) As Object
+    Function SaveMappingTable(ByVal data As DataTable) As Object
         Return _xmlTableStore.DataTableToXmlFile(MappingFilePath, data, "")
     End Function
 
@@ -136,15 +136,15 @@ Partial Module TableFactory
         Return t
     End Function
 
-    Function CreateMapSet5Table() As DataTable
+    Function CreateRvzPosTable() As DataTable
         Return CreateEmptyMapTable("RVZ POS")
     End Function
 
-    Function CreateMapSet6Table() As DataTable
+    Function CreateEdpMainTable() As DataTable
         Return CreateEmptyMapTable("EDP MAIN")
     End Function
 
-    Function CreateMapSet7Table() As DataTable
+    Function CreateEdpPosTable() As DataTable
         Return CreateEmptyMapTable("EDP POS")
     End Function
 

@@ -85,8 +85,6 @@ Partial Public Class BaseServer
                 ' Let the server know about the new connection
                 RaiseEvent StatusUpdate("客人通過: ")
 
-                Dim bDone As Boolean = False
-
             End While
 
         Catch ex As Exception
@@ -141,7 +139,7 @@ Public Class UserConnection
         Me.client = client
 
         ' Start reading from the network
-        Dim result As IAsyncResult = Me.client.GetStream.BeginRead(readBuffer, 0, UserConnection.BufferSize, AddressOf ReadCallBack, Nothing)
+        Me.client.GetStream.BeginRead(readBuffer, 0, UserConnection.BufferSize, AddressOf ReadCallBack, Nothing)
     End Sub
 
     ' Event raised when there is incoming data from the user
@@ -170,20 +168,20 @@ Public Class UserConnection
     Public Sub SendFile(ByVal sFilename As String)
 
         Dim stream As NetworkStream = client.GetStream()
-        Dim bWellfile() As Byte
-        ReDim bWellfile(client.SendBufferSize)
+        Dim buffer() As Byte
+        ReDim buffer(client.SendBufferSize)
 
         Dim oFile As New FileInfo(sFilename)
         Dim oStream As New FileStream(sFilename, FileMode.Open, FileAccess.Read)
         Dim oReader As New BinaryReader(oStream)
 
-        Dim _maxRead As Integer
-        Dim _totalSent As Integer = 0
+        Dim bytesRead As Integer
+        Dim totalSent As Integer = 0
         Try
-            Do Until _totalSent >= oFile.Length
-                _maxRead = oStream.Read(bWellfile, 0, bWellfile.Length)
-                stream.Write(bWellfile, 0, _maxRead)
-                _totalSent += _maxRead
+            Do Until totalSent >= oFile.Length
+                bytesRead = oStream.Read(buffer, 0, buffer.Length)
+                stream.Write(buffer, 0, bytesRead)
+                totalSent += bytesRead
                 stream.Flush()
             Loop
 
@@ -219,7 +217,7 @@ Public Class UserConnection
             SyncLock client.GetStream
                 ' The next read starts only after the DataReceived handlers return, so handlers
                 ' for one connection never overlap.
-                Dim result As IAsyncResult = client.GetStream.BeginRead(readBuffer, 0, UserConnection.BufferSize, AddressOf ReadCallBack, Nothing)
+                client.GetStream.BeginRead(readBuffer, 0, UserConnection.BufferSize, AddressOf ReadCallBack, Nothing)
             End SyncLock
         Catch ex As ObjectDisposedException
             ' Closed on this side: CloseClientConenction has already raised ClientClose.

@@ -4,7 +4,7 @@ Namespace fenreNor
 Partial Public Class MainForm
 
     ''' <summary>
-    ''' The text GetNamesByKind puts for an empty register number; it is stripped from the joined list.
+    ''' The text GetRegisterNumbersByKind puts for an empty register number; it is stripped from the joined list.
     ''' </summary>
     Private ReadOnly pust As String = "''"
 

@@ -99,7 +99,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnLoadCurrentDataClick(sender As Object, e As EventArgs) Handles SzablonDlaRejestruVATSprzedażyToolStripMenuItem.Click
-        _queryResultTable = TableFactory.BuildTable()
+        _queryResultTable = TableFactory.CreateRvsMainTable()
         DataGrid.DataSource = _queryResultTable
         RefreshColumnList()
     End Sub

@@ -316,10 +316,10 @@ Namespace fenreNor
 
             ' The checkbox texts are rebuilt every time the tab is entered, so they list the
             ' current names of each kind.
-            CheckVatSprzedaz.Text = "Pliki VAT OUT: " & String.Join(vbNewLine, TableFactory.GetNamesByKind(TableFactory.Level.Level1).ToArray).Replace(pust, String.Empty)
-            CheckVatZakup.Text = "Pliki VAT IN: " & String.Join(vbNewLine, TableFactory.GetNamesByKind(TableFactory.Level.Level0).ToArray).Replace(pust, String.Empty)
-            CheckInneRozchod.Text = "Pliki ROZCHÓD: " & String.Join(vbNewLine, TableFactory.GetNamesByKind(TableFactory.Level.Level2).ToArray).Replace(pust, String.Empty)
-            CheckInnePrzychod.Text = "Pliki PRZYCHÓD: " & String.Join(vbNewLine, TableFactory.GetNamesByKind(TableFactory.Level.Level3).ToArray).Replace(pust, String.Empty)
+            CheckVatSprzedaz.Text = "Pliki VAT OUT: " & String.Join(vbNewLine, TableFactory.GetRegisterNumbersByKind(TableFactory.Level.Level1).ToArray).Replace(pust, String.Empty)
+            CheckVatZakup.Text = "Pliki VAT IN: " & String.Join(vbNewLine, TableFactory.GetRegisterNumbersByKind(TableFactory.Level.Level0).ToArray).Replace(pust, String.Empty)
+            CheckInneRozchod.Text = "Pliki ROZCHÓD: " & String.Join(vbNewLine, TableFactory.GetRegisterNumbersByKind(TableFactory.Level.Level2).ToArray).Replace(pust, String.Empty)
+            CheckInnePrzychod.Text = "Pliki PRZYCHÓD: " & String.Join(vbNewLine, TableFactory.GetRegisterNumbersByKind(TableFactory.Level.Level3).ToArray).Replace(pust, String.Empty)
 
         End Sub
 

@@ -121,7 +121,7 @@ Partial Public Class MainForm
                                         ' Values are added by position, so they must follow the
                                         ' column order of the table from LoadContacts.
                                         _contactCache.Rows.Add(DaneKontaktowe.OptUUID, StationKod, selectedContact, PCMID, Nazwa, DaneKontaktowe.OptAkronim, NIP, True)
-                                        TableFactory.CommitDataTable(_contactCache)
+                                        TableFactory.SaveContacts(_contactCache)
                                     End If
                                 End If
                             Next

@@ -41,9 +41,9 @@ Partial Public Class MainForm
 
         _contactNames = New List(Of String)
 
-        Dim DtFaktZakup_Pozycje As DataTable = TableFactory.BuildTable()
-        Dim DtSprzecznosciZakup As DataTable = TableFactory.BuildListingTable()
-        Dim DtFlotWKrajUE As DataTable = TableFactory.CreateFlaggedTable()
+        Dim DtFaktZakup_Pozycje As DataTable = TableFactory.CreateRvsMainTable()
+        Dim DtSprzecznosciZakup As DataTable = TableFactory.CreateRvsPosTable()
+        Dim DtFlotWKrajUE As DataTable = TableFactory.CreateRvsPayTable()
         Dim param As New System.Text.StringBuilder()
         Dim sql_param As String = String.Empty
         ' The sheet key is built from every column name in column order, upper-cased and then

@@ -206,39 +206,39 @@ Partial Public Class MainForm
 #Region "Mapy - podgląd tabel"
 
     Private Sub OnShowMapsSet1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem.Click
-        dgMaps.DataSource = App.TableFactory.BuildTable()
+        dgMaps.DataSource = App.TableFactory.CreateRvsMainTable()
     End Sub
 
     Private Sub OnShowMapsSet2(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem.Click
-        dgMaps.DataSource = App.TableFactory.BuildListingTable()
+        dgMaps.DataSource = App.TableFactory.CreateRvsPosTable()
     End Sub
 
     Private Sub OnShowMapsSet3(ByVal sender As Object, ByVal e As System.EventArgs) Handles PAYToolStripMenuItem.Click
-        dgMaps.DataSource = App.TableFactory.CreateFlaggedTable()
+        dgMaps.DataSource = App.TableFactory.CreateRvsPayTable()
     End Sub
 
     Private Sub OnShowMapsSet4(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem1.Click
-        dgMaps.DataSource = App.TableFactory.Build()
+        dgMaps.DataSource = App.TableFactory.CreateRvzMainTable()
     End Sub
 
     Private Sub OnShowMapsSet5(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem1.Click
-        dgMaps.DataSource = App.TableFactory.CreateMapSet5Table()
+        dgMaps.DataSource = App.TableFactory.CreateRvzPosTable()
     End Sub
 
     Private Sub OnShowMapsSet6(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem2.Click
-        dgMaps.DataSource = App.TableFactory.CreateMapSet6Table()
+        dgMaps.DataSource = App.TableFactory.CreateEdpMainTable()
     End Sub
 
     Private Sub OnShowMapsSet7(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem2.Click
-        dgMaps.DataSource = App.TableFactory.CreateMapSet7Table()
+        dgMaps.DataSource = App.TableFactory.CreateEdpPosTable()
     End Sub
 
     Private Sub OnShowMapsSet8(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem3.Click
-        dgMaps.DataSource = App.TableFactory.CreateMainTable()
+        dgMaps.DataSource = App.TableFactory.CreateEdkMainTable()
     End Sub
 
     Private Sub OnShowMapsSet9(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem3.Click
-        dgMaps.DataSource = App.TableFactory.CreateSecondaryTable()
+        dgMaps.DataSource = App.TableFactory.CreateEdkPosTable()
     End Sub
 
     Private Sub OnMapsGridChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgMaps.DataSourceChanged

@@ -40,7 +40,7 @@ Public Class TelnetServer
 
         ' A chunk that is only CR or LF is not echoed; backspace is.
         If EchoMessage = True Then
-            If (Data <> Chr(13) And Data <> Chr(10)) Then
+            If (Data <> ControlChars.Cr And Data <> ControlChars.Lf) Then
                 sender.SendData(Data)
             End If
         End If
@@ -52,17 +52,17 @@ Public Class TelnetServer
 
         ' A chunk that is exactly CR, LF or backspace is a control key; any other chunk, such as a
         ' whole line "dir" & CR & LF from a line-mode client, is added to the buffer.
-        If (Data <> Chr(13) And Data <> Chr(10) And Data <> Chr(8)) Then
+        If (Data <> ControlChars.Cr And Data <> ControlChars.Lf And Data <> ControlChars.Back) Then
             sender.sExtraData = sender.sExtraData & Data
         End If
 
         ' A chunk holding CR or LF ends the command. Whitespace-only buffers raise nothing, so CR
         ' then LF gives one command: "d","i","r",CR,LF raises "dir" once. Backspace removes the
         ' last character typed.
-        If (Data.Contains(Chr(10)) Or Data.Contains(Chr(13))) Then
-            sender.sExtraData = Replace(sender.sExtraData, Chr(13), "")
-            sender.sExtraData = Replace(sender.sExtraData, Chr(10), "")
-            sender.sExtraData = Replace(sender.sExtraData, Chr(8), "")
+        If (Data.Contains(ControlChars.Lf) Or Data.Contains(ControlChars.Cr)) Then
+            sender.sExtraData = Replace(sender.sExtraData, ControlChars.Cr, "")
+            sender.sExtraData = Replace(sender.sExtraData, ControlChars.Lf, "")
+            sender.sExtraData = Replace(sender.sExtraData, ControlChars.Back, "")
 
             sender.sExtraData = Trim(sender.sExtraData)
 
@@ -70,7 +70,7 @@ Public Class TelnetServer
                 RaiseEvent CommandReceived(sender, sender.sExtraData)
                 sender.sExtraData = ""
             End If
-        ElseIf Data = Chr(8) AndAlso Len(sender.sExtraData) > 0 Then
+        ElseIf Data = ControlChars.Back AndAlso Len(sender.sExtraData) > 0 Then
             sender.sExtraData = Left(sender.sExtraData, Len(sender.sExtraData) - 1)
         End If
     End Sub

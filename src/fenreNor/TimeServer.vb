@@ -5,7 +5,7 @@ Namespace fenreNor
 ''' </summary>
 Public Class TimeServer
 
-    ' Create base class
+    ' The wrapped server
     Public WithEvents cServer As New BaseServer
 
     ' Event raised when there is a status update from the server

@@ -21,7 +21,7 @@ Public Class frmContactPairEdit
 
     Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles ButtonSave.Click
         ContactsGrid.EndEdit()
-        TableFactory.CommitDataTable(_contacts)
+        TableFactory.SaveContacts(_contacts)
         DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -50,7 +50,7 @@ Public Class frmXlsImport
         End If
 
         ' Dodanie do RVS wszyskotich dostepnych pol RVS
-        Dim dt As DataTable = TableFactory.BuildTable()
+        Dim dt As DataTable = TableFactory.CreateRvsMainTable()
         For Each dr As DataRow In dt.Rows
             If (dr.Item("export")) Then
                 _cbox = New ctrlXlsImportComboBox()
@@ -79,7 +79,7 @@ Public Class frmXlsImport
         Next
 
         ' Dodanie do RVS wszyskotich dostepnych pol Fin
-        dt = TableFactory.CreateFlaggedTable()
+        dt = TableFactory.CreateRvsPayTable()
         For Each dr As DataRow In dt.Rows
             If (dr.Item("export")) Then
                 _cbox = New ctrlXlsImportComboBox()
@@ -111,7 +111,7 @@ Public Class frmXlsImport
         Next
 
         ' Dodanie do RVS wszyskotich dostepnych pol Aux
-        Dim dtTax As DataTable = TableFactory.BuildListingTable()
+        Dim dtTax As DataTable = TableFactory.CreateRvsPosTable()
         ' One set of AUX fields is created per entry in My.Settings.TaxList, each named with that
         ' entry.
         For Each Setting As String In My.Settings.TaxList
@@ -148,7 +148,7 @@ Public Class frmXlsImport
         Next
 
         ' Dodanie pozostalych pol
-        Dim dtOther As DataTable = TableFactory.CreateFlaggedTable2()
+        Dim dtOther As DataTable = TableFactory.CreateBankImportRuilTable()
         For Each dr As DataRow In dtOther.Rows
             If (dr.Item("export")) Then
                 _cbox = New ctrlXlsImportComboBox()
@@ -334,7 +334,7 @@ Usuwanie:
             End If
         Next
 
-        TableFactory.cChangeMappingTable(dtMapping)
+        TableFactory.SaveMappingTable(dtMapping)
 
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
