@@ -23,24 +23,24 @@ Partial Module TableFactory
     Function SyncDocumentTypes()
         Dim cn As New xenix.sql.mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, False, True, "")
 
-        Dim listaTYPynOK As DataTable = LoadPcmDocumentTypes(False)
+        Dim pcmDocumentTypes As DataTable = LoadPcmDocumentTypes(False)
 
-        Dim zapytaniedrokowe As String = ""
-        For Each wiersz In listaTYPynOK.Rows
+        Dim unionSelect As String = ""
+        For Each wiersz In pcmDocumentTypes.Rows
             ' Builds one SELECT per type, joined by UNION, to serve as the source of the INSERT
             ' below. The values are placed into the SQL text just as NormalizeTypeName returns
             ' them.
-            zapytaniedrokowe += "SELECT " & wiersz("Typ_ID").ToString & " AS typ_ID , " & NormalizeTypeName(wiersz("Typ_nazwa").ToString) & " AS typ_nazwa UNION "
+            unionSelect += "SELECT " & wiersz("Typ_ID").ToString & " AS typ_ID , " & NormalizeTypeName(wiersz("Typ_nazwa").ToString) & " AS typ_nazwa UNION "
         Next
         ' The trailing "UNION " is cut off. With an empty type list the string is empty, the length
         ' argument becomes -6, and Substring throws.
-        zapytaniedrokowe = zapytaniedrokowe.Substring(0, (zapytaniedrokowe.Length - 6))
+        unionSelect = unionSelect.Substring(0, (unionSelect.Length - 6))
         ' Dropping any earlier copy first lets the CREATE below succeed when this runs again.
         cn.querryOnly("IF OBJECT_ID('tmpTypynTab') IS NOT NULL DROP TABLE tmpTypynTab", 0)
         If cn.querryOnly("CREATE TABLE tmpTypynTab ( typ_id int, typ_nazwa varchar(255) )
 -- INSERT INTO Persons VALUES (3,'Smith','Anna','Oak Street','Riverton')
 INSERT INTO  tmpTypynTab
-" & zapytaniedrokowe & "
+" & unionSelect & "
 
 ", 0) = False Then
         End If
@@ -96,32 +96,32 @@ INSERT INTO  tmpTypynTab
             Return _xmlTableStore.DataTableFromXmlFile(CacheFilePath, "")
         Else
             retTable.Columns.Add("L.p.", GetType(Integer))
-            Dim TP_nazwa As DataColumn = retTable.Columns.Add("Typ_ID", GetType(String))
+            retTable.Columns.Add("Typ_ID", GetType(String))
             retTable.Columns.Add("definiteNameAccess", GetType(String))
             retTable.Columns.Add("Typ_nazwa", GetType(String))
             retTable.Columns.Add("skad_nazwa", GetType(String))
-            Dim PMY_Tpy As DataColumn = retTable.Columns.Add("PMY_Tpy", GetType(String))
+            retTable.Columns.Add("PMY_Tpy", GetType(String))
 
             ' The template is written to a temp file because the ACE dBase provider opens a folder
             ' as the database and each file in it as a table. This is why the folder and the file
             ' name are used separately.
             Dim tmpFile As String = My.Computer.FileSystem.GetTempFileName()
             IO.File.WriteAllText(tmpFile, AppResources.optima_matryca, System.Text.Encoding.Default)
-            Dim f As New FileInfo(tmpFile)
-            Dim connection As String = "Provider=Microsoft.ACE.OLEDB.16.0;Data Source=" & f.DirectoryName & ";Extended Properties=dBase IV;User ID=Admin;Password= "
+            Dim templateFile As New FileInfo(tmpFile)
+            Dim connectionString As String = "Provider=Microsoft.ACE.OLEDB.16.0;Data Source=" & templateFile.DirectoryName & ";Extended Properties=dBase IV;User ID=Admin;Password= "
             Dim dbfTable As New DataTable
-            Using adapter As New OleDbDataAdapter("SELECT * FROM " & f.Name & " ;", connection)
+            Using adapter As New OleDbDataAdapter("SELECT * FROM " & templateFile.Name & " ;", connectionString)
                 adapter.Fill(dbfTable)
             End Using
             Try : IO.File.Delete(tmpFile) : Catch ex As Exception : End Try
-            Dim d As Integer = 1
+            Dim lp As Integer = 1
             ' Positional Rows.Add, so the order of values must match the column order above.
             ' Numbering starts at 1, and PMY_Tpy is always left empty.
             For Each r In dbfTable.Rows
-                retTable.Rows.Add(d, r("LLispr"), r("LMID"), r("LRM"), r("LRmN"), String.Empty)
-                d += 1
+                retTable.Rows.Add(lp, r("LLispr"), r("LMID"), r("LRM"), r("LRmN"), String.Empty)
+                lp += 1
             Next
-            Dim xmlResult As Object = _xmlTableStore.DataTableToXmlFile(CacheFilePath, retTable, "")
+            _xmlTableStore.DataTableToXmlFile(CacheFilePath, retTable, "")
 
             Return retTable
         End If
@@ -129,42 +129,42 @@ INSERT INTO  tmpTypynTab
     Function LoadDocumentTypeTable(Optional DeleteXMl As Boolean = False) As DataTable
         Dim retTable As DataTable = New DataTable
 
-        Dim Lp As DataColumn = retTable.Columns.Add("Lp", GetType(Integer))
+        retTable.Columns.Add("Lp", GetType(Integer))
 
         retTable.Columns.Add("Typ_nazwa", GetType(String))
-        Dim disabled As DataColumn = retTable.Columns.Add("disabled", GetType(Boolean))
-        Dim view As DataColumn = retTable.Columns.Add("view", GetType(Boolean))
+        retTable.Columns.Add("disabled", GetType(Boolean))
+        retTable.Columns.Add("view", GetType(Boolean))
         retTable.Columns.Add("defAcess", GetType(Boolean))
         retTable.Columns.Add("def_piece", GetType(Integer))
         retTable.Columns.Add("def_obieg", GetType(Integer))
-        Dim def_category_nr As DataColumn = retTable.Columns.Add("def_category_nr", GetType(Integer))
-        Dim def_tz As DataColumn = retTable.Columns.Add("def_tz", GetType(Boolean))
-        Dim def_ro As DataColumn = retTable.Columns.Add("def_ro", GetType(Boolean))
+        retTable.Columns.Add("def_category_nr", GetType(Integer))
+        retTable.Columns.Add("def_tz", GetType(Boolean))
+        retTable.Columns.Add("def_ro", GetType(Boolean))
         retTable.Columns.Add("def_wypisz", GetType(Boolean))
-        Dim def_numeruj As DataColumn = retTable.Columns.Add("def_numeruj", GetType(Boolean))
-        Dim def_archiwizacja As DataColumn = retTable.Columns.Add("def_archiwizacja", GetType(Boolean))
+        retTable.Columns.Add("def_numeruj", GetType(Boolean))
+        retTable.Columns.Add("def_archiwizacja", GetType(Boolean))
         retTable.Columns.Add("def_sort", GetType(Boolean))
-        Dim def_druk_przod_tyl As DataColumn = retTable.Columns.Add("def_druk_przod_tyl", GetType(Boolean))
-        Dim def_offset_ndot As DataColumn = retTable.Columns.Add("def_offset_ndot", GetType(Boolean))
-        Dim PCmDaneZE As DataColumn = retTable.Columns.Add("def_pcm_zewn", GetType(Boolean))
+        retTable.Columns.Add("def_druk_przod_tyl", GetType(Boolean))
+        retTable.Columns.Add("def_offset_ndot", GetType(Boolean))
+        retTable.Columns.Add("def_pcm_zewn", GetType(Boolean))
 
-        Dim piecze_on As DataColumn = retTable.Columns.Add("piecze_on", GetType(Boolean))
-        Dim druk_on As DataColumn = retTable.Columns.Add("druk_on", GetType(Boolean))
-        Dim flagColumn1 As DataColumn = retTable.Columns.Add(StringResources.GetString(17249), GetType(Boolean))
+        retTable.Columns.Add("piecze_on", GetType(Boolean))
+        retTable.Columns.Add("druk_on", GetType(Boolean))
+        retTable.Columns.Add(StringResources.GetString(17249), GetType(Boolean))
         retTable.Columns.Add(StringResources.GetString(17288), GetType(String))
         retTable.Columns.Add(StringResources.GetString(17325), GetType(Boolean))
         retTable.Columns.Add(StringResources.GetString(17356), GetType(Boolean))
         retTable.Columns.Add(StringResources.GetString(17387), GetType(Boolean))
-        Dim flagColumn2 As DataColumn = retTable.Columns.Add(StringResources.GetString(17434), GetType(Boolean))
+        retTable.Columns.Add(StringResources.GetString(17434), GetType(Boolean))
 
-        Dim morder As DataColumn = retTable.Columns.Add("Morder", GetType(Integer))
+        retTable.Columns.Add("Morder", GetType(Integer))
 
-        Dim par_id As DataColumn = retTable.Columns.Add("par_id", GetType(String))
+        retTable.Columns.Add("par_id", GetType(String))
         retTable.Columns.Add("par_id_nazwa", GetType(String))
-        Dim skad_nazwa As DataColumn = retTable.Columns.Add("skad_nazwa", GetType(String))
-        Dim textColumn1 As DataColumn = retTable.Columns.Add(StringResources.GetString(17598), GetType(String))
-        Dim textColumn2 As DataColumn = retTable.Columns.Add(StringResources.GetString(17641), GetType(String))
-        Dim ID_z_Dane_AktCzyCH As DataColumn = retTable.Columns.Add("PMY_TPk", GetType(Boolean))
+        retTable.Columns.Add("skad_nazwa", GetType(String))
+        retTable.Columns.Add(StringResources.GetString(17598), GetType(String))
+        retTable.Columns.Add(StringResources.GetString(17641), GetType(String))
+        retTable.Columns.Add("PMY_TPk", GetType(Boolean))
 
 
         Try
@@ -175,14 +175,14 @@ INSERT INTO  tmpTypynTab
         ' If either is missing, the table is rebuilt from the bundled list.
         If IO.File.Exists(DocTypesFilePath) And IO.File.Exists(DocTypesFilePath & ".xml.xsd") Then
             retTable = New DataTable
-            Dim f_ss As XmlReadMode = retTable.ReadXml(DocTypesFilePath)
+            retTable.ReadXml(DocTypesFilePath)
             ' Columns missing from an older cache are added here, so callers always see the full
             ' set of columns. Existing rows get DBNull in each added column.
             If retTable.Columns.Contains("par_id_nazwa") = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add("par_id_nazwa", GetType(String))
+                retTable.Columns.Add("par_id_nazwa", GetType(String))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17325)) = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add(StringResources.GetString(17325), GetType(Boolean))
+                retTable.Columns.Add(StringResources.GetString(17325), GetType(Boolean))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17356)) = False Then
                 retTable.Columns.Add(StringResources.GetString(17356), GetType(Boolean))
@@ -191,28 +191,28 @@ INSERT INTO  tmpTypynTab
                 retTable.Columns.Add("def_wypisz", GetType(Boolean))
             End If
             If retTable.Columns.Contains("druk_on") = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add("druk_on", GetType(Boolean))
+                retTable.Columns.Add("druk_on", GetType(Boolean))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17249)) = False Then
                 retTable.Columns.Add(StringResources.GetString(17249), GetType(Boolean))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17387)) = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add(StringResources.GetString(17387), GetType(Boolean))
+                retTable.Columns.Add(StringResources.GetString(17387), GetType(Boolean))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17434)) = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add(StringResources.GetString(17434), GetType(Boolean))
+                retTable.Columns.Add(StringResources.GetString(17434), GetType(Boolean))
             End If
             If retTable.Columns.Contains("Morder") = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add("Morder", GetType(Integer))
+                retTable.Columns.Add("Morder", GetType(Integer))
             End If
             If retTable.Columns.Contains("par_id") = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add("par_id", GetType(String))
+                retTable.Columns.Add("par_id", GetType(String))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17598)) = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add(StringResources.GetString(17598), GetType(String))
+                retTable.Columns.Add(StringResources.GetString(17598), GetType(String))
             End If
             If retTable.Columns.Contains(StringResources.GetString(17641)) = False Then
-                Dim addedColumn As DataColumn = retTable.Columns.Add(StringResources.GetString(17641), GetType(String))
+                retTable.Columns.Add(StringResources.GetString(17641), GetType(String))
             End If
             If retTable.Columns.Contains("PMY_TPk") = False Then
                 retTable.Columns.Add("PMY_TPk", GetType(Boolean))
@@ -221,13 +221,11 @@ INSERT INTO  tmpTypynTab
         End If
         Dim cn As New xenix.sql.mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
 
-        Dim xxml_matrycaTypDcRd As String = AppResources.PcmTypDocs_txt
-        For Each line In xxml_matrycaTypDcRd.Split(vbCrLf)
+        For Each line In AppResources.PcmTypDocs_txt.Split(vbCrLf)
 
             ' Every CR and LF is stripped from each line, so whatever line-break characters the
             ' split leaves behind are removed either way.
-            line = line.Replace(Chr(13), String.Empty)
-            line = line.Replace(Chr(13), String.Empty)
+            line = line.Replace(vbCr, String.Empty)
             line = line.Replace(StringResources.GetString(17721), String.Empty)
             line = line.Replace(vbLf, String.Empty)
             ' Lines of one character or less are skipped, and so are lines starting with ';'
@@ -235,14 +233,14 @@ INSERT INTO  tmpTypynTab
             ' 12 and skad_nazwa "Letter". CInt throws if the part before '=' is not a number. Only
             ' the text between the first and second '=' is kept.
             If line.Length > 1 AndAlso Not line.Substring(0, 1) = Chr(59) Then
-                Dim retTable_rrr As DataRow = retTable.NewRow
-                retTable_rrr("Lp") = CInt(line.Split("=")(0))
-                retTable_rrr("skad_nazwa") = line.Split("=")(1)
-                retTable_rrr("disabled") = False
-                retTable_rrr("view") = False
-                retTable_rrr("defAcess") = False
+                Dim newRow As DataRow = retTable.NewRow
+                newRow("Lp") = CInt(line.Split("=")(0))
+                newRow("skad_nazwa") = line.Split("=")(1)
+                newRow("disabled") = False
+                newRow("view") = False
+                newRow("defAcess") = False
 
-                retTable.Rows.Add(retTable_rrr)
+                retTable.Rows.Add(newRow)
             End If
         Next
 
@@ -252,16 +250,14 @@ INSERT INTO  tmpTypynTab
         Return retTable
     End Function
     Function BackupAndSaveTable(ByVal data As DataTable) As Object
-        Dim nazwaOrg As String = DocTypesFilePath
         Try
             ' The backup name is the data file name plus ".bak_" and a "." timestamp, down to the
             ' second. If the copy fails, for example when the file does not exist yet, the save
             ' still goes ahead.
             IO.File.Copy(DocTypesFilePath, DocTypesFilePath & ".bak_" & DateTime.Now.ToString(".yyyy.MM.dd.HH.mm.ss"), True)
         Catch ex As Exception
-            Dim msggg As String = ex.Message
         End Try
-        _xmlTableStore.DataTableToXmlFile(nazwaOrg, data, "")
+        _xmlTableStore.DataTableToXmlFile(DocTypesFilePath, data, "")
 
         ' Always returns Nothing.
         Return Nothing

@@ -100,16 +100,16 @@ Partial Module TableFactory
 
 
     ''' <summary>
-    ''' Returns column b of the first row whose column a equals c. Empty string means no table, no
-    ''' match or an empty value alike.
+    ''' Returns column valueColumn of the first row whose column keyColumn equals keyValue. Empty
+    ''' string means no table, no match or an empty value alike.
     ''' </summary>
-    Public Function FindValue(a As String, b As String, c As String, d As DataTable) As String
+    Public Function FindValue(keyColumn As String, valueColumn As String, keyValue As String, table As DataTable) As String
 
-        If IsNothing(d) Then Return String.Empty
+        If IsNothing(table) Then Return String.Empty
 
-        For Each r As DataRow In d.Rows
-            If r(a) = c Then
-                Return r(b).ToString
+        For Each r As DataRow In table.Rows
+            If r(keyColumn) = keyValue Then
+                Return r(valueColumn).ToString
             End If
 
         Next
@@ -123,12 +123,12 @@ Partial Module TableFactory
     ''' Level0 is agent, Level1 RUIL, Level2 senior, Level3 POI; Level4 and any other value give an
     ''' empty list.
     ''' </summary>
-    Function GetRegisterNumbersByKind(a As Level) As List(Of String)
+    Function GetRegisterNumbersByKind(kind As Level) As List(Of String)
 
-        Dim r62 As New List(Of String)
-        Dim r64 As New List(Of String)
-        Dim r11 As New List(Of String)
-        Dim rr1 As New List(Of String)
+        Dim ruilNumbers As New List(Of String)
+        Dim agentNumbers As New List(Of String)
+        Dim seniorNumbers As New List(Of String)
+        Dim poiNumbers As New List(Of String)
 
         For Each r As DataRow In LoadDocumentTypeTable(False).Rows
 
@@ -139,36 +139,36 @@ Partial Module TableFactory
             ' matching list.
             If Convert.ToBoolean(IIf(IsDBNull(r("VA_AGENT")), False, r("VA_AGENT"))) Then
 
-                If cplc Then r64.Add("'" & r("NC_NR").ToString & "'")
+                If cplc Then agentNumbers.Add("'" & r("NC_NR").ToString & "'")
 
             ElseIf Convert.ToBoolean(IIf(IsDBNull(r("VA_RUIL")), False, r("VA_RUIL"))) Then
 
-                If cplc Then r62.Add("'" & r("NC_NR").ToString & "'")
+                If cplc Then ruilNumbers.Add("'" & r("NC_NR").ToString & "'")
 
             ElseIf Convert.ToBoolean(IIf(IsDBNull(r("VA_SENIOR")), False, r("VA_SENIOR"))) Then
 
-                If cplc Then r11.Add("'" & r("NC_NR").ToString & "'")
+                If cplc Then seniorNumbers.Add("'" & r("NC_NR").ToString & "'")
 
             ElseIf Convert.ToBoolean(IIf(IsDBNull(r("VA_POI")), False, r("VA_POI"))) Then
 
-                If cplc Then rr1.Add("'" & r("NC_NR").ToString & "'")
+                If cplc Then poiNumbers.Add("'" & r("NC_NR").ToString & "'")
 
             End If
         Next
 
-        Select Case a
+        Select Case kind
 
             Case Level.Level3
-                Return rr1
+                Return poiNumbers
 
             Case Level.Level2
-                Return r11
+                Return seniorNumbers
 
             Case Level.Level1
-                Return r62
+                Return ruilNumbers
 
             Case Level.Level0
-                Return r64
+                Return agentNumbers
 
             Case Level.Level4
 
@@ -181,14 +181,14 @@ Partial Module TableFactory
     Function QueryFirstCellUpper() As String
 
 
-        Dim my As New xenix.sql.mssql_connector(AppConfig.Settings.ConneciotnStringGardero, False, False, "")
+        Dim connector As New xenix.sql.mssql_connector(AppConfig.Settings.ConneciotnStringGardero, False, False, "")
 
         Try
-            Dim txt As String = ""
+            Dim txt As String
             ' Only the first row is read; an empty result or any database error returns an empty
             ' string.
-            txt = my.querryDataTable("SELECT  CK_TRYB_PLATN FROM  VS42_CR_IMPORT_VIEW").Rows(0).Item(0).ToString.ToUpper
-            my = Nothing
+            txt = connector.querryDataTable("SELECT  CK_TRYB_PLATN FROM  VS42_CR_IMPORT_VIEW").Rows(0).Item(0).ToString.ToUpper
+            connector = Nothing
             Return txt
         Catch ex As Exception
             Return String.Empty
@@ -196,17 +196,17 @@ Partial Module TableFactory
 
     End Function
 
-    Function QueryFirstCellFor(a As String) As String
+    Function QueryFirstCellFor(columnName As String) As String
 
 
-        Dim my As New xenix.sql.mssql_connector(AppConfig.Settings.ConneciotnStringGardero, False, False, "")
+        Dim connector As New xenix.sql.mssql_connector(AppConfig.Settings.ConneciotnStringGardero, False, False, "")
 
         Try
-            Dim txt As String = ""
+            Dim txt As String
             ' The column name is bracket-quoted with ] doubled so it cannot end the identifier;
             ' Nothing is treated as an empty name.
-            txt = my.querryDataTable("SELECT  [" & If(a, "").Replace("]", "]]") & "] FROM  VS42_CR_IMPORT_VIEW  WHERE VA_NR_DOK > '5000000000' AND VA_NR_DOK < '5999999999'").Rows(0).Item(0).ToString.ToUpper
-            my = Nothing
+            txt = connector.querryDataTable("SELECT  [" & If(columnName, "").Replace("]", "]]") & "] FROM  VS42_CR_IMPORT_VIEW  WHERE VA_NR_DOK > '5000000000' AND VA_NR_DOK < '5999999999'").Rows(0).Item(0).ToString.ToUpper
+            connector = Nothing
             Return txt
         Catch ex As Exception
             Return String.Empty
@@ -215,56 +215,58 @@ Partial Module TableFactory
     End Function
 
     ''' <summary>
-    ''' Renders a data set as indented XML, writing text of the elements named in b as CDATA. On any
-    ''' failure inside the Try the exception message is returned in place of the XML.
+    ''' Renders a data set as indented XML, writing text of the elements named in cdataElementNames
+    ''' as CDATA. On any failure inside the Try the exception message is returned in place of the
+    ''' XML.
     ''' </summary>
-    Function DataSetToFormattedXml(a As DataSet, b() As String) As String
+    Function DataSetToFormattedXml(dataSet As DataSet, cdataElementNames() As String) As String
 
-        Dim xml_validator As XmlValidatingReader = Nothing
-        Dim xml_wrt As XmlTextWriter = Nothing
+        Dim reader As XmlValidatingReader = Nothing
+        Dim writer As XmlTextWriter = Nothing
         Dim sw As StringWriter = Nothing
 
-        ' BinarySearch below needs b sorted with the same default comparer, so this sorts the
-        ' caller's array in place. A b of Nothing throws here, outside the Try.
-        Array.Sort(b)
+        ' BinarySearch below needs cdataElementNames sorted with the same default comparer, so this
+        ' sorts the caller's array in place. A cdataElementNames of Nothing throws here, outside the
+        ' Try.
+        Array.Sort(cdataElementNames)
         Try
-            xml_validator = New XmlValidatingReader(a.GetXml(), XmlNodeType.Document, Nothing)
+            reader = New XmlValidatingReader(dataSet.GetXml(), XmlNodeType.Document, Nothing)
             sw = New StringWriter
-            xml_wrt = New XmlTextWriter(sw)
-            xml_wrt.Formatting = Formatting.Indented
-            xml_validator.ValidationType = ValidationType.Schema
+            writer = New XmlTextWriter(sw)
+            writer.Formatting = Formatting.Indented
+            reader.ValidationType = ValidationType.Schema
             ' Character entities are expanded on read, so WriteString escapes the text again and
             ' CDATA holds it literally.
-            xml_validator.EntityHandling = EntityHandling.ExpandCharEntities
+            reader.EntityHandling = EntityHandling.ExpandCharEntities
             ' Holds the most recently opened element, so text is matched against that element's
             ' name.
-            Dim nd As String = String.Empty
-            While xml_validator.Read
-                Select Case xml_validator.NodeType
+            Dim elementName As String = String.Empty
+            While reader.Read
+                Select Case reader.NodeType
                     Case XmlNodeType.Element
-                        nd = xml_validator.Name
-                        Dim isEmpty As Boolean = xml_validator.IsEmptyElement
-                        xml_wrt.WriteStartElement(nd)
+                        elementName = reader.Name
+                        Dim isEmpty As Boolean = reader.IsEmptyElement
+                        writer.WriteStartElement(elementName)
                         ' Attributes are copied onto the element just opened, before any of its
                         ' text.
-                        While xml_validator.MoveToNextAttribute
-                            xml_wrt.WriteAttributeString(xml_validator.Name, xml_validator.Value)
+                        While reader.MoveToNextAttribute
+                            writer.WriteAttributeString(reader.Name, reader.Value)
                         End While
                         ' An empty element, such as an empty string value, has no end node to
                         ' close it.
-                        If isEmpty Then xml_wrt.WriteEndElement()
+                        If isEmpty Then writer.WriteEndElement()
                     Case XmlNodeType.Text
 
-                        ' With an empty b the second test fails, so every text node is written as
+                        ' With an empty cdataElementNames the second test fails, so every text node is written as
                         ' CDATA.
-                        If Array.BinarySearch(b, nd) < 0 AndAlso b.Length > 0 Then
-                            xml_wrt.WriteString(xml_validator.Value)
+                        If Array.BinarySearch(cdataElementNames, elementName) < 0 AndAlso cdataElementNames.Length > 0 Then
+                            writer.WriteString(reader.Value)
                         Else
-                            xml_wrt.WriteCData(xml_validator.Value)
+                            writer.WriteCData(reader.Value)
                         End If
 
                     Case XmlNodeType.EndElement
-                        xml_wrt.WriteEndElement()
+                        writer.WriteEndElement()
                 End Select
 
             End While
@@ -272,8 +274,8 @@ Partial Module TableFactory
         Catch ex As Exception
             Return ex.Message
         Finally
-            xml_validator.Close()
-            xml_wrt.Close()
+            reader.Close()
+            writer.Close()
         End Try
 
         Return sw.ToString
