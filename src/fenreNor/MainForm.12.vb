@@ -12,9 +12,9 @@ Partial Public Class MainForm
         _logger = New xenix.log.Logger(My.Application.Info.DirectoryPath, My.Application.Info.AssemblyName & ".error", xenix.log.Logger.LogTyp.Normal, 524288L)
         _cipher = New xenix.strings.crypt("4")
         _addOn = New xenix.strings.addon
-        _vatRateNames = New List(Of String)
-        _documentNames = New List(Of String)
-        _contactNames = New List(Of String)
+        _sumColumnNames = New List(Of String)
+        _unmatchedPesels = New List(Of String)
+        _contactsToSync = New List(Of String)
         _exportedItems = New List(Of String)
         _contactCache = TableFactory.LoadContacts(False)
         InitDocsSummaryTable()
@@ -67,7 +67,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Loads a ';'-separated CSV file into the CSV tab's table and grid.
     ''' </summary>
-    Private Sub Bulk_Insert()
+    Private Sub LoadCsvIntoImportGrid()
         Dim openFile As New OpenFileDialog With {.Filter = "CSV (*.csv)|*.csv|*.*|*.*"}
         If openFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         Using importer As New frmXlsImport

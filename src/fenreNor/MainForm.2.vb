@@ -6,7 +6,7 @@ Namespace fenreNor
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub OnImportXlsClick(sender As Object, e As EventArgs) Handles btnStartExport.Click
+    Private Sub OnImportAndExportCsvClick(sender As Object, e As EventArgs) Handles btnStartExport.Click
 
         Dim mframe As New frmXlsImport
         If mframe.ShowDialog() = DialogResult.OK Then
@@ -30,7 +30,7 @@ Partial Public Class MainForm
 
     Private Sub OnSettingsClick(sender As Object, e As EventArgs) Handles btnSettings.Click
         Dim mframe As New frmSettings
-        Dim ret As DialogResult = mframe.ShowDialog()
+        mframe.ShowDialog()
         mframe = Nothing
     End Sub
 
@@ -38,7 +38,7 @@ Partial Public Class MainForm
         ' The "Anuluj" caption means a background run is active, so the click sets the flag and
         ' leaves the form open.
         If btnClose.Text = "Anuluj" Then
-            _isExporting = True
+            _cancelRequested = True
         Else
 
             ' Checkbox states are persisted only on a normal close, not on cancel.
@@ -98,17 +98,17 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnLoadCurrentDataClick(sender As Object, e As EventArgs) Handles SzablonDlaRejestruVATSprzedażyToolStripMenuItem.Click
+    Private Sub OnShowVatSalesTemplateClick(sender As Object, e As EventArgs) Handles SzablonDlaRejestruVATSprzedażyToolStripMenuItem.Click
         _queryResultTable = TableFactory.CreateRvsMainTable()
         DataGrid.DataSource = _queryResultTable
         RefreshColumnList()
     End Sub
 
-    Private Sub OnNoOpClick(sender As Object, e As EventArgs) Handles SzablonDlaRejestruVATZakupuToolStripMenuItem.Click
+    Private Sub OnVatPurchaseTemplateClick(sender As Object, e As EventArgs) Handles SzablonDlaRejestruVATZakupuToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub OnLoadAllDataClick(sender As Object, e As EventArgs) Handles PobierzSzablonDanychWyjściowychDoOptimyToolStripMenuItem.Click
+    Private Sub OnLoadOutputTemplateClick(sender As Object, e As EventArgs) Handles PobierzSzablonDanychWyjściowychDoOptimyToolStripMenuItem.Click
         _queryResultTable = TableFactory.LoadPcmDocumentTypes(False)
         DataGrid.DataSource = _queryResultTable
         RefreshColumnList()
@@ -126,20 +126,19 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnCopyDataTableClick(sender As Object, e As EventArgs) Handles PobierzDokumentRóżnicPoEksporcieToolStripMenuItem.Click
-        _queryResultTable = New DataTable
         _queryResultTable = _connectionTable.Copy
         DataGrid.DataSource = _queryResultTable
         RefreshColumnList()
     End Sub
 
-    Private Sub OnLoadQueryClick(sender As Object, e As EventArgs) Handles PobierzDokumentyMagazynToolStripMenuItem.Click
+    Private Sub OnLoadWarehouseDocsClick(sender As Object, e As EventArgs) Handles PobierzDokumentyMagazynToolStripMenuItem.Click
         Dim s As New mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
         _queryResultTable = s.querryDataTable("exec g5_magdoc")
         DataGrid.DataSource = _queryResultTable
         RefreshColumnList()
     End Sub
 
-    Private Sub OnLoadSecondQueryClick(sender As Object, e As EventArgs) Handles PobierzKontrahentówToolStripMenuItem.Click
+    Private Sub OnLoadContactsClick(sender As Object, e As EventArgs) Handles PobierzKontrahentówToolStripMenuItem.Click
         Dim s As New mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
         _queryResultTable = s.querryDataTable("exec g5_contacts")
         DataGrid.DataSource = _queryResultTable
@@ -147,16 +146,14 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub OnRunXmlQueryClick(sender As Object, e As EventArgs) Handles PobierzPłatnościToolStripMenuItem.Click
+    Private Sub OnLoadPaymentsClick(sender As Object, e As EventArgs) Handles PobierzPłatnościToolStripMenuItem.Click
         Dim s As New mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
-        ' XCData.Value returns the text unchanged, so this runs "exec g5_pay".
-        Dim sqlStr As String = New XCData("exec g5_pay").Value
-        _queryResultTable = s.querryDataTable(sqlStr)
+        _queryResultTable = s.querryDataTable("exec g5_pay")
         DataGrid.DataSource = _queryResultTable
         RefreshColumnList()
     End Sub
 
-    Private Sub OnLoadThirdQueryClick(sender As Object, e As EventArgs) Handles DaneWyjścioweToolStripMenuItem.Click
+    Private Sub OnLoadOutputDataClick(sender As Object, e As EventArgs) Handles DaneWyjścioweToolStripMenuItem.Click
         Dim s As New mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
         _queryResultTable = s.querryDataTable("exec g5_xml")
         DataGrid.DataSource = _queryResultTable
@@ -165,7 +162,6 @@ Partial Public Class MainForm
 
     Private Sub OnOpenXmlDataClick(sender As Object, e As EventArgs) Handles XMLSygnitywersjaXMLToolStripMenuItem.Click
         Dim o As New OpenFileDialog
-        Dim mdt As DataTable = Nothing
         If o.ShowDialog = DialogResult.OK Then
             Dim myFullXMLstr As String = o.FileName
             Dim ds As New DataSet
@@ -173,21 +169,18 @@ Partial Public Class MainForm
             ' that yields no table is reported and leaves the grid as it was.
             ds.ReadXml(myFullXMLstr)
             If ds.Tables.Count = 0 Then MessageBox.Show("Plik nie zawiera tabel") : Exit Sub
-            mdt = ds.Tables(0)
             DataGrid.DataSource = ds.Tables(0)
         End If
     End Sub
 
     Private Sub OnOpenXmlDataWithModeClick(sender As Object, e As EventArgs) Handles XMLPracaZdalnaToolStripMenuItem.Click
         Dim o As New OpenFileDialog
-        Dim mdt As DataTable = Nothing
         If o.ShowDialog = DialogResult.OK Then
             Dim myFullXMLstr As String = o.FileName
 
             Dim ds As New DataSet
-            Dim isok As XmlReadMode = ds.ReadXml(myFullXMLstr)
+            ds.ReadXml(myFullXMLstr)
             If ds.Tables.Count = 0 Then MessageBox.Show("Plik nie zawiera tabel") : Exit Sub
-            mdt = ds.Tables(0)
             DataGrid.DataSource = ds.Tables(0)
         End If
     End Sub
@@ -198,13 +191,13 @@ Partial Public Class MainForm
             If saveDialog.ShowDialog = DialogResult.OK Then
                 Dim sqlcsv As New xenix.sql.addon
                 Dim mSep As String = ";"
-                Dim ret = sqlcsv.DataTableToCsv(_queryResultTable, saveDialog.FileName, mSep)
+                sqlcsv.DataTableToCsv(_queryResultTable, saveDialog.FileName, mSep)
             End If
 
         Catch ex As Exception
             ' Any failure during export, including writing the file, is reported in a message box
             ' rather than propagated.
-            Dim t As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -213,14 +206,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnSourceDefinitionClick(sender As Object, e As EventArgs) Handles ToolStripButtonInddefiStations.Click
-        Dim myly As New frmSourceDefinition
-        myly.ShowDialog()
+        Dim sourceDefinitionForm As New frmSourceDefinition
+        sourceDefinitionForm.ShowDialog()
     End Sub
 
 
     Private Sub OnEditContactPairClick(sender As Object, e As EventArgs) Handles ToolStripButtonContactsPair.Click
-        Dim myly As New frmContactPairEdit
-        If myly.ShowDialog = Windows.Forms.DialogResult.OK Then
+        Dim contactPairEditor As New frmContactPairEdit
+        If contactPairEditor.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The contact pair cache is rebuilt only when the editor closes with OK.
             _contactCache = TableFactory.getDtToSyncContactIdPair(False)
         End If
@@ -241,7 +234,7 @@ Partial Public Class MainForm
 
             Dim mydata As New DataTable
             Using dataAdapter As New OleDb.OleDbDataAdapter(StringResources.GetString(16684) & info.Name & StringResources.GetString(15334), excelconnectionString)
-                Dim mrows As Integer = dataAdapter.Fill(mydata)
+                dataAdapter.Fill(mydata)
 
             End Using
 
@@ -249,7 +242,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnLoadFourthQueryClick(sender As Object, e As EventArgs) Handles PodsumowanieDokumentówWRozbiciuNaStawkiToolStripMenuItem.Click
+    Private Sub OnLoadDocSummaryByRateClick(sender As Object, e As EventArgs) Handles PodsumowanieDokumentówWRozbiciuNaStawkiToolStripMenuItem.Click
         Dim s As New mssql_connector(AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
         _queryResultTable = s.querryDataTable("exec g5_doc_list_suma_traw")
         DataGrid.DataSource = _queryResultTable
@@ -257,20 +250,19 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnShowStationDataClick(sender As Object, e As EventArgs) Handles ToolStripStationsBtnSave.Click
-        Dim ret As Object = TableFactory.SaveDtMagazyn(CType(dgStationList.DataSource, DataTable))
+    Private Sub OnSaveStationsClick(sender As Object, e As EventArgs) Handles ToolStripStationsBtnSave.Click
+        TableFactory.SaveDtMagazyn(CType(dgStationList.DataSource, DataTable))
 
     End Sub
 
     Private Sub OnEditConnectionStringClick(sender As Object, e As EventArgs) Handles ToolStripStationsBtnConnection.Click
-        If dgStationList.SelectedCells.Count.ToString <= 0 Then
+        If dgStationList.SelectedCells.Count <= 0 Then
             MessageBox.Show("Należy wybrać wiersz")
             Exit Sub
         End If
 
-        Dim t As New SQLServerConnectionDialog
+        Dim connectionDialog As New SQLServerConnectionDialog
         Dim connString As String
-        connString = String.Empty
         connString = IIf(IsDBNull(dgStationList("MsSqlConnectionString", dgStationList.SelectedCells(0).RowIndex).Value), "", dgStationList("MsSqlConnectionString", dgStationList.SelectedCells(0).RowIndex).Value)
         ' The cell holds the hex-encrypted form. It is decrypted for editing and encrypted again
         ' before being written back.
@@ -280,11 +272,11 @@ Partial Public Class MainForm
         If connString = "-8706867875006525821--4353067242009259907-" Then
             connString = ""
         End If
-        t.ConnectionString = connString
+        connectionDialog.ConnectionString = connString
 
-        If CType(t, Form).ShowDialog() = DialogResult.OK Then
+        If CType(connectionDialog, Form).ShowDialog() = DialogResult.OK Then
             Try
-                connString = _cipher.Encrypt_hex(t.ConnectionString)
+                connString = _cipher.Encrypt_hex(connectionDialog.ConnectionString)
 
                 ' Only the grid cell changes here. The value reaches storage when the stations
                 ' grid is saved through SaveDtMagazyn.
@@ -298,10 +290,10 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnSaveConnectionStringClick(sender As Object, e As EventArgs) Handles ToolStripStationsBtnSetAsDefaultCs.Click
+    Private Sub OnSetDefaultConnectionClick(sender As Object, e As EventArgs) Handles ToolStripStationsBtnSetAsDefaultCs.Click
 
-        If dgStationList.SelectedRows.Count.ToString <= 0 Then
-            Dim mret As DialogResult = MessageBox.Show("Należy wybrać wiersz")
+        If dgStationList.SelectedRows.Count <= 0 Then
+            MessageBox.Show("Należy wybrać wiersz")
             Exit Sub
         End If
         Dim mstr As String
@@ -326,14 +318,14 @@ Partial Public Class MainForm
                 dgStationList.Rows(i).DefaultCellStyle.ForeColor = Color.Red
                 Continue For
             End If
-            Dim i2 As New mssql_connector(cellStr, False, False, "")
-            If i2.testConnection(Nothing) Then
+            Dim connector As New mssql_connector(cellStr, False, False, "")
+            If connector.testConnection(Nothing) Then
                 dgStationList.Rows(i).DefaultCellStyle.ForeColor = Color.Blue
 
             Else
                 dgStationList.Rows(i).DefaultCellStyle.ForeColor = Color.Red
             End If
-            i2 = Nothing
+            connector = Nothing
         Next
     End Sub
 
@@ -342,7 +334,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnReloadDataClick2(sender As Object, e As EventArgs) Handles PobierzIZapiszDomyślnySzablonDanychWyjściowychDoOptimyToolStripMenuItem.Click
+    Private Sub OnLoadDefaultOutputTemplateClick(sender As Object, e As EventArgs) Handles PobierzIZapiszDomyślnySzablonDanychWyjściowychDoOptimyToolStripMenuItem.Click
         DataGrid.DataSource = TableFactory.LoadPcmDocumentTypes(False)
         RefreshColumnList()
     End Sub
@@ -428,19 +420,19 @@ Partial Public Class MainForm
         ToolStripBottomSum.Items.Clear()
         ' One label per Decimal column, named after the column so progress updates can find it by
         ' key.
-        For Each s As String In _vatRateNames
-            Dim myCtlEl As New ToolStripLabel
-            myCtlEl.Name = s
-            myCtlEl.Text = s & " --> "
+        For Each s As String In _sumColumnNames
+            Dim sumLabel As New ToolStripLabel
+            sumLabel.Name = s
+            sumLabel.Text = s & " --> "
 
-            Dim myRes = ToolStripBottomSum.Items.Add(myCtlEl)
+            ToolStripBottomSum.Items.Add(sumLabel)
 
         Next
 
         If BackgroundDgSumRows.IsBusy <> True Then
             ' Start the asynchronous operation on the column names and the cell values as they are
             ' now, so the worker reads no control while the grid may be rebound.
-            BackgroundDgSumRows.RunWorkerAsync(Tuple.Create(_vatRateNames, DataGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) _vatRateNames.Select(Function(n) r.Cells(n).Value).ToArray()).ToArray()))
+            BackgroundDgSumRows.RunWorkerAsync(Tuple.Create(_sumColumnNames, DataGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) _sumColumnNames.Select(Function(n) r.Cells(n).Value).ToArray()).ToArray()))
 
         End If
         ' Red marks totals still being computed. The completed handler switches to green.
@@ -450,7 +442,7 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Keeps one running total per entry in _vatRateNames, in the same order. The index passed to
+    ''' Keeps one running total per entry in _sumColumnNames, in the same order. The index passed to
     ''' ReportProgress is that position, not a percentage. Null cells are skipped. Partial totals
     ''' are sent after every 101 rows, and final totals after the loop. For example, 250 rows give
     ''' updates after rows 101 and 202, then the final set. A cancel stops it before the next row.
@@ -489,7 +481,7 @@ Partial Public Class MainForm
         ' Those labels must exist before the worker reports; reports of a cancelled sum, whose
         ' labels were removed with the rebinding, are dropped.
         If BackgroundDgSumRows.CancellationPending Then Exit Sub
-        ToolStripBottomSum.Items(_vatRateNames(e.ProgressPercentage)).Text = _vatRateNames(e.ProgressPercentage) & " --> " & e.UserState.ToString
+        ToolStripBottomSum.Items(_sumColumnNames(e.ProgressPercentage)).Text = _sumColumnNames(e.ProgressPercentage) & " --> " & e.UserState.ToString
     End Sub
 
     Private Sub OnSumRowsCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundDgSumRows.RunWorkerCompleted
@@ -503,14 +495,14 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub RefreshColumnList()
         Try
-            _vatRateNames = New List(Of String)
+            _sumColumnNames = New List(Of String)
             ToolStripDGfindCols.Items.Clear()
             For i As Integer = 0 To DataGrid.Columns.Count - 1
                 ToolStripDGfindCols.Items.Add(DataGrid.Columns(i).Name)
                 Dim myType As String = DataGrid.Columns(i).ValueType.Name
                 Select Case myType
                     Case "Decimal"
-                        _vatRateNames.Add(DataGrid.Columns(i).Name)
+                        _sumColumnNames.Add(DataGrid.Columns(i).Name)
                 End Select
             Next
             ' Preselects the second column when there is more than one.

@@ -24,32 +24,32 @@ Namespace fenreNor
 
 
             Catch ex As Exception
-                Dim result As DialogResult = MessageBox.Show("BŁĄD PRZY WYSZUKIWANIU" & vbCrLf & ex.Message)
+                MessageBox.Show("BŁĄD PRZY WYSZUKIWANIU" & vbCrLf & ex.Message)
             End Try
         End Sub
 
         ''' <summary>
         ''' Menu tajne
         ''' </summary>
-        Private Sub OnDiagMenuTimerTick(sender As Object, e As EventArgs) Handles ProgressBar1.Click
+        Private Sub OnProgressBarClick(sender As Object, e As EventArgs) Handles ProgressBar1.Click
             ' The panel shows on the 11th and 12th click, hides on the 13th, and the count then
             ' starts again from zero.
-            _diagMenuTickCount += 1
-            If _diagMenuTickCount > 10 Then
+            _diagMenuClickCount += 1
+            If _diagMenuClickCount > 10 Then
                 PanelDiagMenu.Visible = True
             End If
-            If _diagMenuTickCount > 12 Then
+            If _diagMenuClickCount > 12 Then
                 PanelDiagMenu.Visible = False
-                _diagMenuTickCount = 0
+                _diagMenuClickCount = 0
             End If
 
         End Sub
 
-        Private Sub OnBulkInsertClick(sender As Object, e As EventArgs) Handles Button1.Click
-            Bulk_Insert()
+        Private Sub OnLoadCsvClick(sender As Object, e As EventArgs) Handles Button1.Click
+            LoadCsvIntoImportGrid()
         End Sub
 
-        Private Sub OnPlaceholderClick(sender As Object, e As EventArgs) Handles SettleButton.Click
+        Private Sub OnSettleClick(sender As Object, e As EventArgs) Handles SettleButton.Click
             frmSokRozliczeniaPaliwa.ShowDialog()
         End Sub
 
@@ -64,7 +64,7 @@ Namespace fenreNor
         End Sub
 
 
-        Private Sub OnRunUpdateScriptClick(sender As Object, e As EventArgs) Handles Button4.Click
+        Private Sub OnClearSettlementsClick(sender As Object, e As EventArgs) Handles Button4.Click
 
             ' The default button is No, so pressing Enter does not clear anything.
             Dim result As DialogResult = MessageBox.Show("Czy wyczyścić kolumny rozliczeń na dokmentach ?" & vbCrLf &
@@ -74,11 +74,7 @@ Namespace fenreNor
             If result = DialogResult.Yes Then
 
 
-                ' The query text is the element's text content, so the string below is just the
-                ' DELETE statement.
-                Dim q As New System.Xml.Linq.XElement("q")
-                q.Add("DELETE FROM Waluta_Sigen WHERE WS_DokumentTyp=303004")
-                Dim clquerry As String = q
+                Dim clquerry As String = "DELETE FROM Waluta_Sigen WHERE WS_DokumentTyp=303004"
 
                 Dim optimaBaza As New xenix.sql.mssql_connector(My.Settings.ConnectionStringOptima, True, False, "")
                 Dim affectedrows As Integer = 0
@@ -113,11 +109,9 @@ Namespace fenreNor
             _docTypeTable = TableFactory.LoadDocumentTypeTable(False)
         End Sub
 
-        Private Sub OnFillDocNumbersClick(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Private Sub OnFillCounterpartiesClick(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
 
-            Dim q As New System.Xml.Linq.XElement("q")
-            q.Add("update some....")
-            Dim clquerry As String = q
+            Dim clquerry As String = "update some...."
             Dim result As DialogResult = MessageBox.Show(clquerry, "", MessageBoxButtons.YesNo)
             If result = DialogResult.Yes Then
 
@@ -144,7 +138,7 @@ Namespace fenreNor
 
 #End Region
 
-        Private Sub OnReloadDataClick(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
+        Private Sub OnRestoreDocTypesClick(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
             Dim result As DialogResult = MessageBox.Show("Przywrócić pliki dokumentów ?", "", MessageBoxButtons.YesNo)
             If result = DialogResult.Yes Then
                 ' Only a Yes reloads the grid. _docTypeTable is reloaded below either way.
@@ -166,7 +160,7 @@ Namespace fenreNor
                         IO.File.Delete(TableFactory.DocTypesFilePath)
                     End If
                 Catch ex As Exception
-                    Dim res As DialogResult = MessageBox.Show(ex.Message)
+                    MessageBox.Show(ex.Message)
                 End Try
             End If
         End Sub
@@ -308,7 +302,7 @@ Namespace fenreNor
 
 #Region "odblokowywanie filtrow"
 
-        Private Sub OnNoOpClick2(sender As Object, e As EventArgs) Handles TabMain.Click
+        Private Sub OnTabMainClick(sender As Object, e As EventArgs) Handles TabMain.Click
 
         End Sub
 
@@ -347,11 +341,11 @@ Namespace fenreNor
 
         End Sub
 
-        Private Sub OnImportXlsClick2(sender As Object, e As EventArgs) Handles ToolStripImpImportCsv.Click
-            Dim ImportXlsPacketTypeTable As New frmXlsImport
-            If ImportXlsPacketTypeTable.ShowDialog = DialogResult.OK Then
+        Private Sub OnImportXlsClick(sender As Object, e As EventArgs) Handles ToolStripImpImportCsv.Click
+            Dim importForm As New frmXlsImport
+            If importForm.ShowDialog = DialogResult.OK Then
                 ' A copy is kept so edits in this grid do not change the dialog's own table.
-                _importedTable = ImportXlsPacketTypeTable.ImportedDataTable.Copy
+                _importedTable = importForm.ImportedDataTable.Copy
                 DataGridViewImpCsv.DataSource = _importedTable
                 DataGridViewImpCsv.AlternatingRowsDefaultCellStyle.BackColor = _alternatingRowColor
             End If
@@ -363,7 +357,6 @@ Namespace fenreNor
                 DataGridViewImpCsv.DataSource = _importedTable
                 DataGridViewImpCsv.Refresh()
             Catch ex As Exception
-                Dim s As String = String.Empty
             End Try
         End Sub
 
@@ -384,7 +377,7 @@ Namespace fenreNor
                 End If
             Next
 
-            Dim r2 As DialogResult = MessageBox.Show("KOLORY OK?")
+            MessageBox.Show("KOLORY OK?")
 
         End Sub
 #End Region

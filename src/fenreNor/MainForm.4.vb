@@ -27,12 +27,12 @@ Partial Public Class MainForm
         ' In SQL Server, SUBSTRING from position 0 with length 11 returns the first 10 characters,
         ' i.e. the yyyy-MM-dd part. The comparison is on strings, and BETWEEN includes both end
         ' dates.
-        Dim querryForAlpha As String = "SELECT la.id,la.NrDokumentuTX,dl.Data_dok FROM repo_faktury_VAT_lista_akt la join repo_faktury_data_dok dl on la.id=dl.id_akt WHERE substring(dl.Data_dok,0,11) between '" + dateStart.Value.ToString("yyyy-MM-dd") + "' and '" + dateEnd.Value.ToString("yyyy-MM-dd") + "' order by 1"
-        Dim idAkt As DataTable = mssql.querryDataTable(querryForAlpha)
+        Dim invoiceListQuery As String = "SELECT la.id,la.NrDokumentuTX,dl.Data_dok FROM repo_faktury_VAT_lista_akt la join repo_faktury_data_dok dl on la.id=dl.id_akt WHERE substring(dl.Data_dok,0,11) between '" + dateStart.Value.ToString("yyyy-MM-dd") + "' and '" + dateEnd.Value.ToString("yyyy-MM-dd") + "' order by 1"
+        Dim invoiceList As DataTable = mssql.querryDataTable(invoiceListQuery)
         Dim harmNag As DataTable = TableFactory.LoadDocumentTypeTable(False)
 
         ' An empty range is only logged. The loop is skipped, but the CSV is still written.
-        If idAkt.Rows.Count = 0 Then
+        If invoiceList.Rows.Count = 0 Then
             _logger.dodaj("Brak faktur w wybranym okresie.")
         End If
 
@@ -41,7 +41,7 @@ Partial Public Class MainForm
         Dim step1 As Integer = 0
 
 
-        For Each row As DataRow In idAkt.Rows
+        For Each row As DataRow In invoiceList.Rows
             Dim colId As String = row("id")
             ' NOLOCK reads without waiting for locks, so uncommitted rows can be returned.
             Dim querSelHeaderInsert As String = "SELECT * FROM [repo_faktury_VAT_lista_akt] with (nolock) where id='" + sqlValue(colId) + "'"
@@ -71,7 +71,7 @@ Partial Public Class MainForm
 
             If nrDokumentu.Length = 0 Then
 
-                Dim msgResult = MessageBox.Show("Oznaczenie poprawy lub pusty NR dok." & row("NrDokumentuTX"))
+                MessageBox.Show("Oznaczenie poprawy lub pusty NR dok." & row("NrDokumentuTX"))
 
                 _logger.dodaj("Pusta nazwa dokumentu. ID=" + colId)
                 Exit For
@@ -79,9 +79,9 @@ Partial Public Class MainForm
 
             ' A non-empty Account sets the foreign-operation flag to 1 before the type settings
             ' are applied.
-            Dim warehouseOperationId As String = IIf(IsDBNull(headerInsertDT.Rows(0)("Account")), String.Empty, headerInsertDT.Rows(0)("Account").ToString())
+            Dim accountValue As String = IIf(IsDBNull(headerInsertDT.Rows(0)("Account")), String.Empty, headerInsertDT.Rows(0)("Account").ToString())
 
-            Dim number As Integer = 2, warehouse_OperationForeign As Integer = IIf(warehouseOperationId.Length > 0, 1, 0), warehouse_Booking As Integer = 0
+            Dim number As Integer = 2, warehouse_OperationForeign As Integer = IIf(accountValue.Length > 0, 1, 0), warehouse_Booking As Integer = 0
             Dim warehouse_Book As Integer = 1, warehouse_Cost As Integer = 0
             Dim readonly_Type As Boolean = True
             Dim header_Type As String = headerInsertDT.Rows(0)("TypNagl").ToString()
@@ -109,15 +109,12 @@ Partial Public Class MainForm
                 _logger.dodaj("Brak wartości dla NAGŁÓWKA - Harmonogramy tabela wartości. ID=" + colId)
             Else
 
-                Dim TreadNumberW1 = headerInsertDT.Rows(0)("Kontrahent_Nazwa_NIP").ToString()
-
-                Dim sCustomerIdNr As String = ""
+                Dim customerCode = headerInsertDT.Rows(0)("Kontrahent_Nazwa_NIP").ToString()
 
                 ' The field holds "code|number". Only the part before the first bar is used as the
                 ' customer code.
-                If TreadNumberW1.Contains("|") Then
-                    sCustomerIdNr = TreadNumberW1.Split("|"c)(1)
-                    TreadNumberW1 = TreadNumberW1.Split("|"c)(0)
+                If customerCode.Contains("|") Then
+                    customerCode = customerCode.Split("|"c)(0)
                 End If
 
                 Dim sCustomerCodeEx = "",
@@ -127,7 +124,7 @@ Partial Public Class MainForm
 
                 ' Only the first matching customer is used. With no match, name and address stay
                 ' empty. NIP and country are always sent empty.
-                Dim rowCustForIdNr = mssql.querryDataTable("SELECT * FROM CDN.Kontrahenci WHERE Knt_Kod='" + sqlValue(TreadNumberW1) + "'")
+                Dim rowCustForIdNr = mssql.querryDataTable("SELECT * FROM CDN.Kontrahenci WHERE Knt_Kod='" + sqlValue(customerCode) + "'")
                 If rowCustForIdNr.Rows.Count > 0 Then
                     sCustomerCodeEx = rowCustForIdNr.Rows(0)("Knt_Kod").ToString()
                     sCustomerName = rowCustForIdNr.Rows(0)("Knt_Nazwa1").ToString()
@@ -139,11 +136,11 @@ Partial Public Class MainForm
 
                 Dim paymentDays As Integer = 0, paymentDeadlineId As Integer = 0
 
-                Dim foreignNumber1 As String = IIf(IsDBNull(headerInsertDT.Rows(0)("TerminRT")), String.Empty, headerInsertDT.Rows(0)("TerminRT").ToString())
-                Dim foreignNumber2 As String = IIf(IsDBNull(headerInsertDT.Rows(0)("Data_plat")), String.Empty, headerInsertDT.Rows(0)("Data_plat").ToString())
+                Dim paymentTermRT As String = IIf(IsDBNull(headerInsertDT.Rows(0)("TerminRT")), String.Empty, headerInsertDT.Rows(0)("TerminRT").ToString())
+                Dim paymentDateText As String = IIf(IsDBNull(headerInsertDT.Rows(0)("Data_plat")), String.Empty, headerInsertDT.Rows(0)("Data_plat").ToString())
                 ' DBNull.ToString() gives "", so an empty Data_plat skips the parse at the next
                 ' If.
-                Dim operationIdentyficator = headerInsertDT.Rows(0)("Data_plat").ToString()
+                Dim paymentDateYmd = headerInsertDT.Rows(0)("Data_plat").ToString()
 
                 Dim warehouseDayDelay As Integer = 0, warehouseDayDelayId As Integer = 1
 
@@ -163,14 +160,14 @@ Partial Public Class MainForm
                 End Try
 
                 Try
-                    If operationIdentyficator.Length > 0 Then
+                    If paymentDateYmd.Length > 0 Then
                         ' Sent as eight digits in yyyyMMdd form.
-                        operationIdentyficator = DateTime.Parse(headerInsertDT.Rows(0)("Data_plat").ToString()).ToString("yyyy-MM-dd").Replace("-", "")
+                        paymentDateYmd = DateTime.Parse(headerInsertDT.Rows(0)("Data_plat").ToString()).ToString("yyyy-MM-dd").Replace("-", "")
                     End If
                 Catch ex As Exception
                     ' A payment date that does not parse is logged and sent empty, as a missing one.
                     _logger.dodaj(ex, "Blad Data_plat dla ID: " + colId)
-                    operationIdentyficator = String.Empty
+                    paymentDateYmd = String.Empty
                 End Try
 
                 Dim warehouseDiscount As Decimal = 0, warehouseDiscountCurrency As Decimal = 0,
@@ -185,19 +182,19 @@ Partial Public Class MainForm
                 ' Eight entries fill rows 0–7. The ninth row added below stays 0,0,0,0 and is
                 ' still serialized. Rate 0 gets Fk 1, -1 becomes PozNag 0 with Fk 4, and the other
                 ' rates keep Fk 0.
-                Dim costArray() As Decimal = {0, 3, 5, 7, 8, 22, 23, -1}
+                Dim vatRates() As Decimal = {0, 3, 5, 7, 8, 22, 23, -1}
 
                 For i As Integer = 0 To 8
                     dtCostsTable.Rows.Add(0, 0, 0, 0)
                 Next
 
-                For ik As Integer = 0 To costArray.Length - 1
-                    dtCostsTable.Rows(ik)("PozNag") = costArray(ik)
+                For ik As Integer = 0 To vatRates.Length - 1
+                    dtCostsTable.Rows(ik)("PozNag") = vatRates(ik)
 
-                    If costArray(ik) < 0 Then
+                    If vatRates(ik) < 0 Then
                         dtCostsTable.Rows(ik)("PozNag") = 0
                         dtCostsTable.Rows(ik)("Fk") = 4
-                    ElseIf costArray(ik) = 0 Then
+                    ElseIf vatRates(ik) = 0 Then
                         dtCostsTable.Rows(ik)("Fk") = 1
                     End If
 
@@ -234,12 +231,12 @@ Partial Public Class MainForm
                 Dim querryInsertHead As String = "'" & sqlValue(header_Type) & "," & sqlValue(nrDokumentu) & "','" &
                     DateTime.Parse(headerInsertDT.Rows(0)("Data_wystaw").ToString()).ToString("yyyy-MM-dd").Replace("-", "") & "','" &
                     DateTime.Parse(headerInsertDT.Rows(0)("Data_wystaw").ToString()).ToString("yyyy-MM-dd").Replace("-", "") & "','" &
-                    String.Empty & "','" & sqlValue(colId) & "','" & sqlValue(warehouseOperationId) & "'," &
+                    String.Empty & "','" & sqlValue(colId) & "','" & sqlValue(accountValue) & "'," &
                     number & "," & warehouse_OperationForeign & "," & warehouse_Booking & "," & warehouse_Book & "," & warehouse_Cost & ",'" &
-                    sqlValue(TreadNumberW1) & "','" & sqlValue(sCustomerCodeEx) & "','" & sqlValue(sCustomerNipCode) & "','" & sqlValue(sCustomerName) & "','" &
+                    sqlValue(customerCode) & "','" & sqlValue(sCustomerCodeEx) & "','" & sqlValue(sCustomerNipCode) & "','" & sqlValue(sCustomerName) & "','" &
                     sqlValue(sCustomerCity) & "','" & sqlValue(sCustomerPostalCode) & "','" & sqlValue(sCustomerStreet) & "','" & sqlValue(sCustomerCountry) & "'," &
-                    paymentDays & "," & paymentDeadlineId & ",'','0','" & sqlValue(foreignNumber1) & "','" & sqlValue(foreignNumber2) & "','0'," &
-                    warehouseDayDelay & "," & warehouseDayDelayId & ",'" & sqlValue(operationIdentyficator) & "'," &
+                    paymentDays & "," & paymentDeadlineId & ",'','0','" & sqlValue(paymentTermRT) & "','" & sqlValue(paymentDateText) & "','0'," &
+                    warehouseDayDelay & "," & warehouseDayDelayId & ",'" & sqlValue(paymentDateYmd) & "'," &
                     warehouseDiscount.ToString().Replace(",", "") & "," & warehouseDiscountCurrency.ToString().Replace(",", "") & ",0,'" &
                     sqlValue(warehouseDescription) & "','" & querrySySer
                 Dim querryInsertHead2 As String = "SELECT * FROM CDN.DefAtrybutyKpKcWiersz(" + querryInsertHead + "')"
@@ -274,7 +271,7 @@ Partial Public Class MainForm
 
             ' Computed before the increment, so with 3 invoices the steps are 0, 33, 67.
             ' Convert.ToInt32 rounds 66.67 up.
-            Dim index As Integer = Convert.ToInt32((step1 * 100) / idAkt.Rows.Count)
+            Dim index As Integer = Convert.ToInt32((step1 * 100) / invoiceList.Rows.Count)
             BackgroundWorkerExportVat.ReportProgress(index, "Eksport dokumentu: " + colId)
 
             step1 += 1

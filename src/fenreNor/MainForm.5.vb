@@ -19,7 +19,7 @@ Partial Public Class MainForm
     ''' Raised on the thread that started the worker, so controls can be set directly; the reported
     ''' percentage must lie within the bar's Minimum and Maximum.
     ''' </summary>
-    Private Sub OnExportProgressChanged2(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerExportVat.ProgressChanged
+    Private Sub OnExportVatProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerExportVat.ProgressChanged
         LabelStatus.Text = e.UserState
         ProgressBar1.Value = e.ProgressPercentage
     End Sub
@@ -28,7 +28,7 @@ Partial Public Class MainForm
     ''' Runs whether the export succeeded, failed or was cancelled, so the buttons are re-enabled
     ''' every time.
     ''' </summary>
-    Private Sub OnExportCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerExportVat.RunWorkerCompleted
+    Private Sub OnExportVatCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerExportVat.RunWorkerCompleted
         btnStartExport.Enabled = True
         ButtonEksportPr.Enabled = True
         btnSettings.Enabled = True

@@ -7,7 +7,7 @@ Namespace fenreNor
         Inherits System.Windows.Forms.Form
 
 
-        Private Sub OnExportProgressChanged3(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerExport.ProgressChanged
+        Private Sub OnExportWorkerProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerExport.ProgressChanged
 
             Try
 
@@ -51,13 +51,13 @@ Namespace fenreNor
         ''' Runs once the export worker has finished. It unlocks the buttons and stores the chosen
         ''' date range in the saved settings.
         ''' </summary>
-        Private Sub OnExportCompleted2(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerExport.RunWorkerCompleted
+        Private Sub OnExportWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerExport.RunWorkerCompleted
 
 
             btnStartExport.Enabled = True
             ButtonEksportPr.Enabled = True
             Me.btnSettings.Enabled = True
-            _isExporting = False
+            _cancelRequested = False
             Me.LabelStatus.Text = 58035.ToS & WorkDateSpan(_exportStartTime).ToString & 87093.ToS & Me._exportedItems.Count.ToString & 16024.ToS
             Me.ProgressBar1.Value = 0
             Me.btnClose.Text = 6453.ToS
@@ -164,11 +164,6 @@ Namespace fenreNor
             Return r
 
         End Function
-
-
-#Region " Windows Form Designer generated code "
-
-#End Region
 
 
     End Class

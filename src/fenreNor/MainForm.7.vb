@@ -16,7 +16,6 @@ Partial Public Class MainForm
         Dim optimaGID As String = TableFactory.QueryFirstCellFor("FORMPATCH;" + StationKod + ";" + PCMID).ToUpper
         Dim sOptima As New mssql_connector(AppConfig.Settings.ConnectionStringOptima, False, AppConfig.Settings.SqlConnectionDebug, "")
         Dim Szukaj As Boolean = True
-        Dim MsgPrinted As Boolean = False
         Dim dt As New DataTable
         Dim DaneKontaktowe As New FindContacInOptimaStr With {.OptAkronim = "", .OptNIP = "", .OptUUID = ""}
         Debug.WriteLine("Rozpoczynamy wyszukanie kontrahenta o nazwie:" + Nazwa + " NIP:" + NIP + " PESEL:" + PESEL)
@@ -31,15 +30,13 @@ Partial Public Class MainForm
 
 
         If _contactCache.Rows.Count > 0 Then
-            Dim tc As DataTable = _contactCache.Copy
-            Dim dt1 As DataTable = tc.Copy
-            dt1.Rows.Clear()
+            Dim dt1 As DataTable
             ' CopyToDataTable throws when no cache row matches. The catch swallows that, so lookup
             ' falls through to the Kod search.
             Try
                 ' Quotes are doubled because the values go into a DataTable.Select filter
                 ' expression.
-                dt1 = tc.Select("CDNKntObiektID='" & PCMID.Replace("'", "''") & "' and CDNFmwID='" & StationKod.Replace("'", "''") & "'").CopyToDataTable
+                dt1 = _contactCache.Select("CDNKntObiektID='" & PCMID.Replace("'", "''") & "' and CDNFmwID='" & StationKod.Replace("'", "''") & "'").CopyToDataTable
                 If dt1.Rows.Count > 0 Then
 
                     dt = sOptima.querryDataTable("select Akronim,UNIP,GIDNumer,Kod from CDN.Kontrahenci where GIDNumer=" & dt1.Rows(0)("KntId").ToString)
@@ -54,14 +51,12 @@ Partial Public Class MainForm
                     End If
                 End If
             Catch ex As Exception
-                Dim blad = ""
             End Try
         End If
         ' Lookup order is saved pairing, then Kod equal to the pairing GUID, then PESEL, then NIP,
         ' then a final fallback. The first match returns or stops further searching.
         dt = sOptima.querryDataTable("select Akronim,UNIP,Kod from CDN.Kontrahenci where Kod='" + optimaGID.Replace("'", "''") + "'")
         If dt.Rows.Count > 0 Then
-            MsgPrinted = True
             DaneKontaktowe.OptFound = True
             DaneKontaktowe.OptAkronim = IIf(IsDBNull(dt.Rows(0)("Akronim")), "", dt.Rows(0)("Akronim").ToString)
             DaneKontaktowe.OptUUID = IIf(IsDBNull(dt.Rows(0)("Kod")), "", dt.Rows(0)("Kod").ToString)
@@ -83,8 +78,8 @@ Partial Public Class MainForm
             End If
             If Not (dt.Rows.Count > 0) Then
                 ' Each unmatched PESEL is recorded once.
-                If Not _documentNames.Contains(PESEL) Then
-                    _documentNames.Add(PESEL)
+                If Not _unmatchedPesels.Contains(PESEL) Then
+                    _unmatchedPesels.Add(PESEL)
                 End If
             End If
         End If
@@ -116,7 +111,6 @@ Partial Public Class MainForm
                                     ' A pairing is added only if none exists yet for this PCMID
                                     ' and station.
                                     If _contactCache.Select("CDNKntObiektID='" & PCMID.Replace("'", "''") & "' and CDNFmwID='" & StationKod.Replace("'", "''") & "'").Length > 0 Then
-                                        Dim bbbb = ""
                                     Else
                                         ' Values are added by position, so they must follow the
                                         ' column order of the table from LoadContacts.
@@ -165,8 +159,8 @@ Partial Public Class MainForm
 
             If Not (dt.Rows.Count > 0) Then
                 ' Each unmatched NIP is recorded once.
-                If Not _contactNames.Contains(NIP) Then
-                    _contactNames.Add(NIP)
+                If Not _contactsToSync.Contains(NIP) Then
+                    _contactsToSync.Add(NIP)
                 End If
             End If
         End If
@@ -227,8 +221,8 @@ Partial Public Class MainForm
     Private Function InitDocsSummaryTable()
         _docsSummary = New DataTable
         _docsSummary.Columns.Add("Code", GetType(String))
-        Dim ColQty As DataColumn = _docsSummary.Columns.Add("Qty", GetType(Integer))
-        Dim ColCorr As DataColumn = _docsSummary.Columns.Add("Corr", GetType(Integer))
+        _docsSummary.Columns.Add("Qty", GetType(Integer))
+        _docsSummary.Columns.Add("Corr", GetType(Integer))
         _docsSummary.Columns.Add("Suma", GetType(Decimal))
         Return True
     End Function

@@ -22,7 +22,7 @@ Partial Public Class MainForm
         If connection.testConnection(Nothing) Then
             _logger.dodaj("Połączenie z serwerem poprawne")
         Else
-            Dim MUO_Result As DialogResult = MessageBox.Show("Brak połączenia z serwerem")
+            MessageBox.Show("Brak połączenia z serwerem")
             _logger.dodaj("Przerywam export dla arkusza" & " " & KodXieg)
             Exit Sub
         End If
@@ -39,36 +39,35 @@ Partial Public Class MainForm
         ' _dataSet.Tables must exist in it.
         _dataSet.ReadXmlSchema(OutPathSchema)
 
-        _contactNames = New List(Of String)
+        _contactsToSync = New List(Of String)
 
         Dim DtFaktZakup_Pozycje As DataTable = TableFactory.CreateRvsMainTable()
         Dim DtSprzecznosciZakup As DataTable = TableFactory.CreateRvsPosTable()
         Dim DtFlotWKrajUE As DataTable = TableFactory.CreateRvsPayTable()
-        Dim param As New System.Text.StringBuilder()
-        Dim sql_param As String = String.Empty
+        Dim columnNames As New System.Text.StringBuilder()
+        Dim sheetKey As String = String.Empty
         ' The sheet key is built from every column name in column order, upper-cased and then
         ' hashed. Renaming, adding or reordering a sheet column gives a different key, and none of
-        ' the stored mapping rows will match it. With no columns, sql_param stays empty.
+        ' the stored mapping rows will match it. With no columns, sheetKey stays empty.
         For Each dataColumn As DataColumn In _importedTable.Columns
-            param.Append(dataColumn.ColumnName)
+            columnNames.Append(dataColumn.ColumnName)
         Next
-        If param.Length > 0 Then
-            sql_param = _addOn.getMD5Hash(param.ToString.ToUpper).ToUpper
+        If columnNames.Length > 0 Then
+            sheetKey = _addOn.getMD5Hash(columnNames.ToString.ToUpper).ToUpper
         End If
 
         ' Working on a copy leaves the table returned by TableFactory unchanged.
-        Dim czysty As DataTable = TableFactory.GetMappingTable(False).Copy
+        Dim mappingTable As DataTable = TableFactory.GetMappingTable(False).Copy
         '--- usuwam nieprawidłowe
-        Dim dv As DataTable = czysty.Copy
-        dv.Rows.Clear()
+        Dim sheetMappings As DataTable
         ' CopyToDataTable throws when Select matches no rows. A sheet whose column key has no
         ' mapping rows therefore lands in the catch, and the whole export stops before anything is
         ' written.
         Try
-            dv = czysty.Select(StringResources.GetString(89478) + sql_param + StringResources.GetString(28610)).CopyToDataTable
+            sheetMappings = mappingTable.Select(StringResources.GetString(89478) + sheetKey + StringResources.GetString(28610)).CopyToDataTable
         Catch ex As Exception
             MessageBox.Show("Niezgodność parametrów XML do Arkusza")
-            _logger.dodaj(ex, "Parametry arkusza: " & sql_param)
+            _logger.dodaj(ex, "Parametry arkusza: " & sheetKey)
             Exit Sub
         End Try
 
@@ -76,12 +75,12 @@ Partial Public Class MainForm
         Try
             ' A marker in the sheet description replaces the default KodXieg, which becomes part
             ' of the output file name. A failed lookup is only logged, and the default stays.
-            sql_desc = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(89695), dv)
+            sql_desc = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(89695), sheetMappings)
             If sql_desc.Contains(StringResources.GetString(89718)) Then
                 KodXieg = sql_desc.Replace(StringResources.GetString(89718), String.Empty)
             End If
         Catch ex As Exception
-            _logger.dodaj(ex, "Niezgodność kolumn XML - Arkusza dla pola" & " " & sql_param)
+            _logger.dodaj(ex, "Niezgodność kolumn XML - Arkusza dla pola" & " " & sheetKey)
         End Try
 
         ' Fills the three definition tables from this sheet's mapping rows. The text before the
@@ -89,7 +88,7 @@ Partial Public Class MainForm
         ' matching name is filled. Values carrying the constant marker are stored as the constant
         ' flag, with the marker stripped into the default column. The export loops later read that
         ' column back as a literal.
-        For Each mappingRow As DataRow In czysty.Select(StringResources.GetString(89478) + sql_param.ToUpper + StringResources.GetString(28610))
+        For Each mappingRow As DataRow In mappingTable.Select(StringResources.GetString(89478) + sheetKey.ToUpper + StringResources.GetString(28610))
             Select Case mappingRow(StringResources.GetString(19387)).ToString
                 Case StringResources.GetString(14542)
                     Select Case mappingRow(StringResources.GetString(19396)).ToString.Split("-"c)(0)
@@ -132,7 +131,7 @@ Partial Public Class MainForm
         ' against every row. For one fleet field it is replaced by a fixed value. The column is
         ' removed again before saving.
         If Not _importedTable.Columns.Contains("CXV") Then
-            Dim helperColumn As DataColumn = _importedTable.Columns.Add("CXV", GetType(System.String))
+            _importedTable.Columns.Add("CXV", GetType(System.String))
             For Each importedRow As DataRow In _importedTable.Rows
                 importedRow("CXV") = String.Empty
             Next
@@ -170,8 +169,8 @@ Partial Public Class MainForm
             End Try
 
             Dim DT_Customer As New DataTable
-            Dim PozNumerColumname As String = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90003), dv)
-            Dim PozGIDColumanme As String = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90026), dv)
+            Dim PozNumerColumname As String = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90003), sheetMappings)
+            Dim PozGIDColumanme As String = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90026), sheetMappings)
             Dim PozGIDValue As String = DataLine(PozGIDColumanme).ToString
             Dim PozNumerValue As String = DataLine(PozNumerColumname).ToString
             ' The first lookup is by km, with single quotes doubled inside the SQL literal. When
@@ -184,8 +183,8 @@ Partial Public Class MainForm
             ' Customers still not found are queued once for contact synchronization. An empty km
             ' is queued as well; the sync loop logs it and skips it.
             If Not (DT_Customer.Rows.Count > 0) Then
-                If Not _contactNames.Contains(km) Then
-                    _contactNames.Add(km)
+                If Not _contactsToSync.Contains(km) Then
+                    _contactsToSync.Add(km)
                 End If
             End If
 
@@ -221,7 +220,7 @@ Partial Public Class MainForm
                         ' the document number before the lookup, and the lookup result is
                         ' upper-cased.
                         If slownik_value = "" Or nodeDest = StringResources.GetString(14948) Then slownik_value = DocNumber
-                        slownik_value = TableFactory.QueryFirstCellFor(StringResources.GetString(90296) & slownik_value.ToString.ToUpper.Replace("'", "''")).ToUpper
+                        slownik_value = TableFactory.QueryFirstCellFor(StringResources.GetString(90296) & slownik_value.ToUpper.Replace("'", "''")).ToUpper
                     Case StringResources.GetString(22101)
                         slownik_value = StringResources.GetString(20424)
                     Case StringResources.GetString(22204)
@@ -257,13 +256,13 @@ Partial Public Class MainForm
             ' This is a per-document tax table with one row per code, in My.Settings.TaxList order
             ' and with amounts starting at 0. The positions are written in this same order.
             Dim TaxList As New DataTable
-            Dim ZakupKindNettoColumn As DataColumn = TaxList.Columns.Add(StringResources.GetString(57337), GetType(System.String))
-            Dim ZakupStawkaColumn As DataColumn = TaxList.Columns.Add(StringResources.GetString(90305), GetType(System.Decimal))
-            Dim ZakupVatColumn As DataColumn = TaxList.Columns.Add(StringResources.GetString(90314), GetType(System.Decimal))
-            Dim ColIndex As DataColumn = TaxList.Columns.Add(StringResources.GetString(90327), GetType(System.String))
+            TaxList.Columns.Add(StringResources.GetString(57337), GetType(System.String))
+            TaxList.Columns.Add(StringResources.GetString(90305), GetType(System.Decimal))
+            TaxList.Columns.Add(StringResources.GetString(90314), GetType(System.Decimal))
+            TaxList.Columns.Add(StringResources.GetString(90327), GetType(System.String))
             TaxList.Columns.Add(StringResources.GetString(90336), GetType(System.String))
             For Each DocCode As String In My.Settings.TaxList
-                Dim NewRowTaxList As DataRow = TaxList.Rows.Add(DocCode, 0, 0, "", "")
+                TaxList.Rows.Add(DocCode, 0, 0, "", "")
             Next
             ' Destinations of the position definitions are rewritten to TaxList column names, so
             ' the position loop reads its values from TaxList rather than from the sheet. This
@@ -287,7 +286,7 @@ Partial Public Class MainForm
                         dR(StringResources.GetString(19433)) = StringResources.GetString(90305)
                 End Select
             Next
-            ' Amounts for each configured tax code come from the mapping rows in dv for that code,
+            ' Amounts for each configured tax code come from the mapping rows in sheetMappings for that code,
             ' and an empty sheet cell is stored as 0. The string is assigned to a Decimal column,
             ' so a value that does not convert throws. The error is logged for that code and the
             ' remaining codes are still processed. Only the first TaxList row carrying the code is
@@ -296,16 +295,16 @@ Partial Public Class MainForm
                 For Each row As DataRow In TaxList.Rows
                     If row(StringResources.GetString(90345)).ToString = DocCode Then
                         Try
-                            For Each dR As DataRow In dv.Select(StringResources.GetString(90352) + DocCode + StringResources.GetString(28610))
+                            For Each dR As DataRow In sheetMappings.Select(StringResources.GetString(90352) + DocCode + StringResources.GetString(28610))
                                 Select Case dR(StringResources.GetString(19368)).ToString
                                     Case StringResources.GetString(23082)
                                         Dim CheckVatNotExist As String = DataLine(dR(StringResources.GetString(14836)).ToString)
                                         If CheckVatNotExist = "" Then CheckVatNotExist = 0
-                                        row(StringResources.GetString(90314)) = CheckVatNotExist.ToString.Replace(StringResources.GetString(57386), StringResources.GetString(55029))
+                                        row(StringResources.GetString(90314)) = CheckVatNotExist.Replace(StringResources.GetString(57386), StringResources.GetString(55029))
                                     Case StringResources.GetString(22846)
                                         Dim CheckVatNotExist As String = DataLine(dR(StringResources.GetString(14836)).ToString)
                                         If CheckVatNotExist = "" Then CheckVatNotExist = 0
-                                        row(StringResources.GetString(90305)) = CheckVatNotExist.ToString.Replace(StringResources.GetString(57386), StringResources.GetString(55029))
+                                        row(StringResources.GetString(90305)) = CheckVatNotExist.Replace(StringResources.GetString(57386), StringResources.GetString(55029))
                                 End Select
                             Next
                         Catch ex As Exception
@@ -373,7 +372,7 @@ Partial Public Class MainForm
             Next
 
             Try
-                Dim TotalColumnName As String = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90520), dv)
+                Dim TotalColumnName As String = TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90520), sheetMappings)
                 Total_NettoSprzedaz = DataLine(TotalColumnName).ToString.Replace(StringResources.GetString(57386), StringResources.GetString(55029))
             Catch ex As Exception
                 _logger.dodaj(ex, StringResources.GetString(90567) & DocNumber)
@@ -421,7 +420,7 @@ Partial Public Class MainForm
                 If nodeKolLpz = StringResources.GetString(25340) And nodeDest = "CXV" Then slownik_value = StringResources.GetString(26280)
                 If nodeKolLpz = StringResources.GetString(25558) Then
                     If slownik_value = "" Or nodeDest = StringResources.GetString(14948) Then slownik_value = DocNumber
-                    slownik_value = TableFactory.QueryFirstCellFor(StringResources.GetString(90798) & slownik_value.ToString.ToUpper.Replace("'", "''")).ToUpper
+                    slownik_value = TableFactory.QueryFirstCellFor(StringResources.GetString(90798) & slownik_value.ToUpper.Replace("'", "''")).ToUpper
                 End If
                 If row(StringResources.GetString(14535)).ToString = StringResources.GetString(19344) Then slownik_value = slownik_value.ToUpper
                 If slownik_value.Contains(StringResources.GetString(55029)) Then slownik_value = slownik_value.Replace(StringResources.GetString(55029), StringResources.GetString(57386))
@@ -434,10 +433,8 @@ Partial Public Class MainForm
             _dataSet.Tables("FakturaKategoriaArch").Rows.Add(DtFaktZakup_ZakupKat)
 
             Dim UKS As New List(Of String)
-            Dim DocArchiveUsers As String = DataLine(TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90817), dv)).ToString
-            Dim UniqueCategory As String = ""
+            Dim UniqueCategory As String = DataLine(TableFactory.FindValue(StringResources.GetString(14855), StringResources.GetString(14836), StringResources.GetString(90817), sheetMappings)).ToString
 
-            UniqueCategory = DocArchiveUsers
             If UniqueCategory.Length > 0 Then
                 If UniqueCategory.Contains(StringResources.GetString(55029)) = True Then
                     Try
@@ -475,9 +472,9 @@ Partial Public Class MainForm
             BackgroundWorkerExportCsv.ReportProgress(progressValue, StringResources.GetString(90946) + DocNumber)
             '
             lp = lp + 1
-            ' When _isExporting is True or a cancel is pending the sub returns here, before
+            ' When _cancelRequested is True or a cancel is pending the sub returns here, before
             ' contacts, the XML file and the summary are written.
-            If _isExporting = True Or BackgroundWorkerExportCsv.CancellationPending Then Exit Sub
+            If _cancelRequested = True Or BackgroundWorkerExportCsv.CancellationPending Then Exit Sub
         Next
         '
         If CheckSyncContacts.Checked = True Or CheckSyncContactsAll.Checked = True Then
@@ -490,15 +487,15 @@ Partial Public Class MainForm
             _dataSet.Tables("Atrybuty").Rows.Add(ATB)
             '
             If CheckSyncContactsAll.Checked = True Then
-                _contactNames.Clear()
+                _contactsToSync.Clear()
                 Dim DatatableSyncokontrahent As New DataTable
                 For Each DtC As DataRow In DatatableSyncokontrahent.Rows
-                    _contactNames.Add(DtC(0).ToString)
+                    _contactsToSync.Add(DtC(0).ToString)
                 Next
             End If
             ' Contact progress counts from zero again.
             lp = 0
-            For Each Kontrahent As String In _contactNames
+            For Each Kontrahent As String In _contactsToSync
                 Dim NazwaKontrahenta As String
                 If Kontrahent.Length = 0 Then
                     _logger.dodaj("Błąd długości NIP, Kd: 24745")
@@ -565,9 +562,9 @@ Partial Public Class MainForm
                     Else
                         _logger.dodaj("Kontrahent" & " " & Kontrahent & " " & " nie istnije")
                     End If
-                    If _isExporting = True Or BackgroundWorkerExportCsv.CancellationPending Then Exit Sub
+                    If _cancelRequested = True Or BackgroundWorkerExportCsv.CancellationPending Then Exit Sub
                 End If
-                Dim progressValue As Integer = Convert.ToInt32((lp * 100 / _contactNames.Count))
+                Dim progressValue As Integer = Convert.ToInt32((lp * 100 / _contactsToSync.Count))
                 BackgroundWorkerExportCsv.ReportProgress(progressValue, "Synchronizowanie " + Kontrahent + StringResources.GetString(7268) + NazwaKontrahenta)
                 lp = lp + 1
             Next Kontrahent
@@ -604,7 +601,7 @@ Partial Public Class MainForm
             _logger.dodaj(StringResources.GetString(86644) & OutPathSetup & StringResources.GetString(7268) & ex.Message)
         End Try
         ' This counts the names queued for synchronization.
-        _logger.dodaj("Nowe kontrahenci do synchronizacji:" & _contactNames.Count.ToString)
+        _logger.dodaj("Nowe kontrahenci do synchronizacji:" & _contactsToSync.Count.ToString)
         _logger.dodaj("Czas całego exportu:" & WorkDateSpan(_exportStartTime).ToString)
     End Sub
 

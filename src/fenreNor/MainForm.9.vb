@@ -14,7 +14,7 @@ Partial Public Class MainForm
 
 #Region "Eksport CSV - postęp i zakończenie"
 
-    Private Sub OnSyncProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerExportCsv.ProgressChanged
+    Private Sub OnExportCsvProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerExportCsv.ProgressChanged
         Try
             LabelStatus.Text = CStr(e.UserState)
             If Not PanelTopProgress.Visible Then
@@ -32,12 +32,12 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnSyncCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerExportCsv.RunWorkerCompleted
+    Private Sub OnExportCsvCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerExportCsv.RunWorkerCompleted
         btnStartExport.Enabled = True
         ButtonEksportPr.Enabled = True
         btnSettings.Enabled = True
-        _isExporting = False
-        LabelStatus.Text = App.StringResources.GetString(58035) & WorkDateSpan(_exportStartTime).ToString & App.StringResources.GetString(91242) & _contactNames.Count.ToString
+        _cancelRequested = False
+        LabelStatus.Text = App.StringResources.GetString(58035) & WorkDateSpan(_exportStartTime).ToString & App.StringResources.GetString(91242) & _contactsToSync.Count.ToString
         ' A failed export shows its error in place of the duration.
         If e.Error IsNot Nothing Then LabelStatus.Text = e.Error.Message
         ProgressBar1.Value = 0
@@ -72,7 +72,6 @@ Partial Public Class MainForm
 
             For Each typ As DataRow In typyDokumentow.Rows
                 Dim aktywny As Boolean = Convert.ToBoolean(IIf(IsDBNull(typ(App.StringResources.GetString(16995))), False, typ(App.StringResources.GetString(16995))))
-                Dim nazwaTypu As String = typ(kolumnaTypu).ToString
                 If aktywny Then
                     For Each kolumna As DataColumn In typyDokumentow.Columns
                         Select Case kolumna.ColumnName
@@ -130,7 +129,7 @@ Partial Public Class MainForm
                             postep = Convert.ToInt32(licznik * 100 / platnosci.Rows.Count)
                             BackgroundWorkerSyncPaymament.ReportProgress(postep, App.StringResources.GetString(96975) & dokument)
                             licznik += 1
-                            If _isExporting Or BackgroundWorkerSyncPaymament.CancellationPending Then Return
+                            If _cancelRequested Or BackgroundWorkerSyncPaymament.CancellationPending Then Return
                         Next
                     Else
                         If App.AppConfig.Settings.DebugShowMessages Then MessageBox.Show(App.StringResources.GetString(58836))
@@ -146,7 +145,7 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub OnExportProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerSyncPaymament.ProgressChanged
+    Private Sub OnSyncPaymentProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerSyncPaymament.ProgressChanged
         Try
             If e.ProgressPercentage = -1 Then
                 _popupNotifier = New xenix.notify.PopupNotifier
@@ -171,11 +170,11 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnExportCompleted3(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerSyncPaymament.RunWorkerCompleted
+    Private Sub OnSyncPaymentCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerSyncPaymament.RunWorkerCompleted
         btnStartExport.Enabled = True
         ButtonEksportPr.Enabled = True
         btnSettings.Enabled = True
-        _isExporting = False
+        _cancelRequested = False
         LabelStatus.Text = App.StringResources.GetString(58035) & WorkDateSpan(_exportStartTime).ToString
         ' A failed synchronisation shows its error in place of the duration.
         If e.Error IsNot Nothing Then LabelStatus.Text = e.Error.Message
@@ -205,49 +204,47 @@ Partial Public Class MainForm
 
 #Region "Mapy - podgląd tabel"
 
-    Private Sub OnShowMapsSet1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem.Click
+    Private Sub OnShowMapRvsMain(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem.Click
         dgMaps.DataSource = App.TableFactory.CreateRvsMainTable()
     End Sub
 
-    Private Sub OnShowMapsSet2(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem.Click
+    Private Sub OnShowMapRvsPos(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem.Click
         dgMaps.DataSource = App.TableFactory.CreateRvsPosTable()
     End Sub
 
-    Private Sub OnShowMapsSet3(ByVal sender As Object, ByVal e As System.EventArgs) Handles PAYToolStripMenuItem.Click
+    Private Sub OnShowMapRvsPay(ByVal sender As Object, ByVal e As System.EventArgs) Handles PAYToolStripMenuItem.Click
         dgMaps.DataSource = App.TableFactory.CreateRvsPayTable()
     End Sub
 
-    Private Sub OnShowMapsSet4(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem1.Click
+    Private Sub OnShowMapRvzMain(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem1.Click
         dgMaps.DataSource = App.TableFactory.CreateRvzMainTable()
     End Sub
 
-    Private Sub OnShowMapsSet5(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem1.Click
+    Private Sub OnShowMapRvzPos(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem1.Click
         dgMaps.DataSource = App.TableFactory.CreateRvzPosTable()
     End Sub
 
-    Private Sub OnShowMapsSet6(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem2.Click
+    Private Sub OnShowMapEdpMain(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem2.Click
         dgMaps.DataSource = App.TableFactory.CreateEdpMainTable()
     End Sub
 
-    Private Sub OnShowMapsSet7(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem2.Click
+    Private Sub OnShowMapEdpPos(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem2.Click
         dgMaps.DataSource = App.TableFactory.CreateEdpPosTable()
     End Sub
 
-    Private Sub OnShowMapsSet8(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem3.Click
+    Private Sub OnShowMapEdkMain(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAINToolStripMenuItem3.Click
         dgMaps.DataSource = App.TableFactory.CreateEdkMainTable()
     End Sub
 
-    Private Sub OnShowMapsSet9(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem3.Click
+    Private Sub OnShowMapEdkPos(ByVal sender As Object, ByVal e As System.EventArgs) Handles POSToolStripMenuItem3.Click
         dgMaps.DataSource = App.TableFactory.CreateEdkPosTable()
     End Sub
 
     Private Sub OnMapsGridChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgMaps.DataSourceChanged
-        Dim tabela As DataTable = CType(dgMaps.DataSource, DataTable)
-        Dim nazwa As String = tabela.TableName
-        ToolStripLabelMapsName.Text = nazwa
+        ToolStripLabelMapsName.Text = CType(dgMaps.DataSource, DataTable).TableName
     End Sub
 
-    Private Sub OnNoOpClick3(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProgressBar2.Click
+    Private Sub OnProgressBar2Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProgressBar2.Click
 
     End Sub
 
@@ -258,7 +255,7 @@ Partial Public Class MainForm
 
     ''' <summary>Pobiera wyniki zapytania z bazy Sygnity i wyświetla je w siatce</summary>
     ''' <remarks></remarks>
-    Private Sub OnLoadQueryResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles PobierzRaportyDoboweToolStripMenuItem.Click
+    Private Sub OnLoadDailyReportsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PobierzRaportyDoboweToolStripMenuItem.Click
         Dim sql As New xenix.sql.mssql_connector(App.AppConfig.Settings.ConneciotnStringSygnity, True, False, "")
         Dim zapytanie_sql As String
         Dim zapytanie As New XElement(XName.Get(App.StringResources.GetString(45155), ""))

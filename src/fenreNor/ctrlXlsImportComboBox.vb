@@ -12,7 +12,7 @@ Public Class ctrlXlsImportComboBox
 #End Region
 
 #Region "properies public"
-    Public Event DataSelectedChanged(status As String, color As Color, e As ComboBox)
+    Public Event DataSelectedChanged(selectedText As String, color As Color, comboBox As ComboBox)
 
     Public Property DataMappingImportant As Boolean
         Get

@@ -35,7 +35,7 @@ Public Class frmContactSelect
     ''' </summary>
     ''' <param name="SavePair">Zapisz w kojarzeniu</param>
     Sub DoChoice(ByVal SavePair As Boolean)
-        If dgOptima.SelectedCells.Count.ToString > 0 Then
+        If dgOptima.SelectedCells.Count > 0 Then
             ' The id comes from the row of the first selected cell, and a DBNull id is turned into
             ' -1, the id of no choice.
             SelectedId = IIf(IsDBNull(dgOptima.Item(StringResources.GetString(7080), dgOptima.SelectedCells.Item(0).RowIndex).Value), -1, dgOptima.Item(StringResources.GetString(7080), dgOptima.SelectedCells.Item(0).RowIndex).Value)

@@ -6,15 +6,15 @@ Namespace fenreNor
 Public Class frmContactsView
     Private ConnectionStringCrypto As New xenix.strings.crypt("4")
     Private PcmView As New DataTable
-    Private OptimaView As New DataTable
-    Private KontahsForDgOptima As New DataTable
-    Private intlKidForDgOptima As New List(Of Integer)
-    Private intlKidForDgPcm As New List(Of Integer)
+    Private ContactPairs As New DataTable
+    Private OptimaContacts As New DataTable
+    Private PairedOptimaIds As New List(Of Integer)
+    Private PairedPcmIds As New List(Of Integer)
     Private colorSource As New App.TableFactory.RandomColorSource
 #Region "filtry"
 
-    Private WithEvents _dgvOptima As DgvFilterManager
-    Private WithEvents _dgvPcm As DgvFilterManager
+    Private WithEvents _optimaFilter As DgvFilterManager
+    Private WithEvents _pcmFilter As DgvFilterManager
 
 #End Region
 
@@ -40,33 +40,33 @@ Public Class frmContactsView
         Dim dt As DataTable = App.TableFactory.getDtMagazyn(False)
         ' IIf evaluates both branches. A DBNull value becomes an empty string before decryption.
         ' Row 0 must exist.
-        Dim rcp As String = IIf(IsDBNull(dt.Rows(0)("MsSqlConnectionString")), String.Empty, dt.Rows(0)("MsSqlConnectionString"))
-        rcp = ConnectionStringCrypto.Decrypt_hex(rcp)
-        Dim dbPcm As New xenix.sql.mssql_connector(rcp, True, App.AppConfig.Settings.SqlConnectionDebug, "")
+        Dim pcmConnectionString As String = IIf(IsDBNull(dt.Rows(0)("MsSqlConnectionString")), String.Empty, dt.Rows(0)("MsSqlConnectionString"))
+        pcmConnectionString = ConnectionStringCrypto.Decrypt_hex(pcmConnectionString)
+        Dim dbPcm As New xenix.sql.mssql_connector(pcmConnectionString, True, App.AppConfig.Settings.SqlConnectionDebug, "")
         Dim dbOp As New xenix.sql.mssql_connector(App.AppConfig.Settings.ConnectionStringOptima, True, App.AppConfig.Settings.SqlConnectionDebug, "")
 
-        KontahsForDgOptima = dbOp.querryDataTable("select Kd.KtmId, Kr.KntNumer, Kr.KntNazwa1, Kr.KntNazwa2, Kr.KntNip from KntKartoteki as kr
+        OptimaContacts = dbOp.querryDataTable("select Kd.KtmId, Kr.KntNumer, Kr.KntNazwa1, Kr.KntNazwa2, Kr.KntNip from KntKartoteki as kr
 left join KntDodatki as kd on kr.KntId = kd.KnDKntId")
         PcmView = dbPcm.querryDataTable("SELECT * FROM dbo.Kontrahenci")
-        dgOptima.DataSource = KontahsForDgOptima
+        dgOptima.DataSource = OptimaContacts
         dgPcm.DataSource = PcmView
 
         ' This must run after DataSource is set, because the combos are filled from the grid
         ' columns generated at binding.
         ComboUpdate()
-        _dgvOptima = New DgvFilterManager(dgOptima)
-        _dgvPcm = New DgvFilterManager(dgPcm)
+        _optimaFilter = New DgvFilterManager(dgOptima)
+        _pcmFilter = New DgvFilterManager(dgPcm)
 
         ' This runs after ComboUpdate so the remembered column overrides its default. An empty
         ' setting leaves the combo blank.
         ComboOptimaCol.Text = App.AppConfig.Settings.ContactViewLastColOptima
         ComboPcmCol.Text = App.AppConfig.Settings.ContactViewLastColPcm
 
-        OptimaView = App.TableFactory.CreateDtRoznica(False)
+        ContactPairs = App.TableFactory.CreateDtRoznica(False)
 
-        For Each row As DataRow In OptimaView.Rows
-            Me.intlKidForDgOptima.Add(row("KntId"))
-            Me.intlKidForDgPcm.Add(row("KontrahId"))
+        For Each row As DataRow In ContactPairs.Rows
+            Me.PairedOptimaIds.Add(row("KntId"))
+            Me.PairedPcmIds.Add(row("KontrahId"))
         Next
 
     End Sub
@@ -89,14 +89,14 @@ left join KntDodatki as kd on kr.KntId = kd.KnDKntId")
             Dim findText As String = TextFind.Text.Replace("'", "''")
             ' The column name is inserted without brackets. A name with spaces, an unknown column,
             ' or a non-text column makes the filter throw, and the message box below reports it.
-            Dim dvOp As New DataView(KontahsForDgOptima, ColOpt & " LIKE " & "'" & findText & "%" & "'", "", DataViewRowState.CurrentRows)
+            Dim dvOp As New DataView(OptimaContacts, ColOpt & " LIKE " & "'" & findText & "%" & "'", "", DataViewRowState.CurrentRows)
             Dim dvPc As New DataView(PcmView, ColPcm & " LIKE " & "'" & findText & "%" & "'", "", DataViewRowState.CurrentRows)
 
             dgOptima.DataSource = dvOp
             dgPcm.DataSource = dvPc
 
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show("Filtr nie jest prawidłowy błąd: " & ex.Message)
+            MessageBox.Show("Filtr nie jest prawidłowy błąd: " & ex.Message)
         End Try
     End Sub
     Private Sub ComboUpdate()
@@ -135,7 +135,7 @@ left join KntDodatki as kd on kr.KntId = kd.KnDKntId")
         If e.ColumnIndex >= 0 And e.RowIndex >= 0 Then
             ' A contractor without an extras row has a null KtmId and is never marked.
             Dim xv As Object = dgOptima.Rows(e.RowIndex).Cells("KtmId").Value
-            If Not IsDBNull(xv) AndAlso intlKidForDgOptima.Contains(xv) Then
+            If Not IsDBNull(xv) AndAlso PairedOptimaIds.Contains(xv) Then
                 e.CellStyle.ForeColor = Color.Blue
             End If
 
@@ -147,7 +147,7 @@ left join KntDodatki as kd on kr.KntId = kd.KnDKntId")
     End Sub
 
     Private Sub dgOptima_SelectionChanged(sender As Object, e As EventArgs) Handles dgOptima.SelectionChanged
-        If dgOptima.SelectedCells.Count.ToString > 0 Then
+        If dgOptima.SelectedCells.Count > 0 Then
 
         End If
 
@@ -155,7 +155,7 @@ left join KntDodatki as kd on kr.KntId = kd.KnDKntId")
 
 
     Private Sub dgPcm_SelectionChanged(sender As Object, e As EventArgs) Handles dgPcm.SelectionChanged
-        If dgPcm.SelectedCells.Count.ToString > 0 Then
+        If dgPcm.SelectedCells.Count > 0 Then
 
 
         End If

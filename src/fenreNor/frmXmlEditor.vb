@@ -2,12 +2,12 @@ Imports DgvFilterPopup
 Namespace fenreNor
 Public Class frmXmlEditor
     Dim DS As New DataSet
-    Dim DgvFilterManager As DgvFilterPopup.DgvFilterManager
-    Dim DgvFilterManager2 As DgvFilterPopup.DgvFilterManager
+    Dim _gridFilter As DgvFilterPopup.DgvFilterManager
+    Dim _relationsFilter As DgvFilterPopup.DgvFilterManager
     Private Sub frmXmlEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        DgvFilterManager = New DgvFilterManager(dg)
+        _gridFilter = New DgvFilterManager(dg)
 
-        DgvFilterManager2 = New DgvFilterManager(dg_relations)
+        _relationsFilter = New DgvFilterManager(dg_relations)
     End Sub
     Private Sub OpenToolStripButton_Click(sender As Object, e As EventArgs) Handles OpenToolStripButton.Click
         Try
@@ -45,14 +45,14 @@ Public Class frmXmlEditor
             dg_relations.Rows.Clear()
             dg_relations.Columns.Clear()
 
-            Dim id As Integer = dg_relations.Columns.Add("RelationName", "RelationName")
+            dg_relations.Columns.Add("RelationName", "RelationName")
             dg_relations.Columns.Add("ParentTable", "ParentTable")
 
 
             ' Only parent relations are listed, meaning those in which the selected table is the
             ' child.
             For i = 0 To DS.Tables(ListBoxTables.SelectedItem.ToString).ParentRelations.Count - 1
-                Dim relationName As String = DS.Tables(ListBoxTables.SelectedItem.ToString).ParentRelations(i).RelationName.ToString
+                Dim relationName As String = DS.Tables(ListBoxTables.SelectedItem.ToString).ParentRelations(i).RelationName
                 Dim parentTable As String = DS.Tables(ListBoxTables.SelectedItem.ToString).ParentRelations(i).ParentTable.TableName
 
 
@@ -65,8 +65,8 @@ Public Class frmXmlEditor
             dgColumns.Rows.Clear()
             dgColumns.Columns.Clear()
 
-            Dim id0 As Integer = dgColumns.Columns.Add("ColumnsNames", "ColumnsNames")
-            Dim id1 As Integer = dgColumns.Columns.Add("ColumnsValues", "ColumnsValues")
+            dgColumns.Columns.Add("ColumnsNames", "ColumnsNames")
+            dgColumns.Columns.Add("ColumnsValues", "ColumnsValues")
 
 
 
@@ -92,16 +92,16 @@ Public Class frmXmlEditor
     End Sub
 
     Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs) Handles SaveToolStripButton.Click
-        Dim openFileDialog = New SaveFileDialog()
+        Dim saveFileDialog = New SaveFileDialog()
 
-        If openFileDialog.ShowDialog() = DialogResult.OK Then
+        If saveFileDialog.ShowDialog() = DialogResult.OK Then
 
             ' WriteSchema puts the schema inline with the data, so the file can be read back with
             ' its column types and relations.
-            DS.WriteXml(openFileDialog.FileName, XmlWriteMode.WriteSchema)
+            DS.WriteXml(saveFileDialog.FileName, XmlWriteMode.WriteSchema)
             ' A second schema-only file is written next to it with ".xml" appended, so "data.xml"
             ' also produces "data.xml.xml".
-            DS.WriteXmlSchema(openFileDialog.FileName & ".xml")
+            DS.WriteXmlSchema(saveFileDialog.FileName & ".xml")
         End If
     End Sub
 
@@ -118,13 +118,13 @@ Public Class frmXmlEditor
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
-        Dim openFileDialog = New SaveFileDialog()
+        Dim saveFileDialog = New SaveFileDialog()
 
-        If openFileDialog.ShowDialog() = DialogResult.OK Then
+        If saveFileDialog.ShowDialog() = DialogResult.OK Then
 
             ' ".xml" is appended to the chosen name, so "schema.xsd" is written as
             ' "schema.xsd.xml".
-            DS.WriteXmlSchema(openFileDialog.FileName & ".xml")
+            DS.WriteXmlSchema(saveFileDialog.FileName & ".xml")
         End If
     End Sub
 
